@@ -1,0 +1,4 @@
+Partial Class CMSForm
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class CMSForm0212
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmAckWizard
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents wizAckRead As DevExpress.XtraWizard.WizardControl
+    Friend WithEvents wpWelcome As DevExpress.XtraWizard.WelcomeWizardPage
+    Friend WithEvents wpAckFile As DevExpress.XtraWizard.WizardPage
+    Friend WithEvents wpComplete As DevExpress.XtraWizard.CompletionWizardPage
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents wpClaimFile As DevExpress.XtraWizard.WizardPage
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnedtAckFile As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents dlgFile As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents lblClmFileDesc As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents rdgrpClaimFileExist As DevExpress.XtraEditors.RadioGroup
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnedtClaimFile As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents wpCompare As DevExpress.XtraWizard.WizardPage
+    Friend WithEvents wpMissingClaimFile As DevExpress.XtraWizard.WizardPage
+    Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents lblMissingClm As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents grdElecClaims As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grdvwBilling As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colBillingKey As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colBillCoName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colBillProvFirstName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colBillProvLastName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents grdvwSubscriber As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents grdSubKey As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colClientName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSubscriberName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPayerName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents grdvwClaims As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents grdClaimID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRendProvName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDiag1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDiag2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDiag3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDiag4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colOtherPayerName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents grdvwServiceLines As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colServiceInfoKey As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colServiceDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colProcCode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colProcModifier As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colServiceUnits As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colServiceAmount As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents grdvwElecMain As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colHeaderKey As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colDate As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colClaimID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lblAckFilePath As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblClaimFilePath As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmFileClaims
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

@@ -1,0 +1,208 @@
+Imports System
+Imports System.Collections.Generic
+Imports System.ComponentModel
+Imports System.Windows.Forms
+Imports System.Data.OleDb
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraBars
+Imports FenneTor
+Imports ClaimsModel
+Partial Public Class frmSearch
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Dim otdata As New OTEntities(Common.GetOTEntityConnection)
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub btnResults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowCharges.Click
+        ShowCharges()
+    End Sub
+
+#Region "Button Event Handlers"
+    Private Sub btnProcessClaims_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProduceClaims.Click
+        barProgress.Visible = True
+        ClaimProcessWorker.RunWorkerAsync()
+
+    End Sub
+#End Region
+
+#Region "Background Worker Events"
+    Private Sub ClaimProcessWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ClaimProcessWorker.DoWork
+        'Make the services call
+        Common.WriteLogEntry("Creating paper and electronic claims...")
+        Try
+            ' Sorts the loaded rows by transaction date, so claims are built oldest charge first
+            ' whichever branch picks them below.
+            distribdata = (From d In distribdata
+                    Order By d.ClientTransaction.CtrnDate
+                    Select d).ToList
+            Dim ids As ArrayList = GetCheckedIDs()
+            Dim distribution As List(Of InsuranceDistribution)
+
+            ' With every row checked the ID filter is skipped and the whole list is used.
+            If _checkselection.IsAllSelected Then
+
+                distribution = (From d In distribdata
+                 Order By d.ClientTransaction.CtrnDate
+                    Select d).ToList
+            Else
+
+                ' The IDs are held as strings, so the key is compared through ToString;
+                ' ArrayList.Contains uses Equals, and a number never equals a string.
+                distribution = (From d In distribdata
+                Where ids.Contains(d.CCDiId.ToString)
+                Order By d.ClientTransaction.CtrnDate
+                  Select d).ToList
+            End If
+
+            ' With nothing selected e.Result stays Nothing, so the completed handler opens no
+            ' result dialog.
+            If distribution.Count > 0 Then
+
+
+                Dim Processor As New ClaimsProcessor
+
+                Processor.DistributionList = distribution
+
+                Dim eclaim As ElectronicFiling
+                Dim filing As PaperFiling
+                Dim eclaimFiling As EClaim
+
+                eclaim = New ElectronicFiling
+                eclaim.Mode = Common.FilingMode
+                eclaim.Submissionno = Nothing
+                ' When no frequency code is chosen, the claim is sent as Original.
+                If cbxClmFreqTypeCode.SelectedIndex = -1 Then
+                    eclaim.ClaimFreqTypeCode = ClaimFreqTypeCode.Original
+                Else
+                    eclaim.ClaimFreqTypeCode = CType(cbxClmFreqTypeCode.SelectedItem, ClaimFreqTypeCode)
+                End If
+
+                ' An empty reference box is passed as Nothing, not as an empty string.
+                If String.IsNullOrEmpty(txtClmRefNumber.Text) Then
+                    eclaim.ClaimRefNumber = Nothing
+                Else
+                    eclaim.ClaimRefNumber = txtClmRefNumber.Text
+                End If
+                eclaimFiling = CType(Processor.ProcessBy(eclaim), EClaim)
+
+                eclaimFiling.bUseCarriageReturn = ckCarriageReturn.Checked
+                ' The electronic file is written only when the processor left at least one
+                ' distribution for electronic filing.
+                If eclaimFiling.DistributionList.Count > 0 Then
+                    eclaimFiling.FilePath = Common.GetEClaimFilePath()
+                    eclaimFiling.Print()
+                End If
+
+                ' The same processor and distribution list also yield both paper claim formats.
+                filing = New PaperFiling
+                Dim paperClaim As PaperClaim = CType(Processor.ProcessBy(filing), PaperClaim)
+
+                Dim claim0212Filing As New PaperFiling0212
+                Dim paper0212filing As PaperClaim0212 = CType(Processor.ProcessBy(claim0212Filing), PaperClaim0212)
+
+                e.Result = New ClaimProcessResult(paperClaim, eclaimFiling, paper0212filing, False)
+
+
+            End If
+            Common.WriteLogEntry("Paper and electronic claims created.")
+
+        Catch ex As Exception
+            ' The exception is caught here, so RunWorkerCompleted gets no error, only a Nothing
+            ' result.
+            XtraMessageBox.Show(ex.ToString, "Error In Claims Process")
+        End Try
+
+    End Sub
+
+    Private Sub ClaimProcessWorker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles ClaimProcessWorker.RunWorkerCompleted
+        barProgress.Visible = False
+        ' Nothing here means no rows were selected or an exception was caught during processing.
+        If e.Result IsNot Nothing Then
+            Dim frm As New frmClaimProcResult(CType(e.Result, ClaimProcessResult), False)
+
+            frm.sortByInsuranceCompany = False
+            frm.ShowDialog()
+        End If
+
+    End Sub
+#End Region
+
+    Private Sub GridView1_ShowingEditor(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles GridView1.ShowingEditor
+
+        Dim view As GridView = GridView1
+        ' Only the check mark column may be edited; every other cell stays read-only.
+        If Not view.FocusedColumn.FieldName = "CheckMarkSelection" Then
+            e.Cancel = True
+        End If
+    End Sub
+
+    Private Function GetCheckedIDs() As ArrayList
+        Dim ids As New ArrayList
+        Dim id As String = ""
+        Dim PCID As String = String.Empty
+        For i As Integer = 0 To _checkselection.SelectedCount - 1
+            Dim rowhandle As Integer = _checkselection.GetSelectedRowHandle(i)
+            ids.Add(CStr(GridView1.GetListSourceRowCellValue(rowhandle, "CcdiID")))
+
+        Next
+        Return ids
+    End Function
+
+#Region "Step3Page Events"
+
+    Private Sub frmSearch_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+
+    End Sub
+#End Region
+
+    Private Sub ShowCharges()
+        Dim settings As New FilterSettings
+
+        ' An invalid filter returns early, leaving the grid and buttons as they were.
+        If ValidateFilter() Then
+            GenerateFilterSettings(settings)
+        Else
+            Return
+        End If
+
+        PopulateGrid(settings)
+
+        ' Producing claims is enabled once a set of charges has been shown.
+        btnProduceClaims.Enabled = True
+        lcgrpAdvElecClaims.Enabled = True
+    End Sub
+
+    Private Sub rbByProvider_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbByInsuranceCompany.CheckedChanged
+        Common.isPaperSortedByProvider = rbByInsuranceCompany.Checked
+
+    End Sub
+    Private Sub rbByPatient_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbByPatient.CheckedChanged
+        Common.isPaperSortedByPatient = rbByPatient.Checked
+    End Sub
+    Private Sub rbPrintICD9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbPrintICD9.CheckedChanged
+        ' CheckedChanged also fires on the button being cleared; only the newly checked one
+        ' writes, keeping the two ICD flags exclusive.
+        If rbPrintICD9.Checked = True Then
+            Common.isProcessedUsingICD9 = rbPrintICD9.Checked
+            Common.isProcessedUsingICD10 = False
+        End If
+    End Sub
+    Private Sub rbPrintICD10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbPrintICD10.CheckedChanged
+        ' Same rule as the ICD-9 handler: only the checked button sets the flags.
+        If rbPrintICD10.Checked = True Then
+            Common.isProcessedUsingICD10 = rbPrintICD10.Checked
+            Common.isProcessedUsingICD9 = False
+        End If
+    End Sub
+
+    Private Sub bsResults_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bsResults.CurrentChanged
+
+
+    End Sub
+
+
+End Class

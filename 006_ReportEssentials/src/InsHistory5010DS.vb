@@ -1,0 +1,2 @@
+Partial Public Class InsHistory5010DS
+End Class

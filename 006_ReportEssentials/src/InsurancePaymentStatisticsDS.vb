@@ -1,0 +1,7 @@
+Partial Class InsurancePaymentStatisticsDS
+
+    Partial Class InsurancePaymentStatisticsDataTable
+
+    End Class
+
+End Class
