@@ -24,4 +24,20 @@ Partial Public Class frmAppts
 
     End Sub
 
+    ''' <summary>
+    ''' Moves the scheduled appointments of the current charge type within the dates to the new one.
+    ''' </summary>
+    Private Sub btnUpdateCodes_Click(ByVal sender As Object, ByVal e As EventArgs)
+        If lueCurrent.EditValue Is Nothing OrElse lueAvailable.EditValue Is Nothing OrElse txtStartDate.EditValue Is Nothing OrElse txtEndDate.EditValue Is Nothing Then
+            DevExpress.XtraEditors.XtraMessageBox.Show("Please select the current and the new charge type and the appointment dates.", "Update Appointment Charge Types")
+            Exit Sub
+        End If
+        Try
+            Dim r As sp_UpdateApptChargeType_Result = otdata.sp_UpdateApptChargeType(CInt(lueCurrent.EditValue), CInt(lueAvailable.EditValue), CDate(txtStartDate.EditValue), CDate(txtEndDate.EditValue)).FirstOrDefault
+            DevExpress.XtraEditors.XtraMessageBox.Show(CInt(If(r Is Nothing, 0, r.lCount.GetValueOrDefault)) & " appointments have been updated.", "Update Appointment Charge Types")
+        Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.ToString, "Error In Appointment Charge Update.")
+        End Try
+    End Sub
+
 End Class

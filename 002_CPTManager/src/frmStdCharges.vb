@@ -26,5 +26,24 @@ Public Class frmStdCharges
 
     End Sub
 
+    ''' <summary>
+    ''' Moves every client whose standard charge is the current charge type to the new one.
+    ''' </summary>
+    Private Sub btnUpdateCodes_Click(ByVal sender As Object, ByVal e As EventArgs)
+        If lueCurrent.EditValue Is Nothing OrElse lueAvailable.EditValue Is Nothing Then
+            XtraMessageBox.Show("Please select the current and the new charge type.", "Update Standard Charges")
+            Exit Sub
+        End If
+        Try
+            Dim r As sp_UpdateStandardCharges_Result = otdata.sp_UpdateStandardCharges(CStr(lueCurrent.EditValue), CStr(lueAvailable.EditValue)).FirstOrDefault
+            If r IsNot Nothing AndAlso r.UpdatedFlag = 1 Then
+                XtraMessageBox.Show("The standard charges have been updated.", "Update Standard Charges")
+            Else
+                XtraMessageBox.Show("No standard charges were updated.", "Update Standard Charges")
+            End If
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.ToString, "Error In Standard Charge Update.")
+        End Try
+    End Sub
 
 End Class
