@@ -1,0 +1,574 @@
+' Stands in for DevExpress WinForms: DevExpress.XtraBars (BarManager, bars and bar items shown as tool strips) and DevExpress.XtraTabbedMdi (MDI children as tabs).
+Imports DevExpress.Utils
+
+Namespace DevExpress.XtraBars
+
+    Public Enum BarDockStyle
+        None
+        Left
+        Top
+        Right
+        Bottom
+        Standalone
+    End Enum
+
+    <Flags()>
+    Public Enum BarCanDockStyle
+        None = 0
+        Floating = 1
+        Left = 2
+        Top = 4
+        Right = 8
+        Bottom = 16
+        Standalone = 32
+        All = 63
+    End Enum
+
+    Public Enum BarItemPaintStyle
+        Standard
+        Caption
+        CaptionInMenu
+        CaptionGlyph
+    End Enum
+
+    Public Enum BarLinkUserDefines
+        None
+        Caption
+        Glyph
+        PaintStyle
+        Width
+        KeyTip
+    End Enum
+
+    Public Enum BarItemLinkAlignment
+        [Default]
+        Left
+        Right
+    End Enum
+
+    Public Enum BarItemVisibility
+        Always
+        Never
+        OnlyInCustomizing
+        OnlyInRuntime
+    End Enum
+
+    Public Class ItemClickEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property Item As BarItem
+        Public ReadOnly Property Link As LinkPersistInfo
+        Public Sub New(ByVal item As BarItem, ByVal link As LinkPersistInfo)
+            Me.Item = item
+            Me.Link = link
+        End Sub
+    End Class
+
+    Public Delegate Sub ItemClickEventHandler(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+
+    ''' <summary>A command of a bar; each link to it shows as a tool strip item.</summary>
+    Public Class BarItem
+        Inherits Component
+
+        Private m_caption As String = ""
+        Private m_enabled As Boolean = True
+        Private m_visibility As BarItemVisibility = BarItemVisibility.Always
+        Friend ReadOnly Shown As New List(Of ToolStripItem)
+
+        Public Property Id As Integer
+        Public Property Name As String = ""
+        Public Property ImageIndex As Integer = -1
+        Public Property LargeImageIndex As Integer = -1
+        Public Property Glyph As Image
+        Public Property LargeGlyph As Image
+        Public Property PaintStyle As BarItemPaintStyle
+        Public Property Alignment As BarItemLinkAlignment
+        Public Property Hint As String = ""
+        Public Property Width As Integer
+        Public Property Tag As Object
+        Public ReadOnly Property Appearance As New AppearanceObject()
+        Public Property Manager As BarManager
+
+        Public Event ItemClick As ItemClickEventHandler
+
+        Public Property Caption As String
+            Get
+                Return m_caption
+            End Get
+            Set(ByVal value As String)
+                m_caption = value
+                For Each t As ToolStripItem In Shown
+                    If Not TypeOf t Is ToolStripControlHost Then t.Text = value
+                Next
+            End Set
+        End Property
+
+        Public Property Enabled As Boolean
+            Get
+                Return m_enabled
+            End Get
+            Set(ByVal value As Boolean)
+                m_enabled = value
+                For Each t As ToolStripItem In Shown
+                    t.Enabled = value
+                Next
+            End Set
+        End Property
+
+        Public Property Visibility As BarItemVisibility
+            Get
+                Return m_visibility
+            End Get
+            Set(ByVal value As BarItemVisibility)
+                m_visibility = value
+                For Each t As ToolStripItem In Shown
+                    t.Visible = (value = BarItemVisibility.Always OrElse value = BarItemVisibility.OnlyInRuntime)
+                Next
+            End Set
+        End Property
+
+        Public Sub PerformClick()
+            OnClick(Nothing)
+        End Sub
+
+        Friend Sub OnClick(ByVal link As LinkPersistInfo)
+            RaiseEvent ItemClick(Manager, New ItemClickEventArgs(Me, link))
+        End Sub
+
+        ''' <summary>Makes the tool strip item that shows a link to this item.</summary>
+        Friend Overridable Function CreateStripItem(ByVal link As LinkPersistInfo, ByVal images As ImageCollection, ByVal vertical As Boolean) As ToolStripItem
+            Dim b As New ToolStripButton(m_caption)
+            Dim style As BarItemPaintStyle = If(link.PaintStyle <> BarItemPaintStyle.Standard, link.PaintStyle, PaintStyle)
+            Dim img As Image = Glyph
+            If img Is Nothing AndAlso images IsNot Nothing AndAlso ImageIndex >= 0 AndAlso ImageIndex < images.Images.Count Then img = images.Images(ImageIndex)
+            b.Image = img
+            If TypeOf Me Is BarLargeButtonItem Then
+                b.TextImageRelation = TextImageRelation.ImageAboveText
+                b.ImageScaling = ToolStripItemImageScaling.None
+                b.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
+            Else
+                b.DisplayStyle = If(img Is Nothing OrElse style = BarItemPaintStyle.CaptionGlyph, ToolStripItemDisplayStyle.ImageAndText, ToolStripItemDisplayStyle.Image)
+                If img Is Nothing Then b.DisplayStyle = ToolStripItemDisplayStyle.Text
+            End If
+            b.ToolTipText = Hint
+            AddHandler b.Click, Sub(s As Object, e As EventArgs) OnClick(link)
+            Return b
+        End Function
+    End Class
+
+    Public Class BarButtonItem
+        Inherits BarItem
+    End Class
+
+    Public Class BarLargeButtonItem
+        Inherits BarButtonItem
+    End Class
+
+    Public Class BarStaticItem
+        Inherits BarItem
+
+        Public Property TextAlignment As StringAlignment
+        Public Property AutoSize As Integer
+
+        Friend Overrides Function CreateStripItem(ByVal link As LinkPersistInfo, ByVal images As ImageCollection, ByVal vertical As Boolean) As ToolStripItem
+            Return New ToolStripLabel(Caption)
+        End Function
+    End Class
+
+    ''' <summary>An editor in a bar; EditValue is what it holds.</summary>
+    Public Class BarEditItem
+        Inherits BarItem
+
+        Private m_value As Object
+        Private m_box As ToolStripTextBox
+
+        Public Property Edit As XtraEditors.Repository.RepositoryItem
+
+        Public Event EditValueChanged As EventHandler
+
+        Public Property EditValue As Object
+            Get
+                Return m_value
+            End Get
+            Set(ByVal value As Object)
+                m_value = value
+                If m_box IsNot Nothing Then m_box.Text = If(value Is Nothing, "", value.ToString())
+                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        Friend Overrides Function CreateStripItem(ByVal link As LinkPersistInfo, ByVal images As ImageCollection, ByVal vertical As Boolean) As ToolStripItem
+            m_box = New ToolStripTextBox()
+            If Width > 0 Then m_box.Width = Width
+            m_box.Text = If(m_value Is Nothing, "", m_value.ToString())
+            m_box.ToolTipText = Caption
+            AddHandler m_box.TextChanged, Sub(s As Object, e As EventArgs)
+                                              If Object.Equals(If(m_value Is Nothing, "", m_value.ToString()), m_box.Text) Then Return
+                                              m_value = m_box.Text
+                                              RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+                                          End Sub
+            Return m_box
+        End Function
+    End Class
+
+    ''' <summary>A link of a bar to one of the manager's items.</summary>
+    Public Class LinkPersistInfo
+        Public ReadOnly Property Item As BarItem
+        Public Property BeginGroup As Boolean
+        Public Property PaintStyle As BarItemPaintStyle
+        Public Sub New(ByVal item As BarItem)
+            Me.Item = item
+        End Sub
+        Public Sub New(ByVal item As BarItem, ByVal beginGroup As Boolean)
+            Me.Item = item
+            Me.BeginGroup = beginGroup
+        End Sub
+        Public Sub New(ByVal userDefine As BarLinkUserDefines, ByVal item As BarItem, ByVal paintStyle As BarItemPaintStyle)
+            Me.Item = item
+            Me.PaintStyle = paintStyle
+        End Sub
+        Public Sub New(ByVal userDefine As BarLinkUserDefines, ByVal item As BarItem, ByVal caption As String, ByVal beginGroup As Boolean,
+                       ByVal visible As Boolean, ByVal mostRecentlyUsed As Boolean, ByVal width As Integer, ByVal glyph As Image, ByVal paintStyle As BarItemPaintStyle)
+            Me.Item = item
+            Me.BeginGroup = beginGroup
+            Me.PaintStyle = paintStyle
+        End Sub
+    End Class
+
+    Public Class OptionsBar
+        Public Property MultiLine As Boolean
+        Public Property UseWholeRow As Boolean
+        Public Property AllowQuickCustomization As Boolean = True
+        Public Property RotateWhenVertical As Boolean = True
+        Public Property DrawDragBorder As Boolean = True
+        Public Property DrawSizeGrip As Boolean
+        Public Property AllowCollapse As Boolean
+    End Class
+
+    Public Class LinksPersistInfoCollection
+        Inherits List(Of LinkPersistInfo)
+    End Class
+
+    ''' <summary>A tool bar; shown as a tool strip in the dock control of its side.</summary>
+    Public Class Bar
+        Private m_visible As Boolean = True
+        Friend Strip As ToolStrip
+
+        Public Property BarName As String = ""
+        Public Property Text As String = ""
+        Public Property DockStyle As BarDockStyle = BarDockStyle.Top
+        Public Property CanDockStyle As BarCanDockStyle = BarCanDockStyle.All
+        Public Property DockCol As Integer
+        Public Property DockRow As Integer
+        Public Property FloatLocation As Point
+        Public Property Offset As Integer
+        Public ReadOnly Property LinksPersistInfo As New LinksPersistInfoCollection()
+        Public ReadOnly Property OptionsBar As New OptionsBar()
+        Public ReadOnly Property Appearance As New AppearanceObject()
+        Public Property Manager As BarManager
+
+        Public Property Visible As Boolean
+            Get
+                Return m_visible
+            End Get
+            Set(ByVal value As Boolean)
+                m_visible = value
+                If Strip IsNot Nothing Then
+                    Strip.Visible = value
+                    If Manager IsNot Nothing Then Manager.SizeDocksFriend()
+                End If
+            End Set
+        End Property
+    End Class
+
+    Public Class BarDockControl
+        Inherits Panel
+
+        Public Property Manager As BarManager
+    End Class
+
+    Public Class BarsCollection
+        Inherits List(Of Bar)
+    End Class
+
+    Public Class BarItemsCollection
+        Inherits List(Of BarItem)
+    End Class
+
+    Public Class BarDockControlsCollection
+        Inherits List(Of BarDockControl)
+    End Class
+
+    ''' <summary>Holds the bars and items of a form and shows the bars as tool strips.</summary>
+    Public Class BarManager
+        Inherits Component
+        Implements ISupportInitialize
+
+        Public Sub New()
+        End Sub
+        Public Sub New(ByVal container As IContainer)
+            If container IsNot Nothing Then container.Add(Me)
+        End Sub
+
+        Public ReadOnly Property Bars As New BarsCollection()
+        Public ReadOnly Property Items As New BarItemsCollection()
+        Public ReadOnly Property DockControls As New BarDockControlsCollection()
+        Public Property Form As Control
+        Public Property Images As ImageCollection
+        Public Property LargeImages As ImageCollection
+        Public Property MainMenu As Bar
+        Public Property StatusBar As Bar
+        Public Property MaxItemId As Integer
+        Public Property AllowCustomization As Boolean = True
+        Public Property AllowQuickCustomization As Boolean = True
+        Public Property Controller As Object
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            BuildBars()
+        End Sub
+
+        ''' <summary>Puts one tool strip per bar into the dock control of its side.</summary>
+        Private Sub BuildBars()
+            For Each it As BarItem In Items
+                it.Manager = Me
+            Next
+            For Each b As Bar In Bars
+                b.Manager = Me
+                If b.Strip IsNot Nothing Then Continue For
+                Dim host As BarDockControl = FindDock(b.DockStyle)
+                Dim vertical As Boolean = (b.DockStyle = BarDockStyle.Left OrElse b.DockStyle = BarDockStyle.Right)
+                Dim strip As ToolStrip = If(b Is StatusBar, New StatusStrip(), New ToolStrip())
+                strip.GripStyle = ToolStripGripStyle.Hidden
+                strip.Dock = If(vertical, DockStyle.Fill, DockStyle.Top)
+                If vertical Then
+                    strip.LayoutStyle = ToolStripLayoutStyle.VerticalStackWithOverflow
+                    strip.AutoSize = False
+                    strip.Width = If(host IsNot Nothing AndAlso host.Width > 0, host.Width, 120)
+                End If
+                If Images IsNot Nothing AndAlso Images.ImageSize.Width > 16 Then strip.ImageScalingSize = Images.ImageSize
+                For Each link As LinkPersistInfo In b.LinksPersistInfo
+                    If link.BeginGroup Then strip.Items.Add(New ToolStripSeparator())
+                    link.Item.Manager = Me
+                    Dim t As ToolStripItem = link.Item.CreateStripItem(link, Images, vertical)
+                    t.Enabled = link.Item.Enabled
+                    t.Visible = (link.Item.Visibility = BarItemVisibility.Always OrElse link.Item.Visibility = BarItemVisibility.OnlyInRuntime)
+                    If link.Item.Alignment = BarItemLinkAlignment.Right Then t.Alignment = ToolStripItemAlignment.Right
+                    link.Item.Shown.Add(t)
+                    strip.Items.Add(t)
+                Next
+                strip.Visible = b.Visible
+                b.Strip = strip
+                If host IsNot Nothing Then
+                    host.Controls.Add(strip)
+                ElseIf Form IsNot Nothing Then
+                    strip.Dock = If(b.DockStyle = BarDockStyle.Bottom, DockStyle.Bottom, If(vertical, DockStyle.Left, DockStyle.Top))
+                    Form.Controls.Add(strip)
+                End If
+            Next
+            SizeDocks()
+        End Sub
+
+        Friend Sub SizeDocksFriend()
+            SizeDocks()
+        End Sub
+
+        ''' <summary>Gives each dock control the room its tool strips need, and none when it holds no bar.</summary>
+        Private Sub SizeDocks()
+            For Each d As BarDockControl In DockControls
+                Dim extent As Integer = 0
+                Dim vertical As Boolean = (d.Dock = DockStyle.Left OrElse d.Dock = DockStyle.Right)
+                For Each bar As Bar In Bars
+                    Dim strip As ToolStrip = bar.Strip
+                    If strip Is Nothing OrElse strip.Parent IsNot d OrElse Not bar.Visible Then Continue For
+                    Dim need As Integer = 0
+                    For Each it As ToolStripItem In strip.Items
+                        Dim sz As Size = it.GetPreferredSize(Size.Empty)
+                        need = Math.Max(need, If(vertical, sz.Width + it.Margin.Horizontal, sz.Height + it.Margin.Vertical))
+                    Next
+                    need += If(vertical, strip.Padding.Horizontal, strip.Padding.Vertical) + 4
+                    If Not vertical Then strip.Height = need
+                    extent = If(vertical, Math.Max(extent, need), extent + need)
+                Next
+                If vertical Then d.Width = extent Else d.Height = extent
+            Next
+        End Sub
+
+        Private Function FindDock(ByVal style As BarDockStyle) As BarDockControl
+            Dim want As DockStyle
+            Select Case style
+                Case BarDockStyle.Left : want = DockStyle.Left
+                Case BarDockStyle.Right : want = DockStyle.Right
+                Case BarDockStyle.Bottom : want = DockStyle.Bottom
+                Case Else : want = DockStyle.Top
+            End Select
+            For Each d As BarDockControl In DockControls
+                If d.Dock = want Then Return d
+            Next
+            Return Nothing
+        End Function
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraTabbedMdi
+
+    ''' <summary>The tab of one MDI child.</summary>
+    Public Class XtraMdiTabPage
+        Public ReadOnly Property MdiChild As Form
+        Friend ReadOnly Tab As TabPage
+        Friend Sub New(ByVal child As Form, ByVal tab As TabPage)
+            MdiChild = child
+            Me.Tab = tab
+        End Sub
+        Public ReadOnly Property Text As String
+            Get
+                Return MdiChild.Text
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>Shows each MDI child of MdiParent filling the MDI area, with a tab per child above it.</summary>
+    Public Class XtraTabbedMdiManager
+        Inherits Component
+        Implements ISupportInitialize
+
+        Private m_parent As Form
+        Private m_client As MdiClient
+        Private m_strip As TabControl
+        Private ReadOnly m_pages As New List(Of XtraMdiTabPage)
+        Private m_syncing As Boolean
+
+        Public Sub New()
+        End Sub
+        Public Sub New(ByVal container As IContainer)
+            If container IsNot Nothing Then container.Add(Me)
+        End Sub
+
+        Public Property ClosePageButtonShowMode As Integer
+        Public Property HeaderButtons As Integer
+        Public ReadOnly Property Appearance As New AppearanceObject()
+
+        Public Event SelectedPageChanged As EventHandler
+        Public Event PageAdded As EventHandler
+        Public Event PageRemoved As EventHandler
+
+        Public Property MdiParent As Form
+            Get
+                Return m_parent
+            End Get
+            Set(ByVal value As Form)
+                m_parent = value
+                If value Is Nothing Then Return
+                AddHandler value.HandleCreated, Sub(s As Object, e As EventArgs) Attach()
+                Attach()
+            End Set
+        End Property
+
+        Public ReadOnly Property Pages As IList(Of XtraMdiTabPage)
+            Get
+                Return m_pages.AsReadOnly()
+            End Get
+        End Property
+
+        Public Property SelectedPage As XtraMdiTabPage
+            Get
+                If m_strip Is Nothing OrElse m_strip.SelectedTab Is Nothing Then Return Nothing
+                Return m_pages.Find(Function(p) p.Tab Is m_strip.SelectedTab)
+            End Get
+            Set(ByVal value As XtraMdiTabPage)
+                If value Is Nothing Then Return
+                value.MdiChild.Activate()
+                value.MdiChild.BringToFront()
+                Select_(value)
+            End Set
+        End Property
+
+        Private Sub Select_(ByVal page As XtraMdiTabPage)
+            If m_strip Is Nothing OrElse m_strip.SelectedTab Is page.Tab Then Return
+            m_syncing = True
+            m_strip.SelectedTab = page.Tab
+            m_syncing = False
+            RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Private Sub Attach()
+            If m_client IsNot Nothing OrElse m_parent Is Nothing Then Return
+            For Each c As Control In m_parent.Controls
+                If TypeOf c Is MdiClient Then m_client = DirectCast(c, MdiClient)
+            Next
+            If m_client Is Nothing Then Return
+            m_strip = New TabControl()
+            m_strip.Dock = DockStyle.Top
+            m_strip.Height = 24
+            m_strip.Visible = False
+            m_parent.Controls.Add(m_strip)
+            m_parent.Controls.SetChildIndex(m_strip, m_parent.Controls.GetChildIndex(m_client) + 1)
+            AddHandler m_strip.SelectedIndexChanged, AddressOf Strip_SelectedIndexChanged
+            AddHandler m_client.ControlAdded, AddressOf Client_ControlAdded
+            AddHandler m_parent.MdiChildActivate, AddressOf Parent_MdiChildActivate
+            For Each f As Form In m_parent.MdiChildren
+                AddChild(f)
+            Next
+        End Sub
+
+        Private Sub Client_ControlAdded(ByVal sender As Object, ByVal e As ControlEventArgs)
+            Dim f As Form = TryCast(e.Control, Form)
+            If f IsNot Nothing Then AddChild(f)
+        End Sub
+
+        Private Sub AddChild(ByVal f As Form)
+            If m_pages.Exists(Function(p) p.MdiChild Is f) Then Return
+            f.FormBorderStyle = FormBorderStyle.None
+            f.Dock = DockStyle.Fill
+            Dim tp As New TabPage(f.Text)
+            Dim page As New XtraMdiTabPage(f, tp)
+            m_pages.Add(page)
+            AddHandler f.TextChanged, Sub(s As Object, e As EventArgs) tp.Text = f.Text
+            AddHandler f.FormClosed, Sub(s As Object, e As FormClosedEventArgs) RemoveChild(page)
+            AddHandler f.Disposed, Sub(s As Object, e As EventArgs) RemoveChild(page)
+            m_syncing = True
+            m_strip.TabPages.Add(tp)
+            m_syncing = False
+            m_strip.Visible = True
+            Select_(page)
+            RaiseEvent PageAdded(Me, EventArgs.Empty)
+        End Sub
+
+        Private Sub RemoveChild(ByVal page As XtraMdiTabPage)
+            If Not m_pages.Remove(page) Then Return
+            m_syncing = True
+            m_strip.TabPages.Remove(page.Tab)
+            m_syncing = False
+            m_strip.Visible = m_pages.Count > 0
+            If m_strip.SelectedTab IsNot Nothing Then SelectedPage = SelectedPage
+            RaiseEvent PageRemoved(Me, EventArgs.Empty)
+        End Sub
+
+        Private Sub Strip_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+            If m_syncing Then Return
+            Dim page As XtraMdiTabPage = SelectedPage
+            If page IsNot Nothing Then
+                page.MdiChild.Activate()
+                page.MdiChild.BringToFront()
+                RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
+            End If
+        End Sub
+
+        Private Sub Parent_MdiChildActivate(ByVal sender As Object, ByVal e As EventArgs)
+            Dim f As Form = m_parent.ActiveMdiChild
+            If f Is Nothing Then Return
+            Dim page As XtraMdiTabPage = m_pages.Find(Function(p) p.MdiChild Is f)
+            If page IsNot Nothing Then Select_(page)
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            Attach()
+        End Sub
+    End Class
+
+End Namespace
