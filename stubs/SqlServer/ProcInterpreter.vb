@@ -53,7 +53,7 @@ Friend Class SqlSession
     Public Sub New(dbName As String)
         Me.DbName = If(String.IsNullOrEmpty(dbName), "master", dbName)
         Dim file = Path.Combine(DataFolder, Me.DbName & ".sqlite")
-        Db = New SqliteConnection("Data Source=" & file & ";Version=3")
+        Db = New SqliteConnection("Data Source=" & file & ";Version=3;Journal Mode=Default")
         Db.Open()
         NonQuery("PRAGMA busy_timeout=30000")
         ' a new file gets write-ahead logging (readers never wait) and the stand-in's own tables
