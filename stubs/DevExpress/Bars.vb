@@ -429,14 +429,15 @@ Namespace DevExpress.XtraTabbedMdi
         End Property
     End Class
 
-    ''' <summary>Shows each MDI child of MdiParent filling the MDI area, with a tab per child above it.</summary>
+    ''' <summary>Shows each MDI child of MdiParent as a tab page filling the MDI area.</summary>
     Public Class XtraTabbedMdiManager
         Inherits Component
         Implements ISupportInitialize
 
+        Private Shared ReadOnly s_managers As New Dictionary(Of Form, XtraTabbedMdiManager)
+
         Private m_parent As Form
-        Private m_client As MdiClient
-        Private m_strip As TabControl
+        Private m_tabs As TabControl
         Private ReadOnly m_pages As New List(Of XtraMdiTabPage)
         Private m_syncing As Boolean
 
@@ -454,15 +455,21 @@ Namespace DevExpress.XtraTabbedMdi
         Public Event PageAdded As EventHandler
         Public Event PageRemoved As EventHandler
 
+        ''' <summary>The manager that shows the MDI children of a form, if any.</summary>
+        Friend Shared Function ManagerOf(ByVal parent As Form) As XtraTabbedMdiManager
+            Dim m As XtraTabbedMdiManager = Nothing
+            If parent IsNot Nothing Then s_managers.TryGetValue(parent, m)
+            Return m
+        End Function
+
         Public Property MdiParent As Form
             Get
                 Return m_parent
             End Get
             Set(ByVal value As Form)
+                If m_parent IsNot Nothing Then s_managers.Remove(m_parent)
                 m_parent = value
-                If value Is Nothing Then Return
-                AddHandler value.HandleCreated, Sub(s As Object, e As EventArgs) Attach()
-                Attach()
+                If value IsNot Nothing Then s_managers(value) = Me
             End Set
         End Property
 
@@ -474,100 +481,64 @@ Namespace DevExpress.XtraTabbedMdi
 
         Public Property SelectedPage As XtraMdiTabPage
             Get
-                If m_strip Is Nothing OrElse m_strip.SelectedTab Is Nothing Then Return Nothing
-                Return m_pages.Find(Function(p) p.Tab Is m_strip.SelectedTab)
+                If m_tabs Is Nothing OrElse m_tabs.SelectedTab Is Nothing Then Return Nothing
+                Return m_pages.Find(Function(p) p.Tab Is m_tabs.SelectedTab)
             End Get
             Set(ByVal value As XtraMdiTabPage)
-                If value Is Nothing Then Return
-                value.MdiChild.Activate()
-                value.MdiChild.BringToFront()
-                Select_(value)
+                If value Is Nothing OrElse m_tabs Is Nothing OrElse m_tabs.SelectedTab Is value.Tab Then Return
+                m_tabs.SelectedTab = value.Tab
             End Set
         End Property
 
-        Private Sub Select_(ByVal page As XtraMdiTabPage)
-            If m_strip Is Nothing OrElse m_strip.SelectedTab Is page.Tab Then Return
-            m_syncing = True
-            m_strip.SelectedTab = page.Tab
-            m_syncing = False
-            RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
+        ''' <summary>The tab area, laid over the MDI area of the parent.</summary>
+        Private Sub EnsureTabs()
+            If m_tabs IsNot Nothing Then Return
+            m_tabs = New TabControl()
+            m_tabs.Dock = DockStyle.Fill
+            m_tabs.Visible = False
+            AddHandler m_tabs.SelectedIndexChanged, Sub(s As Object, e As EventArgs)
+                                                        If Not m_syncing Then RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
+                                                    End Sub
+            m_parent.Controls.Add(m_tabs)
+            m_tabs.BringToFront()
         End Sub
 
-        Private Sub Attach()
-            If m_client IsNot Nothing OrElse m_parent Is Nothing Then Return
-            For Each c As Control In m_parent.Controls
-                If TypeOf c Is MdiClient Then m_client = DirectCast(c, MdiClient)
-            Next
-            If m_client Is Nothing Then Return
-            m_strip = New TabControl()
-            m_strip.Dock = DockStyle.Top
-            m_strip.Height = 24
-            m_strip.Visible = False
-            m_parent.Controls.Add(m_strip)
-            m_parent.Controls.SetChildIndex(m_strip, m_parent.Controls.GetChildIndex(m_client) + 1)
-            AddHandler m_strip.SelectedIndexChanged, AddressOf Strip_SelectedIndexChanged
-            AddHandler m_client.ControlAdded, AddressOf Client_ControlAdded
-            AddHandler m_parent.MdiChildActivate, AddressOf Parent_MdiChildActivate
-            For Each f As Form In m_parent.MdiChildren
-                AddChild(f)
-            Next
-        End Sub
-
-        Private Sub Client_ControlAdded(ByVal sender As Object, ByVal e As ControlEventArgs)
-            Dim f As Form = TryCast(e.Control, Form)
-            If f IsNot Nothing Then AddChild(f)
-        End Sub
-
-        Private Sub AddChild(ByVal f As Form)
+        ''' <summary>Puts a child form into a new tab page and selects it.</summary>
+        Friend Sub AddChild(ByVal f As Form)
             If m_pages.Exists(Function(p) p.MdiChild Is f) Then Return
+            EnsureTabs()
+            f.TopLevel = False
             f.FormBorderStyle = FormBorderStyle.None
             f.Dock = DockStyle.Fill
             Dim tp As New TabPage(f.Text)
+            tp.Controls.Add(f)
+            ' A form that is not top-level does not always follow Dock on Mono, so it is sized with its page.
+            AddHandler tp.Resize, Sub(s As Object, e As EventArgs) f.Bounds = tp.ClientRectangle
             Dim page As New XtraMdiTabPage(f, tp)
             m_pages.Add(page)
             AddHandler f.TextChanged, Sub(s As Object, e As EventArgs) tp.Text = f.Text
             AddHandler f.FormClosed, Sub(s As Object, e As FormClosedEventArgs) RemoveChild(page)
             AddHandler f.Disposed, Sub(s As Object, e As EventArgs) RemoveChild(page)
             m_syncing = True
-            m_strip.TabPages.Add(tp)
+            m_tabs.TabPages.Add(tp)
             m_syncing = False
-            m_strip.Visible = True
-            Select_(page)
+            m_tabs.Visible = True
+            m_tabs.SelectedTab = tp
+            f.Bounds = tp.ClientRectangle
             RaiseEvent PageAdded(Me, EventArgs.Empty)
         End Sub
 
         Private Sub RemoveChild(ByVal page As XtraMdiTabPage)
             If Not m_pages.Remove(page) Then Return
-            m_syncing = True
-            m_strip.TabPages.Remove(page.Tab)
-            m_syncing = False
-            m_strip.Visible = m_pages.Count > 0
-            If m_strip.SelectedTab IsNot Nothing Then SelectedPage = SelectedPage
+            m_tabs.TabPages.Remove(page.Tab)
+            m_tabs.Visible = m_pages.Count > 0
             RaiseEvent PageRemoved(Me, EventArgs.Empty)
-        End Sub
-
-        Private Sub Strip_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
-            If m_syncing Then Return
-            Dim page As XtraMdiTabPage = SelectedPage
-            If page IsNot Nothing Then
-                page.MdiChild.Activate()
-                page.MdiChild.BringToFront()
-                RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
-            End If
-        End Sub
-
-        Private Sub Parent_MdiChildActivate(ByVal sender As Object, ByVal e As EventArgs)
-            Dim f As Form = m_parent.ActiveMdiChild
-            If f Is Nothing Then Return
-            Dim page As XtraMdiTabPage = m_pages.Find(Function(p) p.MdiChild Is f)
-            If page IsNot Nothing Then Select_(page)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
-            Attach()
         End Sub
     End Class
 

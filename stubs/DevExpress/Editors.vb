@@ -28,6 +28,25 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
         Public ReadOnly Property Appearance As New AppearanceObject()
 
+        Private m_tabbedParent As Form
+
+        ''' <summary>The MDI parent; under a parent with an XtraTabbedMdiManager the form is shown as one of its tabs.</summary>
+        Public Shadows Property MdiParent As Form
+            Get
+                Return If(m_tabbedParent, MyBase.MdiParent)
+            End Get
+            Set(ByVal value As Form)
+                Dim mgr As XtraTabbedMdi.XtraTabbedMdiManager = XtraTabbedMdi.XtraTabbedMdiManager.ManagerOf(value)
+                If mgr Is Nothing Then
+                    m_tabbedParent = Nothing
+                    MyBase.MdiParent = value
+                Else
+                    m_tabbedParent = value
+                    mgr.AddChild(Me)
+                End If
+            End Set
+        End Property
+
         Public Property BackgroundImageStore As Image
             Get
                 Return BackgroundImage
@@ -584,6 +603,7 @@ Namespace DevExpress.XtraEditors
         Private ReadOnly m_props As New RepositoryItemRadioGroup()
         Private ReadOnly m_radios As New List(Of RadioButton)
         Private m_value As Object
+        Private m_index As Integer = -1
 
         Public Sub New()
             AddHandler m_props.Changed, AddressOf BuildButtons
@@ -607,11 +627,13 @@ Namespace DevExpress.XtraEditors
                 r.Dispose()
             Next
             m_radios.Clear()
+            If m_index >= m_props.Items.Count Then m_index = -1
+            If m_index < 0 Then m_index = IndexOfValue(m_value)
             For i As Integer = 0 To m_props.Items.Count - 1
                 Dim r As New RadioButton()
                 r.Text = m_props.Items(i).Description
                 r.Tag = i
-                r.Checked = Object.Equals(m_props.Items(i).Value, m_value)
+                r.Checked = (i = m_index)
                 r.Enabled = m_props.Items(i).Enabled AndAlso Not m_props.ReadOnly
                 AddHandler r.CheckedChanged, AddressOf Radio_CheckedChanged
                 m_radios.Add(r)
@@ -647,16 +669,16 @@ Namespace DevExpress.XtraEditors
             If r.Checked Then SelectedIndex = CInt(r.Tag)
         End Sub
 
-        ''' <summary>The item whose Value is the EditValue; -1 when none is.</summary>
+        ''' <summary>The chosen item; -1 when none is.</summary>
         Public Property SelectedIndex As Integer
             Get
-                For i As Integer = 0 To m_props.Items.Count - 1
-                    If Object.Equals(m_props.Items(i).Value, m_value) Then Return i
-                Next
-                Return -1
+                Return m_index
             End Get
             Set(ByVal value As Integer)
-                EditValue = If(value >= 0 AndAlso value < m_props.Items.Count, m_props.Items(value).Value, Nothing)
+                If value < -1 OrElse value >= m_props.Items.Count OrElse value = m_index Then Return
+                m_index = value
+                m_value = If(value >= 0, m_props.Items(value).Value, Nothing)
+                Changed()
             End Set
         End Property
 
@@ -666,18 +688,30 @@ Namespace DevExpress.XtraEditors
                 Return m_value
             End Get
             Set(ByVal value As Object)
-                If Object.Equals(value, m_value) Then Return
-                Dim oldIndex As Integer = SelectedIndex
+                If Object.Equals(value, m_value) AndAlso m_index >= 0 Then Return
                 m_value = value
-                Dim idx As Integer = SelectedIndex
-                For i As Integer = 0 To m_radios.Count - 1
-                    m_radios(i).Checked = (i = idx)
-                Next
-                If m_props.IsLoading Then Return
-                If idx <> oldIndex Then RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+                Dim idx As Integer = IndexOfValue(value)
+                Dim indexChanged As Boolean = (idx <> m_index)
+                m_index = idx
+                Changed(indexChanged)
             End Set
         End Property
+
+        Private Function IndexOfValue(ByVal value As Object) As Integer
+            For i As Integer = 0 To m_props.Items.Count - 1
+                If Object.Equals(m_props.Items(i).Value, value) Then Return i
+            Next
+            Return -1
+        End Function
+
+        Private Sub Changed(Optional ByVal indexChanged As Boolean = True)
+            For i As Integer = 0 To m_radios.Count - 1
+                m_radios(i).Checked = (i = m_index)
+            Next
+            If m_props.IsLoading Then Return
+            If indexChanged Then RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
+            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+        End Sub
     End Class
 
     ''' <summary>A checked list; bound through DataSource/DisplayMember/ValueMember like a ListBox.</summary>

@@ -24,6 +24,13 @@ Namespace DevExpress.XtraPrinting.Control
                 DoubleBuffered = True
                 AutoScroll = True
                 BackColor = Color.FromArgb(128, 128, 128)
+                SetStyle(ControlStyles.Selectable, True)
+            End Sub
+
+            ''' <summary>Takes the focus under the mouse, so the wheel scrolls the pages.</summary>
+            Protected Overrides Sub OnMouseEnter(ByVal e As EventArgs)
+                Focus()
+                MyBase.OnMouseEnter(e)
             End Sub
         End Class
 
@@ -133,7 +140,7 @@ Namespace DevExpress.XtraPrinting.Control
                 If place.Value.Contains(e.Location) Then
                     Dim pt As New PointF((e.X - place.Value.X) / ViewScale, (e.Y - place.Value.Y) / ViewScale)
                     Dim hit As PageItem = mPrintingSystem.Pages(place.Key).HitTest(pt)
-                    If hit IsNot Nothing Then DirectCast(hit.Source, DevExpress.XtraReports.UI.XRControl).RaisePreviewClick(New DevExpress.XtraReports.UI.PreviewMouseEventArgs(e))
+                    If hit IsNot Nothing Then DirectCast(hit.Source, DevExpress.XtraReports.UI.XRControl).RaisePreviewClick(New DevExpress.XtraReports.UI.PreviewMouseEventArgs())
                     Return
                 End If
             Next

@@ -13,13 +13,11 @@ Namespace DevExpress.XtraReports.UI
 
     Public Enum PageBreak
         None
-        BeforeBand
         AfterBand
     End Enum
 
     Public Enum GroupUnion
         None
-        WholePage
         WithFirstDetail
     End Enum
 
@@ -30,7 +28,6 @@ Namespace DevExpress.XtraReports.UI
 
     Public Enum MultiColumnMode
         None
-        UseColumnCount
         UseColumnWidth
     End Enum
 
@@ -55,7 +52,6 @@ Namespace DevExpress.XtraReports.UI
     Public Class MultiColumn
         Public Property Mode As MultiColumnMode
         Public Property ColumnWidth As Single
-        Public Property ColumnCount As Integer = 1
         Public Property Direction As ColumnDirection
     End Class
 
@@ -190,7 +186,6 @@ Namespace DevExpress.XtraReports.UI
         Public Property DataSource As Object
         Public Property DataMember As String = ""
         Public Property Expression As String = ""
-        Public Property FieldType As Type
     End Class
 
     Public Class CalculatedFieldCollection
@@ -336,7 +331,6 @@ Namespace DevExpress.XtraReports.Parameters
         Public Property Type As Type = GetType(String)
         Public Property Value As Object
         Public Property Visible As Boolean = True
-        Public Property Description As String
     End Class
 
     Public Class ParameterCollection

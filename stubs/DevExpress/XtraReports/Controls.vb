@@ -8,7 +8,6 @@ Namespace DevExpress.XtraReports.UI
         None
         Top
         Bottom
-        Both
     End Enum
 
     Public Enum SummaryRunning
@@ -21,9 +20,6 @@ Namespace DevExpress.XtraReports.UI
     Public Enum SummaryFunc
         Sum
         Count
-        Avg
-        Min
-        Max
         Custom
     End Enum
 
@@ -38,10 +34,6 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class PreviewMouseEventArgs
         Inherits EventArgs
-        Public ReadOnly Property MouseArgs As MouseEventArgs
-        Public Sub New(ByVal e As MouseEventArgs)
-            MouseArgs = e
-        End Sub
     End Class
 
     Public Class PrintOnPageEventArgs
@@ -187,7 +179,6 @@ Namespace DevExpress.XtraReports.UI
         Public Property CanShrink As Boolean
         Public Property KeepTogether As Boolean
         Public Property Multiline As Boolean
-        Public Property WordWrap As Boolean = True
         Public Property StyleName As String
         Public Property AnchorVertical As VerticalAnchorStyles
         Public ReadOnly Property StylePriority As New StylePriority()
@@ -321,15 +312,6 @@ Namespace DevExpress.XtraReports.UI
             End Get
             Set(ByVal value As Single)
                 H = value
-            End Set
-        End Property
-
-        Public Property Width As Integer
-            Get
-                Return CInt(W)
-            End Get
-            Set(ByVal value As Integer)
-                W = value
             End Set
         End Property
 

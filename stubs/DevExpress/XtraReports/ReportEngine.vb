@@ -410,9 +410,6 @@ Namespace DevExpress.XtraReports.UI
             Next
             Select Case s.Func
                 Case SummaryFunc.Count : Return If(s.IgnoreNullValues, values.Count, Math.Max(values.Count, rows.Count()))
-                Case SummaryFunc.Avg : Return If(nums.Count = 0, CObj(Nothing), nums.Average())
-                Case SummaryFunc.Min : Return If(nums.Count = 0, CObj(Nothing), nums.Min())
-                Case SummaryFunc.Max : Return If(nums.Count = 0, CObj(Nothing), nums.Max())
                 Case Else : Return nums.Sum()
             End Select
         End Function
@@ -490,7 +487,7 @@ Namespace DevExpress.XtraReports.UI
         Private Function NewItem(ByVal c As XRControl, ByVal kind As PageItemKind, ByVal x As Single, ByVal y As Single, ByVal h As Single) As PageItem
             Return New PageItem With {.Kind = kind, .Bounds = New RectangleF(x, y, c.W, h), .Source = c, .Text = c.Text,
                 .Font = c.Font, .ForeColor = c.ForeColor, .BackColor = c.BackColor, .Borders = c.Borders, .BorderColor = c.BorderColor,
-                .BorderWidth = c.BorderWidth, .Alignment = c.TextAlignment, .Padding = c.Padding, .WordWrap = c.WordWrap}
+                .BorderWidth = c.BorderWidth, .Alignment = c.TextAlignment, .Padding = c.Padding}
         End Function
 
         Private Function EmitControl(ByVal c As XRControl, ByVal ctx As DataContext, ByVal x As Single, ByVal y As Single, ByVal blk As Block) As Single
@@ -559,7 +556,7 @@ Namespace DevExpress.XtraReports.UI
                     Dim wc As System.Windows.Forms.Control = DirectCast(c, WinControlContainer).WinControl
                     item.Text = If(wc Is Nothing, "", wc.Text)
                 End If
-                Dim need As Single = PrintFonts.MeasureHeight(item.Text, item.Font, c.W - item.Padding.Left - item.Padding.Right, c.WordWrap) + item.Padding.Top + item.Padding.Bottom
+                Dim need As Single = PrintFonts.MeasureHeight(item.Text, item.Font, c.W - item.Padding.Left - item.Padding.Right) + item.Padding.Top + item.Padding.Bottom
                 If c.CanGrow AndAlso need > h Then h = need
                 If c.CanShrink AndAlso String.IsNullOrEmpty(item.Text) Then h = 0
                 item.Bounds.Height = h
@@ -609,7 +606,7 @@ Namespace DevExpress.XtraReports.UI
 
         Private Function IsMultiColumn(ByVal b As Block) As Boolean
             Dim d As DetailBand = TryCast(b.Band, DetailBand)
-            Return d IsNot Nothing AndAlso d.MultiColumn.Mode <> MultiColumnMode.None AndAlso b.Ctx Is main
+            Return d IsNot Nothing AndAlso d.MultiColumn.Mode <> MultiColumnMode.None
         End Function
 
         Private Sub EndColumns()
@@ -620,7 +617,7 @@ Namespace DevExpress.XtraReports.UI
         Private Sub PlaceColumn(ByVal b As Block)
             Dim mc As MultiColumn = DirectCast(b.Band, DetailBand).MultiColumn
             Dim contentW As Single = pageW - report.Margins.Left - report.Margins.Right
-            Dim colW As Single = If(mc.Mode = MultiColumnMode.UseColumnWidth AndAlso mc.ColumnWidth > 0, mc.ColumnWidth, contentW / Math.Max(1, mc.ColumnCount))
+            Dim colW As Single = If(mc.ColumnWidth > 0, mc.ColumnWidth, contentW)
             Dim cols As Integer = Math.Max(1, CInt(Math.Floor(contentW / colW)))
             If mcCol = 0 Then
                 mcTop = y : mcHeight = 0
@@ -706,7 +703,7 @@ Namespace DevExpress.XtraReports.UI
 
     ''' <summary>
     ''' Evaluates the report expressions the designers write: [Field], ?Parameter, 'text', numbers,
-    ''' + - * /, comparisons (= == != &lt;&gt; &lt; &gt; &lt;= &gt;=), And, Or, Not and Iif/IsNull/Trim.
+    ''' + - * /, comparisons (= == != &lt;&gt; &lt; &gt; &lt;= &gt;=), And, Or, Not and Iif.
     ''' </summary>
     Friend Class ExpressionEvaluator
         Private ReadOnly tokens As New List(Of String)
@@ -834,13 +831,8 @@ Namespace DevExpress.XtraReports.UI
                     Accept(")")
                 End If
             End If
-            Select Case t.ToLowerInvariant()
-                Case "iif" : Return If(IsTrue(args(0)), args(1), args(2))
-                Case "isnull" : Return If(args.Count = 1, CObj(args(0) Is Nothing), If(args(0), args(1)))
-                Case "isnullorempty" : Return String.IsNullOrEmpty(Convert.ToString(args(0)))
-                Case "trim" : Return Convert.ToString(args(0)).Trim()
-                Case Else : Throw New InvalidOperationException("Unknown function in report expression: " & t)
-            End Select
+            If String.Equals(t, "iif", StringComparison.OrdinalIgnoreCase) AndAlso args.Count = 3 Then Return If(IsTrue(args(0)), args(1), args(2))
+            Throw New InvalidOperationException("Unknown function in report expression: " & t)
         End Function
 
         Public Shared Function IsTrue(ByVal v As Object) As Boolean
