@@ -1106,10 +1106,9 @@ Public Class RemitClaimDetail
     ''' </summary>
     <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
      DataMemberAttribute()>  _
-    Public Property ChargesAssigned() As System.Nullable(Of Byte)
+    Public Property ChargesAssigned() As System.Nullable(Of Int16)
         Get
-            ' This is a nullable Byte, so it can hold 0 through 255 or Nothing. Assigning a value
-            ' outside that range fails at the conversion to Byte, before the setter runs.
+            ' Nullable Int16, as the smallint column it is stored in.
             Return Me._ChargesAssigned
         End Get
         Set
@@ -1118,7 +1117,7 @@ Public Class RemitClaimDetail
             Me.ReportPropertyChanged("ChargesAssigned")
         End Set
     End Property
-    Private _ChargesAssigned As System.Nullable(Of Byte)
+    Private _ChargesAssigned As System.Nullable(Of Int16)
     
     #End Region
     #Region "Navigation Properties"
