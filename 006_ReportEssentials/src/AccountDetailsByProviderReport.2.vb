@@ -55,6 +55,24 @@ Partial Public Class AccountDetailsByProviderReport
     Friend WithEvents lblProvWO As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblProvAdj As DevExpress.XtraReports.UI.XRLabel
 
+    Public Overrides Sub LoadProperties()
+        ShowBasicTab = True
+        ShowGrpReportTitle = True
+        ShowGrpDateRangeSelection = True
+    End Sub
+
+    Public Overrides Sub SetReportTitle()
+        lblTitle.Text = ReportTitle
+    End Sub
+
+    Public Overrides Sub SetDateRangeHeader()
+        lblDateRangeHeader.Text = "From " & DateFrom & " Through " & DateTo
+    End Sub
+
+    Public Overrides Sub GenerateParentSQL()
+        Me.ParentSQLStatement = AccountDetailsByClientReport.ChargesSQL(Me)
+    End Sub
+
     ''' <summary>
     ''' Builds the query for the payment rows printed under each charge, one row per payment
     ''' allocation, carrying Charges.CtrnID so each row can be matched to its charge. Both branches
@@ -118,7 +136,7 @@ Partial Public Class AccountDetailsByProviderReport
     ''' Marks that payment rows sit above the next charge row, which then needs its own top line to
     ''' close them off.
     ''' </summary>
-    Private Sub cellPaymentDate_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub cellPaymentDate_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellPaymentDate.BeforePrint
         printBorder = True
     End Sub
 
@@ -127,7 +145,7 @@ Partial Public Class AccountDetailsByProviderReport
     ''' bottom border of the row above serves as the line. The left side is drawn only on the first
     ''' cell, and the others add a right side, so no edge is drawn twice.
     ''' </summary>
-    Private Sub Detail_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub Detail_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
         If printBorder Then
             cellChargeDate.Borders = DevExpress.XtraPrinting.BorderSide.Top Or DevExpress.XtraPrinting.BorderSide.Bottom Or DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Right
             cellChargeType.Borders = DevExpress.XtraPrinting.BorderSide.Top Or DevExpress.XtraPrinting.BorderSide.Bottom Or DevExpress.XtraPrinting.BorderSide.Right
@@ -153,7 +171,7 @@ Partial Public Class AccountDetailsByProviderReport
         printBorder = False
     End Sub
 
-    Private Sub lblHeaderChargeDate_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub lblHeaderChargeDate_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles lblHeaderChargeDate.BeforePrint
         ' set off again as first row is covered by the above print event
         printBorder = False
     End Sub
@@ -162,7 +180,7 @@ Partial Public Class AccountDetailsByProviderReport
     ''' Flips the shading on each charge row. showChildColor is set to match, so the payment rows
     ''' under this charge get the same color.
     ''' </summary>
-    Private Sub cellChargeDate_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub cellChargeDate_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellChargeDate.BeforePrint
         If showParentColor Then
             cellChargeDate.BackColor = Color.AntiqueWhite
             cellChargeType.BackColor = Color.AntiqueWhite
@@ -192,7 +210,7 @@ Partial Public Class AccountDetailsByProviderReport
     ''' Reads showChildColor but never changes it. The header and every payment row of a group
     ''' therefore keep their charge's shading until the next charge row flips it.
     ''' </summary>
-    Private Sub cellHeaderPaymentDate_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub cellHeaderPaymentDate_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellHeaderPaymentDate.BeforePrint
         If showChildColor Then
             cellHeaderPaymentDate.BackColor = Color.AntiqueWhite
             cellHeaderDescription.BackColor = Color.AntiqueWhite
@@ -223,7 +241,7 @@ Partial Public Class AccountDetailsByProviderReport
     ''' Handled makes this value replace the built-in summary. Convert.ToDecimal turns a Nothing
     ''' result into 0.
     ''' </summary>
-    Private Sub lblGroupTotalPaid_SummaryGetResult1(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.SummaryGetResultEventArgs)
+    Private Sub lblGroupTotalPaid_SummaryGetResult1(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.SummaryGetResultEventArgs) Handles lblGroupTotalPaid.SummaryGetResult
         e.Result = Convert.ToDecimal(lblGroupPaid.Summary.GetResult()) - Convert.ToDecimal(lblGroupWO.Summary.GetResult())
         e.Handled = True
     End Sub
@@ -232,7 +250,7 @@ Partial Public Class AccountDetailsByProviderReport
     ''' Report adjustment total is write-offs plus other adjustments, e.g. 20 + 5 = 25. The same
     ''' rule applies at group and provider level.
     ''' </summary>
-    Private Sub lblReportTotalAdj_SummaryGetResult(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.SummaryGetResultEventArgs)
+    Private Sub lblReportTotalAdj_SummaryGetResult(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.SummaryGetResultEventArgs) Handles lblReportTotalAdj.SummaryGetResult
         e.Result = Convert.ToDecimal(lblReportWO.Summary.GetResult()) + Convert.ToDecimal(lblReportAdj.Summary.GetResult())
         e.Handled = True
     End Sub
@@ -240,7 +258,7 @@ Partial Public Class AccountDetailsByProviderReport
     ''' <summary>
     ''' Report net paid is paid minus write-offs, matching the group and provider totals.
     ''' </summary>
-    Private Sub lblReportTotalAmtPd_SummaryGetResult1(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.SummaryGetResultEventArgs)
+    Private Sub lblReportTotalAmtPd_SummaryGetResult1(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.SummaryGetResultEventArgs) Handles lblReportTotalAmtPd.SummaryGetResult
         e.Result = Convert.ToDecimal(lblReportPaid.Summary.GetResult()) - Convert.ToDecimal(lblReportWO.Summary.GetResult())
         e.Handled = True
     End Sub
@@ -249,12 +267,12 @@ Partial Public Class AccountDetailsByProviderReport
     ''' Group adjustment total is write-offs plus adjustments, so a write-off appears here and is
     ''' taken out of the paid total.
     ''' </summary>
-    Private Sub lblGroupTotalAdj_SummaryGetResult(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.SummaryGetResultEventArgs)
+    Private Sub lblGroupTotalAdj_SummaryGetResult(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.SummaryGetResultEventArgs) Handles lblGroupTotalAdj.SummaryGetResult
         e.Result = Convert.ToDecimal(lblGroupWO.Summary.GetResult()) + Convert.ToDecimal(lblGroupAdjustments.Summary.GetResult())
         e.Handled = True
     End Sub
 
-    Private Sub lblProvTotalAdj_SummaryGetResult(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.SummaryGetResultEventArgs)
+    Private Sub lblProvTotalAdj_SummaryGetResult(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.SummaryGetResultEventArgs) Handles lblProvTotalAdj.SummaryGetResult
         e.Result = Convert.ToDecimal(lblProvWO.Summary.GetResult()) + Convert.ToDecimal(lblProvAdj.Summary.GetResult())
         e.Handled = True
     End Sub
@@ -263,7 +281,7 @@ Partial Public Class AccountDetailsByProviderReport
     ''' Provider net paid is paid minus write-offs, read from the provider-level labels so the
     ''' figures stay within one provider.
     ''' </summary>
-    Private Sub lblProvTotalPaid_SummaryGetResult(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.SummaryGetResultEventArgs)
+    Private Sub lblProvTotalPaid_SummaryGetResult(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.SummaryGetResultEventArgs) Handles lblProvTotalPaid.SummaryGetResult
         e.Result = Convert.ToDecimal(lblProvPaid.Summary.GetResult()) - Convert.ToDecimal(lblProvWO.Summary.GetResult())
         e.Handled = True
     End Sub

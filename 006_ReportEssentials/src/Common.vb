@@ -74,4 +74,12 @@ Public Class Common
     End Property
 
 End Class
+
+''' <summary>
+''' The values Common.DBType takes: Access (Jet SQL through OLE DB) or SQL Server.
+''' </summary>
+Public Enum DBTypes
+    Access = 1
+    SQLServer = 2
+End Enum
 #End Region

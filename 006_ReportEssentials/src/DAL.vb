@@ -1,4 +1,6 @@
 Imports System.Data.OleDb
+Imports System.Data.Common
+Imports System.Data.SqlClient
 
 #Region "DAL Class"
 '-----------------------------------------------------------------
@@ -71,7 +73,7 @@ Public Class DAL
 
         ' Fill opens and closes the connection itself, and the adapter is disposed when the
         ' block ends.
-        Using da As OleDbDataAdapter = New OleDbDataAdapter(strSQL, _connectionString)
+        Using da As DbDataAdapter = NewDataAdapter(strSQL)
             da.Fill(clientDS.Clients)
         End Using
 
@@ -93,7 +95,7 @@ Public Class DAL
                               "ORDER BY ProvLastName, ProvFirstName "
         End If
 
-        Using da As OleDbDataAdapter = New OleDbDataAdapter(strSQL, _connectionString)
+        Using da As DbDataAdapter = NewDataAdapter(strSQL)
             da.Fill(providersDS.Providers)
         End Using
 
@@ -110,7 +112,7 @@ Public Class DAL
                           "FROM InsuranceCompanies " + _
                           "ORDER BY InsrName "
 
-        Using da As OleDbDataAdapter = New OleDbDataAdapter(strSQL, _connectionString)
+        Using da As DbDataAdapter = NewDataAdapter(strSQL)
             da.Fill(insuranceCompanyDS.InsuranceCompanies)
         End Using
 
@@ -126,7 +128,7 @@ Public Class DAL
                           "FROM TransactionCodes " + _
                           "ORDER BY TranName  "
 
-        Using da As OleDbDataAdapter = New OleDbDataAdapter(strSQL, _connectionString)
+        Using da As DbDataAdapter = NewDataAdapter(strSQL)
             da.Fill(transactionCodesDS.TransactionCodes)
         End Using
 
@@ -146,7 +148,7 @@ Public Class DAL
                       "order by UserLastName,userFirstName"
         End If
 
-        Using da As OleDbDataAdapter = New OleDbDataAdapter(strSQL, _connectionString)
+        Using da As DbDataAdapter = NewDataAdapter(strSQL)
             da.Fill(userDS.Users)
         End Using
 
@@ -156,11 +158,25 @@ Public Class DAL
 
 #Region "Public General Low-Level DB Methods"
     ''' <summary>
+    ''' SQL Server mode reads through SqlClient with the same connection string less its
+    ''' Provider= key (OleDb is not implemented under Mono); Access mode keeps OleDb.
+    ''' </summary>
+    Private Function NewDataAdapter(ByVal sql As String) As DbDataAdapter
+        If _databaseType = DBTypes.SQLServer Then
+            Dim csb As New DbConnectionStringBuilder()
+            csb.ConnectionString = _connectionString
+            csb.Remove("Provider")
+            Return New SqlDataAdapter(sql, csb.ConnectionString)
+        End If
+        Return New OleDbDataAdapter(sql, _connectionString)
+    End Function
+
+    ''' <summary>
     ''' Each call returns a new DataSet holding a single table called tableName.
     ''' </summary>
     Public Function GetDataset(ByVal sql As String, ByVal tableName As String) As DataSet
 
-        Using da As OleDbDataAdapter = New OleDbDataAdapter(sql, _connectionString)
+        Using da As DbDataAdapter = NewDataAdapter(sql)
             Dim ds As DataSet = New DataSet
             ' The table is added before Fill so callers find the rows under their own name,
             ' e.g. "ReportsDT".
@@ -175,10 +191,17 @@ Public Class DAL
     ''' <summary>
     ''' Rows are appended to dt and its existing rows are kept. Clear dt first to reload it.
     ''' </summary>
-    Public Sub LoadTable(ByVal sql As String, ByVal dt As DataTable)
+    Public Sub LoadTable(ByVal sql As String, ByVal dt As DataTable, Optional ByVal parameters As Dictionary(Of String, Object) = Nothing)
 
-        Using da As OleDbDataAdapter = _
-              New OleDbDataAdapter(sql, _connectionString)
+        Using da As DbDataAdapter = NewDataAdapter(sql)
+            If parameters IsNot Nothing Then
+                For Each param As KeyValuePair(Of String, Object) In parameters
+                    Dim dbParam As DbParameter = da.SelectCommand.CreateParameter()
+                    dbParam.ParameterName = "@" & param.Key
+                    dbParam.Value = param.Value
+                    da.SelectCommand.Parameters.Add(dbParam)
+                Next
+            End If
             da.Fill(dt)
         End Using
 

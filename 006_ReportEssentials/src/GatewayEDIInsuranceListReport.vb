@@ -52,7 +52,7 @@ Public Class GatewayEDIInsuranceListReport
 
         Dim sSQL As String = ""
 
-        If Common.DBType = Common.enumDatabase.MSAccess Then
+        If Common.DBType = DBTypes.Access Then
             ' Aliases must match the field names bound in the report layout (Name, Full Address,
             ' City, State, Zip, Phone Number); renaming one leaves its column blank.
             sSQL &= "SELECT "

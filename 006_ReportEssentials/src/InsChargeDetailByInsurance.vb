@@ -1,6 +1,30 @@
 Partial Public Class InsChargeDetailByInsurance
     Inherits Report
 
+    ''' <summary>
+    ''' The SQL reads the date range, the filed/unfiled choice and the client, provider, insurance
+    ''' company and action selections, so each of those is offered.
+    ''' </summary>
+    Public Overrides Sub LoadProperties()
+        ShowBasicTab = True
+        ShowGrpReportTitle = True
+        ShowGrpDateRangeSelection = True
+        ShowAdvancedTab = True
+        ShowChargeDateFiledOptions = True
+        ShowClientsTab = True
+        ShowProvidersTab = True
+        ShowInsuranceCompanyTab = True
+        ShowActionsTab = True
+    End Sub
+
+    Public Overrides Sub SetReportTitle()
+        lblTitle.Text = ReportTitle
+    End Sub
+
+    Public Overrides Sub SetDateRangeHeader()
+        lblDateRangeHeader.Text = "From " & DateFrom & " Through " & DateTo
+    End Sub
+
     Public Overrides Sub GenerateParentSQL()
         MyBase.GenerateParentSQL()
 
@@ -91,7 +115,7 @@ Partial Public Class InsChargeDetailByInsurance
             sReturn &= "and TransactionCodes.TranPrintChargesInd = 1 "
 
             Select Case SelectedClients
-                Case ClientOptions.All
+                Case ClientOptions.ActiveClients
                     sReturn &= "AND ClntActiveInd = 1 "
                 Case ClientOptions.All_Inclusive_Inactive
                     ' This option keeps inactive clients only. All_Inclusive is the one that adds
@@ -202,7 +226,7 @@ Partial Public Class InsChargeDetailByInsurance
             sReturn &= "and TransactionCodes.TranPrintChargesInd = 1 "
 
             Select Case SelectedClients
-                Case ClientOptions.All
+                Case ClientOptions.ActiveClients
                     sReturn &= "AND ClntActiveInd = 1 "
                 Case ClientOptions.All_Inclusive_Inactive
                     sReturn &= "AND ClntActiveInd = 0 "

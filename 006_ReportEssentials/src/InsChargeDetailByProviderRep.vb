@@ -3,6 +3,30 @@ Imports DevExpress.XtraReports.UI
 Partial Public Class InsChargeDetailByProviderRep
     Inherits Report
 
+    ''' <summary>
+    ''' The SQL reads the date range, the filed/unfiled choice and the client, provider, insurance
+    ''' company and action selections, so each of those is offered.
+    ''' </summary>
+    Public Overrides Sub LoadProperties()
+        ShowBasicTab = True
+        ShowGrpReportTitle = True
+        ShowGrpDateRangeSelection = True
+        ShowAdvancedTab = True
+        ShowChargeDateFiledOptions = True
+        ShowClientsTab = True
+        ShowProvidersTab = True
+        ShowInsuranceCompanyTab = True
+        ShowActionsTab = True
+    End Sub
+
+    Public Overrides Sub SetReportTitle()
+        lblTitle.Text = ReportTitle
+    End Sub
+
+    Public Overrides Sub SetDateRangeHeader()
+        lblDateRangeHeader.Text = "From " & DateFrom & " Through " & DateTo
+    End Sub
+
     Public Overrides Sub GenerateParentSQL()
         MyBase.GenerateParentSQL()
         Dim sql As String = ""
@@ -73,7 +97,7 @@ Partial Public Class InsChargeDetailByProviderRep
                         sql &= "AND CtrnInsrFiled2ndDate IS NULL "
                     End If
             End Select
-            sql &= "And CcdiNetDue >0"
+            sql &= "And CcdiNetDue >0 "
             sql &= "AND ClientTransactions.CtrnStatus <> 'S' "
             sql &= "and TransactionCodes.TranType & '' = 'C' "
             sql &= "and TransactionCodes.TranPrintChargesInd = 1 "
@@ -176,7 +200,7 @@ Partial Public Class InsChargeDetailByProviderRep
                         sql &= "AND CtrnInsrFiled2ndDate IS NULL "
                     End If
             End Select
-            sql &= "And CcdiNetDue >0"
+            sql &= "And CcdiNetDue >0 "
             sql &= "AND ClientTransactions.CtrnStatus <> 'S' "
             sql &= "and TransactionCodes.TranType + '' = 'C' "
             sql &= "and TransactionCodes.TranPrintChargesInd = 1 "

@@ -969,4 +969,6 @@ Partial Class InsPaymentTrackingByClient
 
 #End Region
 
+    Friend WithEvents XrTable1 As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents XrTableRow1 As DevExpress.XtraReports.UI.XRTableRow
 End Class

@@ -59,7 +59,7 @@ Public Class InsPaymentTrackingByInsurance
 
         Dim strSQL As String = ""
 
-        If Common.DBType = DBSelected.Access Then
+        If Common.DBType = DBTypes.Access Then
             ' DISTINCT is needed because the joins through PaymentAllocations and
             ' CtrnChargeDistributions give one row per allocation. It collapses them to one row
             ' per payment and insurer. Abs shows the amount as positive whatever sign it is stored
@@ -173,7 +173,7 @@ Public Class InsPaymentTrackingByInsurance
         ' binds to.
         Dim strSQL As String = ""
 
-        If Common.DBType = DBSelected.Access Then
+        If Common.DBType = DBTypes.Access Then
 
             ' PaymentID must keep this name and meaning in both branches, because the charge rows
             ' are matched to payment rows through the Payments_Charges relation.

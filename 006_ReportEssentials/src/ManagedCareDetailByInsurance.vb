@@ -177,7 +177,7 @@ Public Class ManagedCareDetailByInsurance
             subReport.DataSource = subReport.ManagedCareUsageDS1
             subReport.GetReportData()
             ' With no usage rows, the subreport is hidden instead of printing an empty table.
-            If CType(subReport.DataSource, ManagedCareUsageDS).CareUsage.Rows.Count = 0 Then
+            If subReport.DataSource Is Nothing OrElse CType(subReport.DataSource, ManagedCareUsageDS).CareUsage.Rows.Count = 0 Then
                 subReport.Visible = False
             Else
                 subReport.Visible = True

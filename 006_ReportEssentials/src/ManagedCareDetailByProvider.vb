@@ -172,7 +172,7 @@ Public Class ManagedCareDetailByProvider
             lobjSubReport.DataSource = lobjSubReport.ManagedCareUsageDS1
             lobjSubReport.GetReportData()
             ' Hide the subreport when the contract has no usage rows.
-            If CType(lobjSubReport.DataSource, ManagedCareUsageDS).CareUsage.Rows.Count = 0 Then
+            If lobjSubReport.DataSource Is Nothing OrElse CType(lobjSubReport.DataSource, ManagedCareUsageDS).CareUsage.Rows.Count = 0 Then
                 lobjSubReport.Visible = False
             Else
                 lobjSubReport.Visible = True

@@ -35,7 +35,7 @@ Public Class ManagedCareDetailSubReport
         ' ManagedCareDetailRow, or the cast throws.
         curRow = CType(CType(_masterRow, DataRowView).Row, ManagedCareDetailDS.ManagedCareDetailRow)
 
-        If Common.DBType = Common.DBTypes.JET Then
+        If Common.DBType = DBTypes.Access Then
             sql &= "SELECT "
             ' TOP caps the charges at the visits used on the contract. Printing order comes from
             ' the CtrnDate sort on the Detail band.
@@ -100,7 +100,7 @@ Public Class ManagedCareDetailSubReport
 
         Dim sql As String = ""
 
-        If Common.DBType = Common.DBTypes.JET Then
+        If Common.DBType = DBTypes.Access Then
             ' There is no filter here. Payment rows reach a charge only through the
             ' CareUsage_Payments relation that DetailReport is bound to.
             sql &= "SELECT CtrnChargeDistributions.CtrnId, ClientTransactions.CtrnDate AS PaymentDate, PallAmount, PallAmountToDeductible, CtrnReferenceNumber, PMetName "

@@ -28,7 +28,7 @@ Partial Public Class PaymentTrackingDetailByInsuranceReport
     ''' Sets the detail cells as well as the header cells, so the whole table has one scheme before
     ''' any payment row prints. A new header or detail cell must be added to both branches.
     ''' </summary>
-    Private Sub cellHeaderPaymentDate_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub cellHeaderPaymentDate_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellHeaderPaymentDate.BeforePrint
         If Me.showChildColor = True Then
             Me.cellHeaderPaymentDate.BackColor = Color.AntiqueWhite
             Me.cellHeaderPaymentType.BackColor = Color.AntiqueWhite
@@ -55,5 +55,26 @@ Partial Public Class PaymentTrackingDetailByInsuranceReport
             Me.cellDeductible.BackColor = Color.Transparent
 
         End If
+    End Sub
+    Public Overrides Sub LoadProperties()
+        ShowBasicTab = True
+        ShowGrpReportTitle = True
+        ShowGrpDateRangeSelection = True
+    End Sub
+
+    Public Overrides Sub SetReportTitle()
+        lblTitle.Text = ReportTitle
+    End Sub
+
+    Public Overrides Sub SetDateRangeHeader()
+        lblDateRangeHeader.Text = "From " & DateFrom & " Through " & DateTo
+    End Sub
+
+    Public Overrides Sub GenerateParentSQL()
+        ParentSQLStatement = PaymentTrackingDetailByClientReport.ParentSQL(Me)
+    End Sub
+
+    Public Overrides Sub GenerateChildSQL()
+        ChildSQLStatement = PaymentTrackingDetailByClientReport.ChildSQL(Me)
     End Sub
 End Class

@@ -23,7 +23,7 @@ Partial Public Class PaymentTrackingDetailByProviderReport
     ''' always share one state. A cell added to the table needs a line in both branches, or it keeps
     ''' its designer color.
     ''' </summary>
-    Private Sub cellHeaderPaymentDate_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub cellHeaderPaymentDate_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles cellHeaderPaymentDate.BeforePrint
 
         If showChildColor Then
             cellHeaderPaymentDate.BackColor = System.Drawing.Color.AntiqueWhite
@@ -53,4 +53,25 @@ Partial Public Class PaymentTrackingDetailByProviderReport
 
     End Sub
 
+    Public Overrides Sub LoadProperties()
+        ShowBasicTab = True
+        ShowGrpReportTitle = True
+        ShowGrpDateRangeSelection = True
+    End Sub
+
+    Public Overrides Sub SetReportTitle()
+        lblTitle.Text = ReportTitle
+    End Sub
+
+    Public Overrides Sub SetDateRangeHeader()
+        lblDateRangeHeader.Text = "From " & DateFrom & " Through " & DateTo
+    End Sub
+
+    Public Overrides Sub GenerateParentSQL()
+        ParentSQLStatement = PaymentTrackingDetailByClientReport.ParentSQL(Me)
+    End Sub
+
+    Public Overrides Sub GenerateChildSQL()
+        ChildSQLStatement = PaymentTrackingDetailByClientReport.ChildSQL(Me)
+    End Sub
 End Class

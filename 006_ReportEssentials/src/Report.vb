@@ -39,27 +39,70 @@ Public Class Report
     Private _ExcludeBilledCharges As Boolean
     Private _showSortOrder As Boolean
     Private _isOrderAscending As Boolean
+    Private _sqlParameters As New Dictionary(Of String, Object)
 
+    ''' <summary>
+    ''' The report classes name these choices under other names too; each alias keeps its value.
+    ''' </summary>
     Public Enum ClientOptions
         AllActiveClients
         AllInactiveClients
         AllClients
         AllSelectedClients
+        ActiveClients = AllActiveClients
+        ActiveOnly = AllActiveClients
+        ActiveClientsOnly = AllActiveClients
+        Active = AllActiveClients
+        InactiveClients = AllInactiveClients
+        InactiveOnly = AllInactiveClients
+        InactiveClientsOnly = AllInactiveClients
+        Inactive = AllInactiveClients
+        All_Inclusive_Inactive = AllInactiveClients
+        All = AllClients
+        All_Inclusive = AllClients
+        UseGroupSel = AllSelectedClients
+        Only = AllSelectedClients
+        SelectedClients = AllSelectedClients
+        SpecificClients = AllSelectedClients
+        Custom = AllSelectedClients
     End Enum
 
     Public Enum ProviderOptions
         AllProviders
         AllSelectedProviders
+        All_Inclusive = AllProviders
+        Omit = AllProviders
+        Only = AllSelectedProviders
+        SelectedProviders = AllSelectedProviders
+        SpecificProviders = AllSelectedProviders
+        Custom = AllSelectedProviders
     End Enum
 
     Public Enum InsCompanyOptions
         AllInsuranceCompanies
         AllSelectedInsuranceCompanies
+        All = AllInsuranceCompanies
+        All_Inclusive = AllInsuranceCompanies
+        AllInsuranceCompenies = AllInsuranceCompanies
+        AllInsCompanies = AllInsuranceCompanies
+        AllIns = AllInsuranceCompanies
+        Omit = AllInsuranceCompanies
+        Individual = AllSelectedInsuranceCompanies
+        Only = AllSelectedInsuranceCompanies
+        SelectedInsuranceCompenies = AllSelectedInsuranceCompanies
+        SelectedInsCompanies = AllSelectedInsuranceCompanies
+        Selected = AllSelectedInsuranceCompanies
+        SpecificIns = AllSelectedInsuranceCompanies
+        Custom = AllSelectedInsuranceCompanies
     End Enum
 
     Public Enum ActionOptions
         AllActions
         AllSelectedActions
+        All_Inclusive = AllActions
+        All = AllActions
+        Only = AllSelectedActions
+        SelectedActions = AllSelectedActions
     End Enum
 
     Public Enum UserOptions
@@ -364,6 +407,15 @@ Public Class Report
         End Set
     End Property
 
+    ''' <summary>
+    ''' Values that the parent and child SQL name as @parameters, by name without the @.
+    ''' </summary>
+    Public ReadOnly Property SQLParameters() As Dictionary(Of String, Object)
+        Get
+            Return Me._sqlParameters
+        End Get
+    End Property
+
     Sub New()
         MyBase.New()
         ShowPrintingWarnings = False
@@ -386,15 +438,15 @@ Public Class Report
             If datasetObject.Relations.Count = 1 Then
                 Dim dr As DataRelation
                 dr = datasetObject.Relations(0)
-                myDAL.LoadTable(ParentSQLStatement, dr.ParentTable)
-                myDAL.LoadTable(ChildSQLStatement, dr.ChildTable)
+                myDAL.LoadTable(ParentSQLStatement, dr.ParentTable, SQLParameters)
+                myDAL.LoadTable(ChildSQLStatement, dr.ChildTable, SQLParameters)
             Else
             End If
         Else
-            myDAL.LoadTable(ParentSQLStatement, datasetObject.Tables(0))
+            myDAL.LoadTable(ParentSQLStatement, datasetObject.Tables(0), SQLParameters)
         End If
-        '' if there is no data show nothing
-        If datasetObject.Tables(0).Rows.Count > 0 Then
+        '' if there is no data show nothing (the report's own table, its DataMember, holds the rows it lists)
+        If datasetObject.Tables(Me.DataMember).Rows.Count > 0 Then
             Me.DataSource = datasetObject
         Else
             Me.DataSource = Nothing

@@ -12,10 +12,10 @@ Public Class frmConnectionString
         ' string instead.
         If radGrpDBType.SelectedIndex = 0 Then
             Common.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & txtDatabaseConnection.Text & ";Persist Security Info=True;Jet OLEDB:Database Password=" & txtPassword.Text
-            Common.DBType = DBEnum.Access
+            Common.DBType = DBTypes.Access
         Else
             Common.ConnectionString = "Provider=SQLOLEDB;Server=" & cmbServerList.Text & ";Database=" & cmbDatabaseList.Text & ";Uid=<sql-user>; Pwd=<sql-password>;"
-            Common.DBType = DBEnum.SQL
+            Common.DBType = DBTypes.SQLServer
         End If
         Me.Close()
 
