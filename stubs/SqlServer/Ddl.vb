@@ -155,7 +155,15 @@ Friend Module Ddl
         Return False
     End Function
 
-    Private ReadOnly pendingUnique As New List(Of String)
+    ''' <summary>UNIQUE constraints met while reading a definition, created once the table exists (one list per client thread).</summary>
+    <ThreadStatic> Private mPending As List(Of String)
+
+    Private ReadOnly Property pendingUnique As List(Of String)
+        Get
+            If mPending Is Nothing Then mPending = New List(Of String)
+            Return mPending
+        End Get
+    End Property
 
     ''' <summary>Reads "name type [IDENTITY] [NULL|NOT NULL] [CONSTRAINT n] [DEFAULT x] [PRIMARY KEY] ...".</summary>
     Private Function ParseCol(s As SqlSession, def As TableDef, item As List(Of Tok)) As ColDef
@@ -250,8 +258,10 @@ Friend Module Ddl
 
     ''' <summary>Records constraint names and creates the pending unique indexes.</summary>
     Private Sub SaveNames(s As SqlSession, def As TableDef)
-        s.NonQuery("DELETE FROM __constraints WHERE tbl = @p0 AND kind IN ('D','PK')", def.Name)
+        s.NonQuery("DELETE FROM __constraints WHERE tbl = @p0 AND kind IN ('D','PK','I')", def.Name)
         For Each c In def.Cols
+            ' an identity column is SQLite's INTEGER PRIMARY KEY; its declared type is kept here
+            If c.Identity Then s.NonQuery("INSERT INTO __constraints (name, tbl, col, kind) VALUES (@p0, @p1, @p2, 'I')", c.TypeText, def.Name, c.Name)
             If c.DefaultSql IsNot Nothing Then
                 s.NonQuery("INSERT INTO __constraints (name, tbl, col, kind) VALUES (@p0, @p1, @p2, 'D')", If(c.DefaultName, DefaultName(def.Name, c.Name)), def.Name, c.Name)
             End If
@@ -284,8 +294,11 @@ Friend Module Ddl
             def.Cols.Add(c)
         Next
         def.PkCols = pk.Values.ToList()
-        For Each r In s.Query("SELECT name, col, kind FROM __constraints WHERE tbl = @p0 AND kind IN ('D','PK')", def.Name)
-            If CStr(r(2)) = "PK" Then
+        For Each r In s.Query("SELECT name, col, kind FROM __constraints WHERE tbl = @p0 AND kind IN ('D','PK','I')", def.Name)
+            If CStr(r(2)) = "I" Then
+                Dim c = def.Col(CStr(r(1)))
+                If c IsNot Nothing AndAlso c.Identity Then c.TypeText = CStr(r(0))
+            ElseIf CStr(r(2)) = "PK" Then
                 def.PkName = CStr(r(0)) : def.PkCols = CStr(r(1)).Split(","c).ToList()
             Else
                 Dim c = def.Col(CStr(r(1)))
@@ -471,124 +484,68 @@ Friend Module Ddl
     End Sub
 End Module
 
-''' <summary>The catalog views the callers read (sysobjects, sys.indexes, INFORMATION_SCHEMA ...), made as temp tables on demand.</summary>
-Friend Module Catalog
-    Private ReadOnly Shapes As New Dictionary(Of String, String) From {
-        {"sysobjects", "id INT, name NVARCHAR(128), xtype NVARCHAR(2), type NVARCHAR(2), parent_obj INT, uid SMALLINT, crdate DATETIME"},
-        {"syscolumns", "id INT, colid SMALLINT, name NVARCHAR(128), xtype TINYINT, length SMALLINT, isnullable INT, cdefault INT"},
-        {"sysconstraints", "constid INT, id INT, colid SMALLINT, status INT"},
-        {"sysindexes", "id INT, indid SMALLINT, name NVARCHAR(128)"},
-        {"sys_indexes", "object_id INT, name NVARCHAR(128), index_id INT, type TINYINT, type_desc NVARCHAR(60), is_unique BIT, is_primary_key BIT"},
-        {"sys_objects", "object_id INT, name NVARCHAR(128), type NVARCHAR(2), type_desc NVARCHAR(60), parent_object_id INT, schema_id INT"},
-        {"sys_tables", "object_id INT, name NVARCHAR(128), schema_id INT, type NVARCHAR(2)"},
-        {"sys_views", "object_id INT, name NVARCHAR(128), schema_id INT"},
-        {"sys_procedures", "object_id INT, name NVARCHAR(128), schema_id INT, type NVARCHAR(2)"},
-        {"sys_columns", "object_id INT, column_id INT, name NVARCHAR(128), is_nullable BIT, is_identity BIT, max_length SMALLINT, default_object_id INT"},
-        {"sys_default_constraints", "object_id INT, name NVARCHAR(128), parent_object_id INT, parent_column_id INT, definition NVARCHAR(4000)"},
-        {"sys_key_constraints", "object_id INT, name NVARCHAR(128), parent_object_id INT, type NVARCHAR(2)"},
-        {"sys_schemas", "schema_id INT, name NVARCHAR(128)"},
-        {"sys_databases", "name NVARCHAR(128), database_id INT, state INT, state_desc NVARCHAR(60)"},
-        {"information_schema_tables", "TABLE_CATALOG NVARCHAR(128), TABLE_SCHEMA NVARCHAR(128), TABLE_NAME NVARCHAR(128), TABLE_TYPE NVARCHAR(20)"},
-        {"information_schema_views", "TABLE_CATALOG NVARCHAR(128), TABLE_SCHEMA NVARCHAR(128), TABLE_NAME NVARCHAR(128)"},
-        {"information_schema_columns", "TABLE_CATALOG NVARCHAR(128), TABLE_SCHEMA NVARCHAR(128), TABLE_NAME NVARCHAR(128), COLUMN_NAME NVARCHAR(128), ORDINAL_POSITION INT, COLUMN_DEFAULT NVARCHAR(4000), IS_NULLABLE NVARCHAR(3), DATA_TYPE NVARCHAR(128), CHARACTER_MAXIMUM_LENGTH INT, NUMERIC_PRECISION TINYINT, NUMERIC_SCALE INT"},
-        {"information_schema_routines", "ROUTINE_CATALOG NVARCHAR(128), ROUTINE_SCHEMA NVARCHAR(128), ROUTINE_NAME NVARCHAR(128), ROUTINE_TYPE NVARCHAR(20), ROUTINE_DEFINITION NVARCHAR(4000)"},
-        {"information_schema_table_constraints", "CONSTRAINT_CATALOG NVARCHAR(128), CONSTRAINT_SCHEMA NVARCHAR(128), CONSTRAINT_NAME NVARCHAR(128), TABLE_SCHEMA NVARCHAR(128), TABLE_NAME NVARCHAR(128), CONSTRAINT_TYPE NVARCHAR(20)"},
-        {"information_schema_key_column_usage", "CONSTRAINT_NAME NVARCHAR(128), TABLE_SCHEMA NVARCHAR(128), TABLE_NAME NVARCHAR(128), COLUMN_NAME NVARCHAR(128), ORDINAL_POSITION INT"}}
 
+''' <summary>The catalog views the callers read (sysobjects, sys.indexes, INFORMATION_SCHEMA ...), as live temp views over SQLite's schema.</summary>
+Friend Module Catalog
+    ' user tables and views; ids are sqlite_master rowids, other objects get ids in their own ranges
+    Private Const T As String = "(SELECT rowid AS id, name COLLATE NOCASE AS name, type FROM main.sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite%' AND name NOT LIKE '\_\_%' ESCAPE '\')"
+    Private Const HasPk As String = "(EXISTS (SELECT 1 FROM pragma_table_info(t.name) p WHERE p.pk > 0) OR EXISTS (SELECT 1 FROM __constraints c WHERE c.kind = 'PK' AND c.tbl = t.name))"
+    Private Const PkName As String = "COALESCE((SELECT c.name FROM __constraints c WHERE c.kind = 'PK' AND c.tbl = t.name), 'PK_' || t.name)"
+    Private Const DfName As String = "COALESCE((SELECT c.name FROM __constraints c WHERE c.kind = 'D' AND c.tbl = t.name AND c.col = p.name), 'DF__' || t.name || '__' || p.name)"
+    Private Const Size As String = "(CASE WHEN instr(p.type, '(') > 0 THEN CAST(substr(p.type, instr(p.type, '(') + 1) AS INTEGER) END)"
+
+    ' in the order they depend on each other
+    Private ReadOnly Views As String()() = {
+        New String() {"sysobjects", "SELECT id, name, CASE type WHEN 'table' THEN 'U' ELSE 'V' END AS xtype, CASE type WHEN 'table' THEN 'U' ELSE 'V' END AS type, 0 AS parent_obj, 1 AS uid FROM " & T &
+            " UNION ALL SELECT 1000000 + rowid, name, 'P', 'P', 0, 1 FROM __procs" &
+            " UNION ALL SELECT 2000000 + t.id * 1000 + p.cid, " & DfName & ", 'D', 'D', t.id, 1 FROM " & T & " t JOIN pragma_table_info(t.name) p WHERE t.type = 'table' AND p.dflt_value IS NOT NULL" &
+            " UNION ALL SELECT 3000000 + t.id, " & PkName & ", 'PK', 'K', t.id, 1 FROM " & T & " t WHERE t.type = 'table' AND " & HasPk &
+            " UNION ALL SELECT 4000000 + c.rowid, c.name, c.kind, c.kind, t.id, 1 FROM __constraints c JOIN " & T & " t ON t.name = c.tbl WHERE c.kind IN ('F','C')"},
+        New String() {"syscolumns", "SELECT t.id AS id, p.cid + 1 AS colid, p.name COLLATE NOCASE AS name, 0 AS xtype, " & Size & " AS length, " &
+            "CASE WHEN p.""notnull"" = 0 AND NOT (p.type = 'INTEGER' AND p.pk > 0) THEN 1 ELSE 0 END AS isnullable, " &
+            "CASE WHEN p.dflt_value IS NULL THEN 0 ELSE 2000000 + t.id * 1000 + p.cid END AS cdefault FROM " & T & " t JOIN pragma_table_info(t.name) p"},
+        New String() {"sysconstraints", "SELECT 2000000 + t.id * 1000 + p.cid AS constid, t.id AS id, p.cid + 1 AS colid, 0 AS status FROM " & T & " t JOIN pragma_table_info(t.name) p WHERE t.type = 'table' AND p.dflt_value IS NOT NULL" &
+            " UNION ALL SELECT 3000000 + t.id, t.id, 0, 0 FROM " & T & " t WHERE t.type = 'table' AND " & HasPk},
+        New String() {"sys_indexes", "SELECT t.id AS object_id, " & PkName & " AS name, 1 AS index_id, 1 AS type, 'CLUSTERED' AS type_desc, 1 AS is_unique, 1 AS is_primary_key FROM " & T & " t WHERE t.type = 'table' AND " & HasPk &
+            " UNION ALL SELECT t.id, (CASE WHEN i.name LIKE t.name || '.%' THEN substr(i.name, length(t.name) + 2) ELSE i.name END) COLLATE NOCASE, i.rowid + 1, 2, 'NONCLUSTERED', i.sql LIKE 'CREATE UNIQUE%', 0" &
+            " FROM main.sqlite_master i JOIN " & T & " t ON i.tbl_name = t.name WHERE i.type = 'index' AND i.name NOT LIKE 'sqlite%'"},
+        New String() {"sysindexes", "SELECT object_id AS id, index_id AS indid, name FROM sys_indexes"},
+        New String() {"sys_objects", "SELECT id AS object_id, name, xtype AS type, CASE xtype WHEN 'U' THEN 'USER_TABLE' WHEN 'V' THEN 'VIEW' WHEN 'P' THEN 'SQL_STORED_PROCEDURE' WHEN 'D' THEN 'DEFAULT_CONSTRAINT' " &
+            "WHEN 'PK' THEN 'PRIMARY_KEY_CONSTRAINT' WHEN 'F' THEN 'FOREIGN_KEY_CONSTRAINT' ELSE 'CHECK_CONSTRAINT' END AS type_desc, parent_obj AS parent_object_id, 1 AS schema_id FROM sysobjects"},
+        New String() {"sys_tables", "SELECT id AS object_id, name, 1 AS schema_id, 'U' AS type FROM sysobjects WHERE xtype = 'U'"},
+        New String() {"sys_views", "SELECT id AS object_id, name, 1 AS schema_id FROM sysobjects WHERE xtype = 'V'"},
+        New String() {"sys_procedures", "SELECT id AS object_id, name, 1 AS schema_id, 'P' AS type FROM sysobjects WHERE xtype = 'P'"},
+        New String() {"sys_columns", "SELECT id AS object_id, colid AS column_id, name, isnullable AS is_nullable, " &
+            "(SELECT COUNT(*) FROM " & T & " t JOIN pragma_table_info(t.name) p WHERE t.id = c.id AND p.cid + 1 = c.colid AND p.type = 'INTEGER' AND p.pk > 0) AS is_identity, " &
+            "length AS max_length, cdefault AS default_object_id FROM syscolumns c"},
+        New String() {"sys_default_constraints", "SELECT 2000000 + t.id * 1000 + p.cid AS object_id, " & DfName & " AS name, t.id AS parent_object_id, p.cid + 1 AS parent_column_id, '(' || p.dflt_value || ')' AS definition " &
+            "FROM " & T & " t JOIN pragma_table_info(t.name) p WHERE t.type = 'table' AND p.dflt_value IS NOT NULL"},
+        New String() {"sys_key_constraints", "SELECT id AS object_id, name, parent_obj AS parent_object_id, 'PK' AS type FROM sysobjects WHERE xtype = 'PK'"},
+        New String() {"sys_schemas", "SELECT 1 AS schema_id, 'dbo' AS name"},
+        New String() {"information_schema_tables", "SELECT {db} AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, name AS TABLE_NAME, CASE type WHEN 'table' THEN 'BASE TABLE' ELSE 'VIEW' END AS TABLE_TYPE FROM " & T},
+        New String() {"information_schema_views", "SELECT {db} AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, name AS TABLE_NAME FROM " & T & " WHERE type = 'view'"},
+        New String() {"information_schema_columns", "SELECT {db} AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, t.name AS TABLE_NAME, p.name COLLATE NOCASE AS COLUMN_NAME, p.cid + 1 AS ORDINAL_POSITION, " &
+            "'(' || p.dflt_value || ')' AS COLUMN_DEFAULT, CASE WHEN p.""notnull"" = 0 AND NOT (p.type = 'INTEGER' AND p.pk > 0) THEN 'YES' ELSE 'NO' END AS IS_NULLABLE, " &
+            "lower(CASE WHEN p.type = 'INTEGER' THEN 'int' WHEN instr(p.type, '(') > 0 THEN substr(p.type, 1, instr(p.type, '(') - 1) ELSE p.type END) AS DATA_TYPE, " & Size & " AS CHARACTER_MAXIMUM_LENGTH " &
+            "FROM " & T & " t JOIN pragma_table_info(t.name) p"},
+        New String() {"information_schema_routines", "SELECT {db} AS ROUTINE_CATALOG, 'dbo' AS ROUTINE_SCHEMA, name AS ROUTINE_NAME, 'PROCEDURE' AS ROUTINE_TYPE, def AS ROUTINE_DEFINITION FROM __procs"},
+        New String() {"information_schema_table_constraints", "SELECT {db} AS CONSTRAINT_CATALOG, 'dbo' AS CONSTRAINT_SCHEMA, o.name AS CONSTRAINT_NAME, 'dbo' AS TABLE_SCHEMA, t.name AS TABLE_NAME, " &
+            "CASE o.xtype WHEN 'PK' THEN 'PRIMARY KEY' WHEN 'F' THEN 'FOREIGN KEY' ELSE 'CHECK' END AS CONSTRAINT_TYPE FROM sysobjects o JOIN sysobjects t ON t.id = o.parent_obj WHERE o.xtype IN ('PK','F','C')"},
+        New String() {"information_schema_key_column_usage", "SELECT " & PkName & " AS CONSTRAINT_NAME, 'dbo' AS TABLE_SCHEMA, t.name AS TABLE_NAME, p.name AS COLUMN_NAME, p.pk AS ORDINAL_POSITION " &
+            "FROM " & T & " t JOIN pragma_table_info(t.name) p WHERE t.type = 'table' AND p.pk > 0"}}
+
+    ''' <summary>Creates the catalog views this session lacks; sys.databases is a temp table of the data folder's files.</summary>
     Public Sub Build(s As SqlSession, names As List(Of String))
-        Dim rows As New Dictionary(Of String, List(Of Object()))
-        For Each k In Shapes.Keys
-            rows(k) = New List(Of Object())
-        Next
-        Dim id = 1000
-        Dim db = s.DbName
-        rows("sys_schemas").Add({1, "dbo"})
-        Dim files = Directory.GetFiles(SqlSession.DataFolder, "*.sqlite").Select(Function(f) Path.GetFileNameWithoutExtension(f)).OrderBy(Function(f) f).ToList()
-        For i = 0 To files.Count - 1
-            rows("sys_databases").Add({files(i), i + 1, 0, "ONLINE"})
-        Next
-        Dim objs = s.Query("SELECT name, type, sql FROM sqlite_master WHERE type IN ('table','view','index') AND name NOT LIKE 'sqlite%' AND name NOT LIKE '\_\_%' ESCAPE '\' ORDER BY rowid")
-        Dim tableIds As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
-        For Each o In objs.Where(Function(x) CStr(x(1)) <> "index")
-            id += 1
-            Dim nm = CStr(o(0)), isTable = CStr(o(1)) = "table"
-            tableIds(nm) = id
-            Dim xt = If(isTable, "U", "V")
-            rows("sysobjects").Add({id, nm, xt, xt, 0, 1, Nothing})
-            rows("sys_objects").Add({id, nm, xt, If(isTable, "USER_TABLE", "VIEW"), 0, 1})
-            rows("information_schema_tables").Add({db, "dbo", nm, If(isTable, "BASE TABLE", "VIEW")})
-            If isTable Then rows("sys_tables").Add({id, nm, 1, "U"}) Else rows("sys_views").Add({id, nm, 1}) : rows("information_schema_views").Add({db, "dbo", nm})
-            Dim def = If(isTable, ReadTable(s, nm), Nothing)
-            Dim colid = 0
-            For Each c In s.Query("PRAGMA table_info(""" & nm.Replace("""", """""") & """)")
-                colid += 1
-                Dim cn = CStr(c(1)), ty = SqlType.Parse(CStr(c(2)))
-                Dim cd = If(def IsNot Nothing, def.Col(cn), Nothing)
-                Dim ident = cd IsNot Nothing AndAlso cd.Identity
-                Dim nullable = Convert.ToInt64(c(3)) = 0 AndAlso Not ident
-                Dim tyName = If(ty Is Nothing, "sql_variant", If(ident, "int", CStr(c(2)).Split("("c)(0).ToLowerInvariant()))
-                Dim defaultId = 0
-                If cd IsNot Nothing AndAlso cd.DefaultSql IsNot Nothing Then
-                    id += 1 : defaultId = id
-                    Dim dn = If(cd.DefaultName, DefaultName(nm, cn))
-                    rows("sysobjects").Add({id, dn, "D", "D", tableIds(nm), 1, Nothing})
-                    rows("sys_objects").Add({id, dn, "D", "DEFAULT_CONSTRAINT", tableIds(nm), 1})
-                    rows("sysconstraints").Add({id, tableIds(nm), colid, 0})
-                    rows("sys_default_constraints").Add({id, dn, tableIds(nm), colid, "(" & cd.DefaultSql & ")"})
-                End If
-                rows("syscolumns").Add({tableIds(nm), colid, cn, 0, If(ty IsNot Nothing AndAlso ty.Size > 0 AndAlso ty.Size < 10000, ty.Size, 0), If(nullable, 1, 0), defaultId})
-                rows("sys_columns").Add({tableIds(nm), colid, cn, If(nullable, 1, 0), If(ident, 1, 0), If(ty IsNot Nothing AndAlso ty.Size > 0 AndAlso ty.Size < 10000, ty.Size, -1), defaultId})
-                rows("information_schema_columns").Add({db, "dbo", nm, cn, colid, If(cd IsNot Nothing AndAlso cd.DefaultSql IsNot Nothing, "(" & cd.DefaultSql & ")", Nothing), If(nullable, "YES", "NO"), tyName,
-                                                        If(ty IsNot Nothing AndAlso ty.IsString AndAlso ty.Size > 0, If(ty.Size = Integer.MaxValue, -1, ty.Size), CObj(Nothing)), Nothing, Nothing})
+        If names.Contains("sys_databases") Then
+            s.NonQuery("DROP TABLE IF EXISTS temp.sys_databases")
+            s.NonQuery("CREATE TEMP TABLE sys_databases (name NVARCHAR(128) COLLATE NOCASE, database_id INT, state INT, state_desc NVARCHAR(60))")
+            Dim files = Directory.GetFiles(SqlSession.DataFolder, "*.sqlite").Select(Function(f) Path.GetFileNameWithoutExtension(f)).OrderBy(Function(f) f).ToList()
+            For i = 0 To files.Count - 1
+                s.NonQuery("INSERT INTO temp.sys_databases VALUES (@p0, @p1, 0, 'ONLINE')", files(i), i + 1)
             Next
-            If def IsNot Nothing AndAlso def.PkCols.Count > 0 Then
-                id += 1
-                Dim pn = If(def.PkName, "PK_" & nm)
-                rows("sysobjects").Add({id, pn, "PK", "K", tableIds(nm), 1, Nothing})
-                rows("sys_objects").Add({id, pn, "PK", "PRIMARY_KEY_CONSTRAINT", tableIds(nm), 1})
-                rows("sysconstraints").Add({id, tableIds(nm), 0, 0})
-                rows("sys_key_constraints").Add({id, pn, tableIds(nm), "PK"})
-                rows("sys_indexes").Add({tableIds(nm), pn, 1, 1, "CLUSTERED", 1, 1})
-                rows("sysindexes").Add({tableIds(nm), 1, pn})
-                rows("information_schema_table_constraints").Add({db, "dbo", pn, "dbo", nm, "PRIMARY KEY"})
-                For i = 0 To def.PkCols.Count - 1
-                    rows("information_schema_key_column_usage").Add({pn, "dbo", nm, def.PkCols(i), i + 1})
-                Next
-            End If
-        Next
-        For Each c In s.Query("SELECT name, tbl, kind FROM __constraints WHERE kind IN ('F','C')")
-            If Not tableIds.ContainsKey(CStr(c(1))) Then Continue For
-            id += 1
-            rows("sysobjects").Add({id, c(0), c(2), c(2), tableIds(CStr(c(1))), 1, Nothing})
-            rows("sys_objects").Add({id, c(0), c(2), If(CStr(c(2)) = "F", "FOREIGN_KEY_CONSTRAINT", "CHECK_CONSTRAINT"), tableIds(CStr(c(1))), 1})
-        Next
-        Dim indexNo As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
-        For Each o In s.Query("SELECT name, tbl_name, sql FROM sqlite_master WHERE type='index' AND name NOT LIKE 'sqlite%'")
-            Dim tb = CStr(o(1))
-            If Not tableIds.ContainsKey(tb) Then Continue For
-            Dim nm = CStr(o(0))
-            If nm.StartsWith(tb & ".", StringComparison.OrdinalIgnoreCase) Then nm = nm.Substring(tb.Length + 1)
-            indexNo(tb) = If(indexNo.ContainsKey(tb), indexNo(tb), 1) + 1
-            Dim uq = Not TypeOf o(2) Is DBNull AndAlso CStr(o(2)).StartsWith("CREATE UNIQUE", StringComparison.OrdinalIgnoreCase)
-            rows("sys_indexes").Add({tableIds(tb), nm, indexNo(tb), 2, "NONCLUSTERED", If(uq, 1, 0), 0})
-            rows("sysindexes").Add({tableIds(tb), indexNo(tb), nm})
-        Next
-        For Each pr In s.Query("SELECT name, def FROM __procs")
-            id += 1
-            rows("sysobjects").Add({id, pr(0), "P", "P", 0, 1, Nothing})
-            rows("sys_objects").Add({id, pr(0), "P", "SQL_STORED_PROCEDURE", 0, 1})
-            rows("sys_procedures").Add({id, pr(0), 1, "P"})
-            rows("information_schema_routines").Add({db, "dbo", pr(0), "PROCEDURE", pr(1)})
-        Next
-        For Each n In names
-            If Not Shapes.ContainsKey(n) Then Continue For
-            s.NonQuery("DROP TABLE IF EXISTS temp." & n)
-            s.NonQuery("CREATE TEMP TABLE " & n & " (" & Text.RegularExpressions.Regex.Replace(Shapes(n), "NVARCHAR\(\d+\)", "$0 COLLATE NOCASE") & ")")
-            Dim width = Shapes(n).Split(","c).Length
-            Dim ins = "INSERT INTO temp." & n & " VALUES (" & String.Join(",", Enumerable.Range(0, width).Select(Function(i) "@p" & i)) & ")"
-            For Each r In rows(n)
-                s.NonQuery(ins, r.Select(Function(v) If(v, DBNull.Value)).ToArray())
-            Next
+        End If
+        For Each v In Views
+            s.NonQuery("CREATE TEMP VIEW IF NOT EXISTS " & v(0) & " AS " & v(1).Replace("{db}", "'" & s.DbName.Replace("'", "''") & "'"))
         Next
     End Sub
 End Module

@@ -120,14 +120,15 @@ Friend Class SqlSession
         SyncLock TypeCache
             If Not TypeCache.TryGetValue(DbName, map) Then
                 map = New Dictionary(Of String, SqlType)(StringComparer.OrdinalIgnoreCase)
+                For Each c In Query("SELECT col, name FROM __constraints WHERE kind = 'I'")
+                    If Not map.ContainsKey(CStr(c(0))) Then map(CStr(c(0))) = SqlType.Parse(CStr(c(1)))
+                Next
+                For Each c In Query("SELECT p.name, p.type FROM sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type IN ('table','view') AND m.name NOT LIKE 'sqlite%' AND m.name NOT LIKE '\_\_%' ESCAPE '\' ORDER BY m.type, m.rowid")
+                    Dim ty = SqlType.Parse(CStr(c(1)))
+                    If ty IsNot Nothing AndAlso Not map.ContainsKey(CStr(c(0))) Then map(CStr(c(0))) = ty
+                Next
                 For Each v In Query("SELECT col, type FROM __viewcols")
                     If Not map.ContainsKey(CStr(v(0))) Then map(CStr(v(0))) = SqlType.Parse(CStr(v(1)))
-                Next
-                For Each tb In Query("SELECT name FROM sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite%' AND name NOT LIKE '\_\_%' ESCAPE '\'")
-                    For Each c In Query("PRAGMA table_info(""" & CStr(tb(0)).Replace("""", """""") & """)")
-                        Dim ty = SqlType.Parse(CStr(c(2)))
-                        If ty IsNot Nothing AndAlso (Not map.ContainsKey(CStr(c(1))) OrElse CStr(c(2)) <> "") Then map(CStr(c(1))) = ty
-                    Next
                 Next
                 TypeCache(DbName) = map
             End If
@@ -373,11 +374,18 @@ Friend Class SqlSession
         s.Kind = "sql"
         s.Toks = ReadGeneric(toks, pos)
         If s.Toks.Count > 0 AndAlso s.Toks(0).IsWord("select") AndAlso s.Toks.Count > 2 Then
-            Dim f = 1
-            If s.Toks(f).IsWord("distinct") Then f += 1
-            If s.Toks(f).Kind = TK.Var AndAlso f + 1 < s.Toks.Count AndAlso s.Toks(f + 1).IsOp("=") Then s.Kind = "selassign"
+            Dim f = ListStart(s.Toks)
+            If f + 1 < s.Toks.Count AndAlso s.Toks(f).Kind = TK.Var AndAlso f + 1 < s.Toks.Count AndAlso s.Toks(f + 1).IsOp("=") Then s.Kind = "selassign"
         End If
         Return s
+    End Function
+
+    ''' <summary>Index of the first select item, after DISTINCT and TOP n.</summary>
+    Private Shared Function ListStart(toks As List(Of Tok)) As Integer
+        Dim f = 1
+        If f < toks.Count AndAlso toks(f).IsWord("distinct", "all") Then f += 1
+        If f + 1 < toks.Count AndAlso toks(f).IsWord("top") Then f = If(toks(f + 1).IsOp("("), Translator.CloseParen(toks, f + 1) + 1, f + 2)
+        Return f
     End Function
 
     Private Shared Function ReadUntilStarter(toks As List(Of Tok), ByRef pos As Integer, isCondition As Boolean) As List(Of Tok)
@@ -520,8 +528,8 @@ Friend Class SqlSession
         Next
         Dim targets As New List(Of String)
         Dim q As New List(Of Tok) From {toks(0)}
-        Dim startAt = 1
-        If toks(1).IsWord("distinct") Then q.Add(toks(1)) : startAt = 2
+        Dim startAt = ListStart(toks)
+        q.AddRange(toks.GetRange(1, startAt - 1))
         For Each item In Translator.SplitCommas(toks, startAt, endList)
             If targets.Count > 0 Then q.Add(New Tok(TK.Op, ","))
             targets.Add(item(0).Text)
@@ -549,11 +557,12 @@ Friend Class SqlSession
         End If
         Dim retVar As String = Nothing, p = 0
         If toks(0).Kind = TK.Var AndAlso toks.Count > 1 AndAlso toks(1).IsOp("=") Then retVar = toks(0).Text : p = 2
-        Dim nameToks As New List(Of Tok)
-        While p < toks.Count AndAlso (toks(p).Name IsNot Nothing OrElse toks(p).IsOp(".")) AndAlso Not (nameToks.Count > 0 AndAlso Not toks(p).IsOp(".") AndAlso Not nameToks(nameToks.Count - 1).IsOp("."))
-            nameToks.Add(toks(p)) : p += 1
+        ' [db.][dbo.]name
+        Dim name = toks(p).Text
+        p += 1
+        While p + 1 < toks.Count AndAlso toks(p).IsOp(".")
+            name = toks(p + 1).Text : p += 2
         End While
-        Dim name = nameToks.Last().Text
         Dim args As New List(Of KeyValuePair(Of String, Variable))
         For Each a In Translator.SplitCommas(toks, p, toks.Count)
             If a.Count = 0 Then Continue For
@@ -568,6 +577,8 @@ Friend Class SqlSession
             args.Add(New KeyValuePair(Of String, Variable)(pname, New Variable(If(ty, SqlType.Parse("nvarchar")), v)))
         Next
         CallProc(name, args)
+        ' EXEC @status = proc: the procedures return no status of their own
+        If retVar IsNot Nothing AndAlso scope.ContainsKey(retVar) Then scope(retVar).Value = 0L
     End Sub
 
     ''' <summary>Runs a nested batch (EXEC of a string, sp_executesql) in its own scope on the same session.</summary>
@@ -677,20 +688,14 @@ Friend Class SqlSession
     '---------------------------------------------------------------- statements that reach SQLite
     Private Sub RunSql(toks As List(Of Tok), scope As Dictionary(Of String, Variable))
         If toks.Count = 0 Then Return
-        Dim k0 = toks(0).Text.ToLowerInvariant()
-        Dim k1 = If(toks.Count > 1, toks(1).Text.ToLowerInvariant(), "")
-        Select Case k0
-            Case "create", "alter", "drop", "truncate"
-                Ddl.Run(Me, toks, scope)
-                SchemaChanged()
-                Return
-        End Select
-        Dim r = RunQuery(toks, scope, True)
-        If r.Cols IsNot Nothing Then
-            mResults.Add(r)
-        ElseIf Not NoCount Then
-            mResults.Add(r)
+        If toks(0).IsWord("create", "alter", "drop", "truncate") Then
+            Ddl.Run(Me, toks, scope)
+            SchemaChanged()
+            Return
         End If
+        Dim r = RunQuery(toks, scope, True)
+        ' row sets always go back; row counts unless SET NOCOUNT ON
+        If r.Cols IsNot Nothing OrElse Not NoCount Then mResults.Add(r)
     End Sub
 
     ''' <summary>Translates and runs one DML statement or query; keeps @@ROWCOUNT and SCOPE_IDENTITY().</summary>
@@ -728,7 +733,13 @@ Friend Class SqlSession
                     End While
                     For i = 0 To rd.FieldCount - 1
                         Dim c As New ColInfo With {.Name = rd.GetName(i)}
-                        c.Type = SqlType.Parse(rd.GetDataTypeName(i))
+                        Dim decl = rd.GetDataTypeName(i)
+                        c.Type = SqlType.Parse(decl)
+                        If decl.Equals("INTEGER", StringComparison.OrdinalIgnoreCase) Then
+                            ' an identity column: its declared type
+                            Dim idType = ColumnType(c.Name)
+                            If idType IsNot Nothing AndAlso (idType.Name = "smallint" OrElse idType.Name = "bigint" OrElse idType.Name = "tinyint") Then c.Type = idType
+                        End If
                         If c.Type Is Nothing AndAlso tr.TopOrder.Count = rd.FieldCount Then c.Type = tr.TopOrder(i)
                         If c.Type Is Nothing Then tr.TopColumns.TryGetValue(c.Name, c.Type)
                         If c.Type Is Nothing AndAlso c.Name <> "" Then c.Type = ColumnType(c.Name)

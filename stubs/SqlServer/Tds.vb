@@ -224,9 +224,9 @@ Friend Class TdsConnection
 
     '---------------------------------------------------------------- requests
     Private Function Process(type As Byte, status As Byte, body As Byte()) As Byte()
-        If (status And &H8) <> 0 OrElse (status And &H10) <> 0 Then
-            ' RESETCONNECTION: a pooled connection starts clean
-            If mSession.TranCount > 0 Then mSession.RollbackTran()
+        If (status And &H18) <> 0 Then
+            ' RESETCONNECTION: a pooled connection starts clean (0x10 keeps the transaction)
+            If (status And &H8) <> 0 AndAlso mSession.TranCount > 0 Then mSession.RollbackTran()
             mSession.NoCount = False
         End If
         Dim w As New TokenWriter
@@ -422,7 +422,8 @@ Friend Class TokenWriter
         For Each r In rows
             Dim cr(cols.Count - 1) As Object
             For i = 0 To cols.Count - 1
-                cr(i) = SqlSession.Coerce(r(i), cols(i).Type)
+                ' strings go out whole, whatever length the column declares
+                cr(i) = SqlSession.Coerce(r(i), If(cols(i).Type.IsString, SqlType.Parse("nvarchar(max)"), cols(i).Type))
             Next
             conv.Add(cr)
         Next

@@ -527,6 +527,8 @@ Friend Class Translator
 
     Private Function NameType(k As Tok) As SqlType
         If k.Kind = TK.Var Then
+            If k.Text = "@__identity" Then Return SqlType.Parse("decimal(38,0)")
+            If k.Text = "@__rowcount" OrElse k.Text = "@__trancount" Then Return SqlType.Parse("int")
             Dim v As Variable = Nothing
             If mVars.TryGetValue(k.Text, v) Then Return v.Type
             Return Nothing
@@ -579,6 +581,13 @@ Friend Class Translator
             End Select
         End If
         If f.IsWord("upper", "lower", "ltrim", "rtrim", "substring", "substr", "replace", "trim") Then Return SqlType.Parse("nvarchar")
+        If f.IsWord("sum", "min", "max", "avg", "abs", "round", "ifnull", "coalesce") AndAlso e.Count > 2 AndAlso e(1).IsOp("(") AndAlso CloseParen(e, 1) = e.Count - 1 Then
+            ' the type of the (first typed) argument
+            For Each arg In SplitCommas(e, 2, e.Count - 1)
+                Dim ty = ExprType(arg.Where(Function(x) Not x.IsWord("distinct", "all")).ToList())
+                If ty IsNot Nothing Then Return ty
+            Next
+        End If
         ' the first variable or known column decides
         For j = 0 To e.Count - 1
             Dim k = e(j)
@@ -749,26 +758,25 @@ Friend Class Translator
         If setAt < 0 OrElse fromAt < 0 Then Return
         Dim target = t(setAt - 1)
         Dim targetName = target.Text
-        ' the target's aliasName in the FROM list: the table of that name, or an aliasName of that name
-        Dim aliasName As String = Nothing
-        For i = fromAt + 1 To If(whereAt > 0, whereAt, t.Count) - 1
-            If t(i).Name IsNot Nothing AndAlso String.Equals(t(i).Text, targetName, StringComparison.OrdinalIgnoreCase) AndAlso (i = 0 OrElse Not t(i - 1).IsOp(".")) AndAlso Not (i + 1 < t.Count AndAlso t(i + 1).IsOp(".")) Then
+        ' find the target in the FROM list: as an alias (UPDATE a SET .. FROM T a) or as the table itself
+        Dim aliasName As String = Nothing, realTable = targetName
+        Dim fromEnd = If(whereAt > 0, whereAt, t.Count)
+        For i = fromAt + 1 To fromEnd - 1
+            If t(i).Name Is Nothing OrElse Not String.Equals(t(i).Text, targetName, StringComparison.OrdinalIgnoreCase) OrElse t(i - 1).IsOp(".") OrElse (i + 1 < t.Count AndAlso t(i + 1).IsOp(".")) Then Continue For
+            Dim prev = t(i - 1)
+            If prev.IsWord("as") OrElse prev.Kind = TK.Ident OrElse (prev.Kind = TK.Word AndAlso Not IsJoinWord(prev) AndAlso Not IsClauseEnd(prev) AndAlso Not prev.IsWord("from")) Then
+                realTable = If(prev.IsWord("as"), t(i - 2).Text, prev.Text)
                 aliasName = targetName
-                If i + 1 < t.Count AndAlso t(i + 1).IsWord("as") Then aliasName = t(i + 2).Text Else If i + 1 < t.Count AndAlso (t(i + 1).Kind = TK.Ident OrElse (t(i + 1).Kind = TK.Word AndAlso Not IsJoinWord(t(i + 1)) AndAlso Not IsClauseEnd(t(i + 1)))) Then aliasName = t(i + 1).Text
-                Exit For
-            End If
-        Next
-        ' target is an aliasName defined in FROM: UPDATE a SET ... FROM T a
-        Dim realTable = targetName
-        If aliasName Is Nothing Then
-            For i = fromAt + 1 To If(whereAt > 0, whereAt, t.Count) - 1
-                If t(i).Name IsNot Nothing AndAlso String.Equals(t(i).Text, targetName, StringComparison.OrdinalIgnoreCase) AndAlso i > 0 AndAlso (t(i - 1).IsWord("as") OrElse t(i - 1).Name IsNot Nothing) Then
-                    realTable = If(t(i - 1).IsWord("as"), t(i - 2).Text, t(i - 1).Text)
-                    aliasName = targetName
-                    Exit For
+            Else
+                aliasName = targetName
+                If i + 1 < fromEnd AndAlso t(i + 1).IsWord("as") Then
+                    aliasName = t(i + 2).Text
+                ElseIf i + 1 < fromEnd AndAlso (t(i + 1).Kind = TK.Ident OrElse (t(i + 1).Kind = TK.Word AndAlso Not IsJoinWord(t(i + 1)) AndAlso Not IsClauseEnd(t(i + 1)))) Then
+                    aliasName = t(i + 1).Text
                 End If
-            Next
-        End If
+            End If
+            Exit For
+        Next
         If aliasName Is Nothing Then
             ' plain SQLite UPDATE ... FROM (target not repeated)
             Return
