@@ -120,7 +120,7 @@ Partial Public Class CMSForm0212
             ' Sum over a nullable amount skips Nothing and returns 0 for no service lines, so
             ' Value does not throw here. Example: 100.00 plus 25.50 gives "125.50", printed as
             ' "125 50".
-            bx28.Text = PaperBill.PaperClaimServiceLines.Sum(Function(x) x.ServiceChargeAmount).Value.ToString("0.00").Replace(System.Globalization.CultureInfo.CurrentUICulture.NumberFormat.NumberDecimalSeparator, " ")
+            bx28.Text = PaperBill.PaperClaimServiceLines.Sum(Function(x) x.ChargeAmount).Value.ToString("0.00").Replace(System.Globalization.CultureInfo.CurrentUICulture.NumberFormat.NumberDecimalSeparator, " ")
             CheckAlignMode(sender, e)
         End If
     End Sub
@@ -132,7 +132,7 @@ Partial Public Class CMSForm0212
             ' When the flag is off, the label keeps whatever text it already had.
             If printBox29 Then
                 Dim PaperBill As TorteDex.PaperClaimBilling = GetCurrentRow()
-                Me.bx29.Text = PaperBill.PaperClaimServiceLines.Sum(Function(x) x.PaymentAmount).Value.ToString("0.00").Replace(System.Globalization.CultureInfo.CurrentUICulture.NumberFormat.NumberDecimalSeparator, " ")
+                Me.bx29.Text = PaperBill.PaperClaimServiceLines.Sum(Function(x) x.AmountPaid).Value.ToString("0.00").Replace(System.Globalization.CultureInfo.CurrentUICulture.NumberFormat.NumberDecimalSeparator, " ")
             End If
             ' In normal mode this applies the stored offset for the label.
             CheckAlignMode(sender, e)
@@ -142,8 +142,8 @@ Partial Public Class CMSForm0212
     Private Sub bx30_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles bx30.BeforePrint
         If Not isAlignMode Then
             Dim PaperBill As TorteDex.PaperClaimBilling = GetCurrentRow()
-            Dim box28PaidValue As String = PaperBill.PaperClaimServiceLines.Sum(Function(x) x.PaymentAmount).Value.ToString("0.00")
-            Dim Box28ChargeValue As String = PaperBill.PaperClaimServiceLines.Sum(Function(x) x.ServiceChargeAmount).Value.ToString("0.00")
+            Dim box28PaidValue As String = PaperBill.PaperClaimServiceLines.Sum(Function(x) x.AmountPaid).Value.ToString("0.00")
+            Dim Box28ChargeValue As String = PaperBill.PaperClaimServiceLines.Sum(Function(x) x.ChargeAmount).Value.ToString("0.00")
             ' The order of precedence is: a copy indicator of 1 uses the summed charges, then an
             ' override, then the summed payments.
             If (PaperBill.bx30Copy28Ind IsNot Nothing AndAlso PaperBill.bx30Copy28Ind = 1) Then

@@ -208,6 +208,7 @@ Public Class Common
     End Function
 
     Public Shared Function GetEntityConnection(ByVal entityname As String) As String
+        FenneTor.EntityResources.Register()
         Dim sqlbuilder As SqlConnectionStringBuilder = New SqlConnectionStringBuilder()
         Dim providerName As String = "System.Data.SqlClient"
         Dim connStr As String
@@ -281,6 +282,13 @@ Public Class Common
         End While
         sqlConn.Dispose()
         sqlComm.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Appends one time-stamped line to ClaimsManager.log in the application folder.
+    ''' </summary>
+    Public Shared Sub WriteLogEntry(ByVal message As String)
+        System.IO.File.AppendAllText(AppDomain.CurrentDomain.BaseDirectory & "ClaimsManager.log", Now.ToString("yyyy-MM-dd HH:mm:ss") & " " & message & vbCrLf)
     End Sub
 
     Public Shared Function GetEClaimFilePath() As String

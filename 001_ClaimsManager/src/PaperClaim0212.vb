@@ -65,6 +65,7 @@ Public Class PaperClaim0212
 	''' seed the adjustment editors.
 	''' </summary>
 	Private Sub cmsform_ReportFieldClicked(ByVal ReportField As Object) Handles cmsform.ReportFieldClicked
+		preview.SelectedReportField = ReportField
 		preview.bsiSelectedField.Caption = ReportField.Tag
 		preview.barFieldAlignment.Visible = True
 		ReportField.Visible = True

@@ -258,7 +258,7 @@ Partial Public Class PaperFiling0212
     Private Function CreateNewHeader() As TorteDex.PaperClaimHeader
         Dim hdr As New TorteDex.PaperClaimHeader()
         hdr.BatchDate = Now
-        hdr.PaperFormType = 107
+        hdr.PaperFormType = FormType
         ' CInt throws if OTUser cannot be converted to an Integer.
         hdr.UserIdCreated = CInt(OTUser)
         ' The header is only queued in the context here. It is written to the database by
@@ -268,6 +268,7 @@ Partial Public Class PaperFiling0212
     End Function
 
     Public Overrides Sub InitFiling()
+        printBox29 = False
     End Sub
 
 End Class

@@ -49,4 +49,46 @@ Public Class RemitCalcs
         End If
     End Sub
 
+    ''' <summary>
+    ''' Checks one 835 service line against the practice's charge through sp_835ValidityChecks.
+    ''' "Alert": the line cannot be posted (no charge carries its control number, or no Payment
+    ''' transaction code exists). "Warning": it can be posted but differs from the charge (allowed
+    ''' amount, patient responsibility, or a payment above the amount due). Otherwise "OK".
+    ''' </summary>
+    Public Shared Function ClaimValidityCheck(ByVal ServiceLineKey As Integer) As Common.strucValidityCheck
+        Dim result As New Common.strucValidityCheck
+        result.sText = New ArrayList
+        result.sStatus = "OK"
+        Try
+            Dim PE As New TorteDex.PaymentEntities(Common.GetEntityConnection("PaymentEntities"))
+            Dim check As TorteDex.sp_835ValidityChecks_Result = PE.sp_835ValidityChecks(ServiceLineKey).FirstOrDefault
+            If check Is Nothing OrElse check.CtrnID Is Nothing Then
+                result.sStatus = "Alert"
+                result.sText.Add("The line control number does not match any charge.")
+            ElseIf check.TranID Is Nothing Then
+                result.sStatus = "Alert"
+                result.sText.Add("There is no transaction code named 'Payment'.")
+            Else
+                If check.AllowedAmt835.HasValue AndAlso check.AllowedAmt835 <> check.OTAllowedAmt.GetValueOrDefault Then
+                    result.sStatus = "Warning"
+                    result.sText.Add(String.Format("The allowed amount {0:n2} differs from the charge's allowed fee {1:n2}.", check.AllowedAmt835, check.OTAllowedAmt.GetValueOrDefault))
+                End If
+                If check.AdjAmount.GetValueOrDefault <> check.CCDiIDNetDue.GetValueOrDefault Then
+                    result.sStatus = "Warning"
+                    result.sText.Add(String.Format("The patient responsibility {0:n2} differs from the client's portion {1:n2}.", check.AdjAmount.GetValueOrDefault, check.CCDiIDNetDue.GetValueOrDefault))
+                End If
+                Dim due As Decimal = If(check.CPolType = "S", check.SecondaryIns, check.PrimaryInsOT).GetValueOrDefault
+                If check.LinePaymentAmount.GetValueOrDefault > due Then
+                    result.sStatus = "Warning"
+                    result.sText.Add(String.Format("The payment {0:n2} is more than the insurance amount due {1:n2}.", check.LinePaymentAmount.GetValueOrDefault, due))
+                End If
+            End If
+        Catch ex As Exception
+            result.sStatus = "Alert"
+            result.sText.Add(ex.Message)
+        End Try
+        result.sError = String.Join(vbCrLf, result.sText.ToArray)
+        Return result
+    End Function
+
 End Class

@@ -9,6 +9,7 @@ Module StringExtension
         Console.WriteLine(aString)
     End Sub
 
+    <System.Runtime.CompilerServices.Extension()>
     Public Function RemoveNonNumeric(ByVal s As String) As String
         If IsNothing(s) Then
             Return Nothing

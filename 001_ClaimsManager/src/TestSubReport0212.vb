@@ -8,7 +8,7 @@ Public Class TestSubReport0212
     Public Shared Event TestCheckAlignMode(ByVal ReportField As Object)
     Friend isAlignMode As Boolean = False
 
-    Private Sub bx24F_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub bx24F_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles bx24F.BeforePrint
         bx24F.Text = bx24F.Text.Replace(".", " ")
     End Sub
 

@@ -17,12 +17,13 @@ Partial Public Class frmAckWizard
 
         End If
     End Sub
-    Private Sub tlstClmContent_NodeCellStyle(sender As Object, e As DevExpress.XtraTreeList.GetCustomNodeCellStyleEventArgs)
+    Private Sub tlstClmContent_NodeCellStyle(sender As Object, e As DevExpress.XtraTreeList.GetCustomNodeCellStyleEventArgs) Handles tlstClmContent.NodeCellStyle
         ' errorlist must be assigned before the tree list paints. The line list is rebuilt for
         ' every styled cell.
         Dim linecollection = (From l In errorlist
-                              Select l.Lineno).ToList()
-        ' The cell value is compared as text, so it must match the text form of Lineno exactly.
+                              Select l.SegmentPosition).ToList()
+        ' The cell value is compared as text, so it must match the text form of SegmentPosition
+        ' exactly.
         If linecollection.Contains(e.Node.GetValue(colClmLineNo).ToString) Then
             e.Appearance.ForeColor = Color.Red
 
@@ -166,9 +167,9 @@ Partial Public Class frmAckWizard
             ' 1 dependents show as 4 rows.
             Dim joinSubsDeps = (From s In mainview.SubscriberInfoes
                        Group Join d In eclaimdata.DependentInfoes
-            On s Equals d.MainSubscriber Into Details = Group
+            On s Equals d.SubscriberInfo Into Details = Group
                        From i In Details.DefaultIfEmpty()
-                       Select New ClientSubscriberInfo With {.ClientFirstName = mainview.BillProvFirstName, .clientLastName = mainview.BillProvLastName, .SubscribFirstName = s.FirstName, .SubscribLastName = s.LastName, .DestPayerName = s.DestPayerName, .Subscriber = s, .Dependent = i})
+                       Select New ClientSubscriberInfo With {.ClientFirstName = If(i Is Nothing, s.SubFirstName, i.DepFirstName), .clientLastName = If(i Is Nothing, s.SubLastName, i.DepLastName), .SubscribFirstName = s.SubFirstName, .SubscribLastName = s.SubLastName, .DestPayerName = s.PayerName, .Subscriber = s, .Dependent = i})
             e.ChildList = joinSubsDeps.ToList()
 
         End If

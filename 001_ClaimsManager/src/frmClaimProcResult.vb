@@ -138,8 +138,8 @@ Public Class frmClaimProcResult
     End Sub
 
     Private Sub lblEClaimPath_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblEClaimPath.LinkClicked
-        ' Opens the claim file in Notepad.
-        System.Diagnostics.Process.Start("notepad", lblEClaimPath.Text)
+        ' Opens the claim file in Notepad; Notepad is Windows-only, so elsewhere the X11 viewer xedit opens it.
+        System.Diagnostics.Process.Start(If(Environment.OSVersion.Platform = PlatformID.Win32NT, "notepad", "xedit"), lblEClaimPath.Text)
     End Sub
 
     Private Sub btnUploadEClaims_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUploadEClaims.Click

@@ -213,4 +213,52 @@ Public Class frmOTUpdate
         bUpdated = True
     End Sub
 
+    Private intCtrnID As Integer
+
+    ''' <summary>
+    ''' Finds the charge of the distribution the ERA line pays; returns its client (0 if none).
+    ''' </summary>
+    Private Function FindClient(ByVal intCCDiID As Long) As Long
+        Dim charge As FenneTor.ClientTransaction = (From d In otdata.Distributions
+                                                    Where d.CCDiId = intCCDiID
+                                                    Select d.ClientTransaction).FirstOrDefault
+        If charge Is Nothing Then Return 0
+        intCtrnID = charge.CtrnId
+        Return charge.ClntId
+    End Function
+
+    ''' <summary>
+    ''' Shows the charge's fee, reduction and allowed fee and its split among the paying parties
+    ''' (sp_ERACharges); only the fixed amounts are edited.
+    ''' </summary>
+    Private Sub PopulateGrid(ByVal ClientID As Long)
+        Dim charge As FenneTor.ClientTransaction = (From t In otdata.ClientTransactions Where t.CtrnId = intCtrnID).First
+        lblClientName.Text = charge.Client.ClntFirstName & " " & charge.Client.ClntLastName & "  " & Format(charge.CtrnDate, "MM/dd/yyyy")
+        txtProviderFee.Text = FormatNumber(charge.CtrnAmount.GetValueOrDefault, 2)
+        txtFeeReduction.Text = FormatNumber(-charge.CtrnFeeAdjustment.GetValueOrDefault, 2)
+        txtAllowedFee.Text = FormatNumber(charge.CtrnAmount.GetValueOrDefault + charge.CtrnFeeAdjustment.GetValueOrDefault, 2)
+        Selectdata = (From c In otdata.ERACharges(intCtrnID)
+                      Select New ChargeInformation With {.BillingName = c.BillingName, .Role = c.RoleType,
+                                                         .FixedDue = c.CCDiFixedAmount.GetValueOrDefault,
+                                                         .NetCharge = c.CCDiNetDue.GetValueOrDefault,
+                                                         .Adjustment = c.CCDiAdjustment.GetValueOrDefault,
+                                                         .AmountPaid = c.CCDiAmountPaid.GetValueOrDefault,
+                                                         .CCDiID = CStr(c.CCDiId)}).ToList
+        bsResults.DataSource = Selectdata
+    End Sub
+
+    ''' <summary>
+    ''' Makes the provider fee and fee reduction shown the client's usual fee and fee adjustment.
+    ''' </summary>
+    Private Sub lnkSetStandard_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Dim charge As FenneTor.ClientTransaction = (From t In otdata.ClientTransactions Where t.CtrnId = intCtrnID).FirstOrDefault
+        If charge Is Nothing OrElse Not IsNumeric(txtProviderFee.Text) OrElse Not IsNumeric(txtFeeReduction.Text) Then Exit Sub
+        charge.Client.ClntUsualFee = CDec(txtProviderFee.Text)
+        charge.Client.ClntFeeAdjustment = -CDec(txtFeeReduction.Text)
+        charge.Client.UserIdLastModified = OTUser
+        charge.Client.LastModifiedDate = Now
+        otdata.SaveChanges()
+        XtraMessageBox.Show("The standard charge for this client has been updated.", "Standard Charge")
+    End Sub
+
 End Class

@@ -39,7 +39,7 @@ Partial Public Class frmPreview
     ''' overwritten; otherwise a new row stores the field's tag, name and current location with the
     ''' offsets.
     ''' </summary>
-    Private Sub BarButtonItem4_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub BarButtonItem4_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
         Dim myAdapter As New Tutor5010DatasetTableAdapters.CMS15000212TableAdapter
         myAdapter.Connection.ConnectionString = GetDatasetConnection()
         ' SelectedReportField is late-bound, so it must be set before this runs; its Name is the
@@ -61,7 +61,7 @@ Partial Public Class frmPreview
         RaiseEvent SaveButtonClick()
     End Sub
 
-    Private Sub BarButtonItem3_ItemClick_1(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub BarButtonItem3_ItemClick_1(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem3.ItemClick
 
         ' Settings are filled before CreateDocument so the generated layout uses the stored
         ' offsets.
@@ -91,7 +91,7 @@ Partial Public Class frmPreview
     ''' Copies the defaults back into the editors and the rows, then deletes the first row. With no
     ''' stored row, nothing is changed and both updates write nothing.
     ''' </summary>
-    Private Sub BarButtonItem5_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub BarButtonItem5_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem5.ItemClick
         Dim myAdapter As New Tutor5010DatasetTableAdapters.CMS15000212TableAdapter
         myAdapter.Connection.ConnectionString = GetDatasetConnection()
         Dim myTable As Tutor5010Dataset.CMS15000212DataTable = myAdapter.GetDataByCtlName(SelectedReportField.Name)
@@ -113,7 +113,7 @@ Partial Public Class frmPreview
         RaiseEvent ResetButtonClick()
     End Sub
 
-    Private Sub bbiGlobalSave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub bbiGlobalSave_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiGlobalSave.ItemClick
         Dim myAdapter As New Tutor5010DatasetTableAdapters.CMS15000212TableAdapter
         myAdapter.Connection.ConnectionString = GetDatasetConnection()
         ' The whole-page offset lives in the same table under the fixed control name
@@ -134,7 +134,7 @@ Partial Public Class frmPreview
         RaiseEvent GlobalSaveButtonClick()
     End Sub
 
-    Private Sub bbiGlobalReset_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub bbiGlobalReset_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bbiGlobalReset.ItemClick
         Dim myAdapter As New Tutor5010DatasetTableAdapters.CMS15000212TableAdapter
         myAdapter.Connection.ConnectionString = GetDatasetConnection()
         Dim myTable As Tutor5010Dataset.CMS15000212DataTable = myAdapter.GetDataByCtlName("GlobalOffset")
@@ -159,25 +159,25 @@ Partial Public Class frmPreview
     ''' Clamps offsets to zero or more. Setting zero raises this event again but stops there,
     ''' because 0 is not below 0.
     ''' </summary>
-    Private Sub beiGlobalXAdjustment_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub beiGlobalXAdjustment_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles beiGlobalXAdjustment.EditValueChanged
         If sender.EditValue < 0 Then
             sender.EditValue = 0
         End If
     End Sub
 
-    Private Sub beiGlobalYAdjustment_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub beiGlobalYAdjustment_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles beiGlobalYAdjustment.EditValueChanged
         If sender.EditValue < 0 Then
             sender.EditValue = 0
         End If
     End Sub
 
-    Private Sub beiXAdjustment_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub beiXAdjustment_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles beiXAdjustment.EditValueChanged
         If sender.EditValue < 0 Then
             sender.EditValue = 0
         End If
     End Sub
 
-    Private Sub beiYAdjustment_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub beiYAdjustment_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles beiYAdjustment.EditValueChanged
         If sender.EditValue < 0 Then
             sender.EditValue = 0
         End If
@@ -186,7 +186,7 @@ Partial Public Class frmPreview
     ''' <summary>
     ''' Only the global offset is restored on load. If several rows match, the last one wins.
     ''' </summary>
-    Private Sub frmPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim myAdapter As New Tutor5010DatasetTableAdapters.CMS15000212TableAdapter
         myAdapter.Connection.ConnectionString = GetDatasetConnection()
         Dim myTable As Tutor5010Dataset.CMS15000212DataTable = myAdapter.GetDataByCtlName("GlobalOffset")

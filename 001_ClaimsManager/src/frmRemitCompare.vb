@@ -43,5 +43,32 @@ Public Class frmRemitCompare
 
 #End Region
 
+    ''' <summary>
+    ''' Shows the 835 line beside the practice's charge (sp_835Details) and the validity notes.
+    ''' </summary>
+    Private Sub Load835Info(ByVal intServiceLineKey As Integer)
+        Dim details As TorteDex.sp_835Details_Result = Paymentdata.sp_835Details(intServiceLineKey).FirstOrDefault
+        If details IsNot Nothing Then
+            With details
+                txt835Date.Text = Format(.ServiceDate835, "MM/dd/yyyy")
+                txt835ProcedureCode.Text = .ProcedureCode835
+                txt835PatientName.Text = .PatientName835
+                txt835ChargeAmt.Text = FormatNumber(.ChargeAmt835.GetValueOrDefault, 2)
+                txt835AdjustmentAmt.Text = FormatNumber(.AdjustAmt835.GetValueOrDefault, 2)
+                txt835PaymentAmt.Text = FormatNumber(.LinePayAmt835.GetValueOrDefault, 2)
+                txt835AllowedAmt.Text = FormatNumber(.AllowedAmt835.GetValueOrDefault, 2)
+                txt835PatientResponse.Text = FormatNumber(.PatResp835.GetValueOrDefault, 2)
+                txtOTDate.Text = Format(.ServiceDateOT, "MM/dd/yyyy")
+                txtOTProcedureCode.Text = .ProcedureCodeOT
+                txtOTPatientName.Text = .PatientNameOT
+                txtOTAllowedFee.Text = FormatNumber(.AllowedFeeOT, 2)
+                txtOTPatientResponse.Text = FormatNumber(.PatRespOT, 2)
+                txtOTPrimary.Text = FormatNumber(.PrimaryInsOT, 2)
+                txtOTSecondary.Text = FormatNumber(.SecondaryInsOT, 2)
+                txtOTOtherParty.Text = FormatNumber(.OtherPartyOT, 2)
+            End With
+        End If
+        lblShowAlerts.Text = RemitCalcs.ClaimValidityCheck(intServiceLineKey).sError
+    End Sub
 
 End Class

@@ -137,7 +137,7 @@ Partial Public Class frmRemits
         If Selectdata IsNot Nothing Then
             ' ReasonCodes counts as a rule id only when it is numeric. Otherwise ruleid stays 0
             ' and the mismatch message is shown.
-            Dim sError = (From x In Selectdata Where x.ControlID = strClientID Select x.ReasonCodes).FirstOrDefault
+            Dim sError = (From x In Selectdata Where x.ChargeId = CStr(strClientID) Select x.ReasonCodes).FirstOrDefault
             If sError IsNot Nothing Then
                 If IsNumeric(sError) Then
                     ruleid = CLng(sError)
@@ -232,8 +232,8 @@ Partial Public Class frmRemits
             Dim PayTypeId As Integer
             Dim paymethods = From line In Paymentdata.sp_PaymentMethodsList() _
            Select New With {.PMetId = line.PMetId,
-                            .PMetName = line.PMetStatus,
-                            .PMetDefaultPayId = line.PMetDefaultPayId}
+                            .PMetName = line.PMetName,
+                            .PMetDefaultPayId = line.PMetType}
             Me.bsPaymentMethods.DataSource = paymethods.ToList
             Me.lstPaymentMethod.DataSource = Me.bsPaymentMethods
             Me.lstPaymentMethod.DisplayMember = "PMetName"

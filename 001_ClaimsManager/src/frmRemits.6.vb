@@ -40,6 +40,11 @@ Partial Public Class frmRemits
    Public fInsClaimOrder As String
    Public Reasons As RemitServiceLineDetail
    ''' <summary>
+   ''' The charge distribution (CCDiId) the line pays, when the validity check found one; "View
+   ''' Charge" opens it in frmOTUpdate.
+   ''' </summary>
+   Property ReasonCodes As String
+   ''' <summary>
    ''' These properties wrap the public fields because grid binding shows properties only.
    ''' </summary>
    Property ClientID As String

@@ -176,6 +176,77 @@ Partial Public Class frmSearch
         lcgrpAdvElecClaims.Enabled = True
     End Sub
 
+    ''' <summary>
+    ''' Lists the insurance distributions (of the payer type chosen: primary or secondary policy) of
+    ''' the charges that match the filter, one row per distribution, and attaches the check marks.
+    ''' Charges already marked as filed for that payer type are left out unless asked for.
+    ''' </summary>
+    Private Sub PopulateGrid(ByVal settings As FilterSettings)
+        Dim payerType As String = rbPayerType.Properties.Items(rbPayerType.SelectedIndex).Value
+        Dim query As IQueryable(Of InsuranceDistribution) = From d In otdata.Distributions.OfType(Of InsuranceDistribution)()
+                                                            Where d.ClientInsurancePolicy.CPolType = payerType
+
+        If settings.DatesChoice = FilterSettings.DateOptions.SelectedDates Then
+            Dim fromDate As Date = settings.FromDate.Value
+            Dim toDate As Date = settings.ToDate.Value.AddDays(1)
+            query = query.Where(Function(d) d.ClientTransaction.CtrnDate.Value >= fromDate AndAlso d.ClientTransaction.CtrnDate.Value < toDate)
+        End If
+        If settings.PriInsuranceChoice = FilterSettings.InsuranceOptions.SelectedInsuranceCompanies Then
+            Dim insrIds As List(Of Integer) = (From id In settings.SelInsrIDList Select CInt(id)).ToList
+            query = query.Where(Function(d) insrIds.Contains(d.ClientInsurancePolicy.InsrId))
+        End If
+        If settings.ClientsChoice = FilterSettings.ClientOptions.ActiveClientsOnly Then
+            query = query.Where(Function(d) d.ClientTransaction.Client.ClntActiveInd.Value = 1)
+        ElseIf settings.ClientsChoice = FilterSettings.ClientOptions.SelectedClients Then
+            Dim clntIds As List(Of Integer) = (From id In settings.SelClntIDList Select CInt(id)).ToList
+            query = query.Where(Function(d) clntIds.Contains(d.ClientTransaction.ClntId.Value))
+        End If
+        If settings.ProvidersChoice = FilterSettings.ProviderOptions.SelectedProviders Then
+            Dim provIds As List(Of Integer) = (From id In settings.SelProvIDList Select CInt(id)).ToList
+            query = query.Where(Function(d) provIds.Contains(d.ClientTransaction.ProvId.Value))
+        End If
+        If Not settings.IncludFiledCharges Then
+            If payerType = "S" Then
+                query = query.Where(Function(d) Not d.ClientTransaction.CtrnInsrFiled2ndDate.HasValue)
+            Else
+                query = query.Where(Function(d) Not d.ClientTransaction.CtrnInsrFiledPrimeDate.HasValue)
+            End If
+        End If
+        If settings.ExcludeZeroDistrib Then
+            query = query.Where(Function(d) d.CCDiAmountDue.Value > 0)
+        End If
+        If settings.IncludPolActiveFile Then
+            query = query.Where(Function(d) d.ClientInsurancePolicy.CPolFileInd = 1 AndAlso d.ClientInsurancePolicy.CPolActiveInd.Value = 1)
+        End If
+        If settings.IncludeUnpaidOverdue Then
+            ' Unpaid: nothing paid on the distribution yet; overdue: the service date is past.
+            Dim today As Date = Now.Date
+            query = query.Where(Function(d) (Not d.CCDiAmountPaid.HasValue OrElse d.CCDiAmountPaid.Value = 0) AndAlso d.ClientTransaction.CtrnDate.Value < today)
+        End If
+
+        distribdata = query.ToList
+        If settings.IncludePolicyDateCheck Then
+            distribdata = (From d In distribdata
+                           Where (Not d.ClientInsurancePolicy.CPolPolicyBeginDate.HasValue OrElse d.ClientInsurancePolicy.CPolPolicyBeginDate.Value <= d.ClientTransaction.CtrnDate.GetValueOrDefault) AndAlso
+                                 (Not d.ClientInsurancePolicy.CPolPolicyEndDate.HasValue OrElse d.ClientInsurancePolicy.CPolPolicyEndDate.Value >= d.ClientTransaction.CtrnDate.GetValueOrDefault)
+                           Select d).ToList
+        End If
+
+        bsResults.DataSource = (From d In distribdata
+                                Let c = d.ClientTransaction
+                                Let rend = If(c.OverrideProvider, c.BillRenderingProvider)
+                                Select New With {.CtrnDate = c.CtrnDate,
+                                                 .ClientName = c.Client.ClntLastName & ", " & c.Client.ClntFirstName,
+                                                 .TransCode = If(c.TransactionCode Is Nothing OrElse c.TransactionCode.ProcedureCode Is Nothing, Nothing, c.TransactionCode.ProcedureCode.ProcCode),
+                                                 .RendProv = If(rend Is Nothing, Nothing, rend.ProvLastName & ", " & rend.ProvFirstName),
+                                                 .DestPayer = d.ClientInsurancePolicy.InsuranceCompany.InsrName,
+                                                 .CtrnAmount = c.CtrnAmount,
+                                                 .CcdiID = d.CCDiId,
+                                                 .BillProv = If(c.BillRenderingProvider Is Nothing, Nothing, c.BillRenderingProvider.ProvLastName & ", " & c.BillRenderingProvider.ProvFirstName),
+                                                 .isICDBlock12 = c.isICDBlock12}).ToList
+        _checkselection.View = GridView1
+    End Sub
+
     Private Sub rbByProvider_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbByInsuranceCompany.CheckedChanged
         Common.isPaperSortedByProvider = rbByInsuranceCompany.Checked
 

@@ -77,9 +77,7 @@ Namespace DevExpress.XtraBars
         Public Property Id As Integer
         Public Property Name As String = ""
         Public Property ImageIndex As Integer = -1
-        Public Property LargeImageIndex As Integer = -1
         Public Property Glyph As Image
-        Public Property LargeGlyph As Image
         Public Property PaintStyle As BarItemPaintStyle
         Public Property Alignment As BarItemLinkAlignment
         Public Property Hint As String = ""
@@ -125,10 +123,6 @@ Namespace DevExpress.XtraBars
                 Next
             End Set
         End Property
-
-        Public Sub PerformClick()
-            OnClick(Nothing)
-        End Sub
 
         Friend Sub OnClick(ByVal link As LinkPersistInfo)
             RaiseEvent ItemClick(Manager, New ItemClickEventArgs(Me, link))
@@ -240,8 +234,6 @@ Namespace DevExpress.XtraBars
         Public Property AllowQuickCustomization As Boolean = True
         Public Property RotateWhenVertical As Boolean = True
         Public Property DrawDragBorder As Boolean = True
-        Public Property DrawSizeGrip As Boolean
-        Public Property AllowCollapse As Boolean
     End Class
 
     Public Class LinksPersistInfoCollection
@@ -259,7 +251,6 @@ Namespace DevExpress.XtraBars
         Public Property CanDockStyle As BarCanDockStyle = BarCanDockStyle.All
         Public Property DockCol As Integer
         Public Property DockRow As Integer
-        Public Property FloatLocation As Point
         Public Property Offset As Integer
         Public ReadOnly Property LinksPersistInfo As New LinksPersistInfoCollection()
         Public ReadOnly Property OptionsBar As New OptionsBar()
@@ -314,13 +305,10 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property DockControls As New BarDockControlsCollection()
         Public Property Form As Control
         Public Property Images As ImageCollection
-        Public Property LargeImages As ImageCollection
         Public Property MainMenu As Bar
         Public Property StatusBar As Bar
         Public Property MaxItemId As Integer
-        Public Property AllowCustomization As Boolean = True
         Public Property AllowQuickCustomization As Boolean = True
-        Public Property Controller As Object
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -439,7 +427,6 @@ Namespace DevExpress.XtraTabbedMdi
         Private m_parent As Form
         Private m_tabs As TabControl
         Private ReadOnly m_pages As New List(Of XtraMdiTabPage)
-        Private m_syncing As Boolean
 
         Public Sub New()
         End Sub
@@ -447,13 +434,7 @@ Namespace DevExpress.XtraTabbedMdi
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 
-        Public Property ClosePageButtonShowMode As Integer
-        Public Property HeaderButtons As Integer
         Public ReadOnly Property Appearance As New AppearanceObject()
-
-        Public Event SelectedPageChanged As EventHandler
-        Public Event PageAdded As EventHandler
-        Public Event PageRemoved As EventHandler
 
         ''' <summary>The manager that shows the MDI children of a form, if any.</summary>
         Friend Shared Function ManagerOf(ByVal parent As Form) As XtraTabbedMdiManager
@@ -496,9 +477,8 @@ Namespace DevExpress.XtraTabbedMdi
             m_tabs = New TabControl()
             m_tabs.Dock = DockStyle.Fill
             m_tabs.Visible = False
-            AddHandler m_tabs.SelectedIndexChanged, Sub(s As Object, e As EventArgs)
-                                                        If Not m_syncing Then RaiseEvent SelectedPageChanged(Me, EventArgs.Empty)
-                                                    End Sub
+            AddHandler m_tabs.SelectedIndexChanged, Sub(s As Object, e As EventArgs) FitSelected()
+            AddHandler m_tabs.SizeChanged, Sub(s As Object, e As EventArgs) FitSelected()
             m_parent.Controls.Add(m_tabs)
             m_tabs.BringToFront()
         End Sub
@@ -507,32 +487,42 @@ Namespace DevExpress.XtraTabbedMdi
         Friend Sub AddChild(ByVal f As Form)
             If m_pages.Exists(Function(p) p.MdiChild Is f) Then Return
             EnsureTabs()
+            If Not m_tabs.Visible Then
+                m_tabs.Visible = True
+                m_parent.PerformLayout()
+            End If
             f.TopLevel = False
+            f.WindowState = FormWindowState.Normal
             f.FormBorderStyle = FormBorderStyle.None
             f.Dock = DockStyle.Fill
             Dim tp As New TabPage(f.Text)
             tp.Controls.Add(f)
             ' A form that is not top-level does not always follow Dock on Mono, so it is sized with its page.
-            AddHandler tp.Resize, Sub(s As Object, e As EventArgs) f.Bounds = tp.ClientRectangle
+            AddHandler tp.Resize, Sub(s As Object, e As EventArgs) FitSelected()
+            AddHandler f.VisibleChanged, Sub(s As Object, e As EventArgs) FitSelected()
             Dim page As New XtraMdiTabPage(f, tp)
             m_pages.Add(page)
             AddHandler f.TextChanged, Sub(s As Object, e As EventArgs) tp.Text = f.Text
             AddHandler f.FormClosed, Sub(s As Object, e As FormClosedEventArgs) RemoveChild(page)
             AddHandler f.Disposed, Sub(s As Object, e As EventArgs) RemoveChild(page)
-            m_syncing = True
             m_tabs.TabPages.Add(tp)
-            m_syncing = False
             m_tabs.Visible = True
             m_tabs.SelectedTab = tp
-            f.Bounds = tp.ClientRectangle
-            RaiseEvent PageAdded(Me, EventArgs.Empty)
+            FitSelected()
+        End Sub
+
+        ''' <summary>Makes the form of the selected tab fill its page.</summary>
+        Private Sub FitSelected()
+            Dim page As XtraMdiTabPage = SelectedPage
+            If page Is Nothing Then Return
+            Dim r As Rectangle = m_tabs.DisplayRectangle
+            page.MdiChild.Bounds = New Rectangle(0, 0, r.Width, r.Height)
         End Sub
 
         Private Sub RemoveChild(ByVal page As XtraMdiTabPage)
             If Not m_pages.Remove(page) Then Return
             m_tabs.TabPages.Remove(page.Tab)
             m_tabs.Visible = m_pages.Count > 0
-            RaiseEvent PageRemoved(Me, EventArgs.Empty)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -541,11 +541,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Function GetSelectedDataRow() As Object
-            Dim r As LookUpRow = TryCast(SelectedItem, LookUpRow)
-            Return If(r Is Nothing, Nothing, r.Row)
-        End Function
-
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             If Properties.IsLoading Then Return
             MyBase.OnSelectedIndexChanged(e)

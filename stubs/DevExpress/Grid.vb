@@ -92,8 +92,6 @@ Namespace DevExpress.XtraGrid
         Public ReadOnly Property RepositoryItems As New List(Of RepositoryItem)
         Public ReadOnly Property EmbeddedNavigator As New EmbeddedNavigator()
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel()
-        Public Property UseEmbeddedNavigator As Boolean
-        Public Property ShowOnlyPredefinedDetails As Boolean
 
         Public Property DataSource As Object
             Get
@@ -160,10 +158,6 @@ Namespace DevExpress.XtraGrid
             If m_mainView IsNot Nothing Then m_mainView.Bind(m_dataSource, m_dataMember)
         End Sub
 
-        Public Sub RefreshDataSource()
-            ForceInitialize()
-        End Sub
-
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
@@ -187,13 +181,9 @@ Namespace DevExpress.XtraGrid.Columns
     Public Class OptionsColumn
         Public Property AllowEdit As Boolean = True
         Public Property [ReadOnly] As Boolean
-        Public Property AllowFocus As Boolean = True
         Public Property AllowSort As DefaultBoolean = DefaultBoolean.Default
-        Public Property AllowMove As Boolean = True
-        Public Property AllowSize As Boolean = True
         Public Property AllowGroup As DefaultBoolean = DefaultBoolean.Default
         Public Property FixedWidth As Boolean
-        Public Property ShowCaption As Boolean = True
     End Class
 
     ''' <summary>A column: a field of the rows (or unbound data), its caption, place and format.</summary>
@@ -217,8 +207,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property Fixed As FixedStyle
         Public Property MinWidth As Integer
         Public Property ToolTip As String = ""
-        Public Property CustomizationCaption As String = ""
-        Public Property GroupIndex As Integer = -1
         Public Property Tag As Object
 
         ''' <summary>The view that holds the column.</summary>
@@ -336,13 +324,6 @@ Namespace DevExpress.XtraGrid.Columns
             m_view.ColumnsAdded(columns)
         End Sub
 
-        Public Function AddField(ByVal fieldName As String) As GridColumn
-            Dim c As New GridColumn()
-            c.FieldName = fieldName
-            Add(c)
-            Return c
-        End Function
-
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As GridColumn)
             MyBase.InsertItem(index, item)
             item.View = m_view
@@ -380,12 +361,6 @@ Namespace DevExpress.XtraGrid.Columns
             Return Nothing
         End Function
 
-        Public Function ColumnByName(ByVal name As String) As GridColumn
-            For Each c As GridColumn In Me
-                If c.Name = name Then Return c
-            Next
-            Return Nothing
-        End Function
     End Class
 
     Public Class GridColumnSortInfo
@@ -499,18 +474,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
     Public Delegate Sub RowObjectEventHandler(ByVal sender As Object, ByVal e As RowObjectEventArgs)
 
-    Public Class FocusedRowChangedEventArgs
-        Inherits EventArgs
-        Public ReadOnly Property PrevFocusedRowHandle As Integer
-        Public ReadOnly Property FocusedRowHandle As Integer
-        Public Sub New(ByVal prev As Integer, ByVal focused As Integer)
-            PrevFocusedRowHandle = prev
-            FocusedRowHandle = focused
-        End Sub
-    End Class
-
-    Public Delegate Sub FocusedRowChangedEventHandler(ByVal sender As Object, ByVal e As FocusedRowChangedEventArgs)
-
     ''' <summary>A view of a GridControl.</summary>
     Public MustInherit Class BaseView
         Inherits Component
@@ -603,7 +566,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Event ShowingEditor As CancelEventHandler
         Public Event CellValueChanged As CellValueChangedEventHandler
         Public Event RowUpdated As RowObjectEventHandler
-        Public Event FocusedRowChanged As FocusedRowChangedEventHandler
         Public Event Click As EventHandler
         Public Event DoubleClick As EventHandler
 
@@ -613,10 +575,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Sub FireDoubleClick(ByVal sender As Object)
             RaiseEvent DoubleClick(sender, EventArgs.Empty)
-        End Sub
-
-        Friend Sub FireFocusedRowChanged(ByVal sender As Object, ByVal e As FocusedRowChangedEventArgs)
-            RaiseEvent FocusedRowChanged(sender, e)
         End Sub
 
         Friend Function FireShowingEditor(ByVal sender As Object) As Boolean
@@ -650,7 +608,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             m_boundList = TryCast(m_list, IBindingList)
             If m_boundList IsNot Nothing Then AddHandler m_boundList.ListChanged, AddressOf List_Changed
             m_unbound.Clear()
-            If m_columns.Count = 0 AndAlso m_list IsNot Nothing AndAlso OptionsBehavior.AutoPopulateColumns Then PopulateColumns()
+            If m_columns.Count = 0 AndAlso m_list IsNot Nothing AndAlso OptionsBehavior.AutoPopulateColumns AndAlso IsShown() Then PopulateColumns()
             Resort()
         End Sub
 
@@ -661,6 +619,11 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Resort()
             End If
         End Sub
+
+        ''' <summary>True once the view is on screen; columns are made from the data only then, after the designer's own.</summary>
+        Friend Overridable Function IsShown() As Boolean
+            Return True
+        End Function
 
         ''' <summary>Makes a column for each simple property of the rows.</summary>
         Public Sub PopulateColumns()
@@ -730,10 +693,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return If(drv Is Nothing, Nothing, drv.Row)
         End Function
 
-        Public Function GetFocusedDataRow() As DataRow
-            Return GetDataRow(FocusedRowHandle)
-        End Function
-
         ''' <summary>The value of a field for a data source row; unbound columns ask CustomUnboundColumnData.</summary>
         Public Function GetListSourceRowCellValue(ByVal listSourceRowIndex As Integer, ByVal column As GridColumn) As Object
             If m_list Is Nothing OrElse listSourceRowIndex < 0 OrElse listSourceRowIndex >= m_list.Count OrElse column Is Nothing Then Return Nothing
@@ -764,10 +723,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Function GetRowCellValue(ByVal rowHandle As Integer, ByVal fieldName As String) As Object
             Return GetListSourceRowCellValue(GetDataSourceRowIndex(rowHandle), fieldName)
-        End Function
-
-        Public Function GetFocusedRowCellValue(ByVal fieldName As String) As Object
-            Return GetRowCellValue(FocusedRowHandle, fieldName)
         End Function
 
         ''' <summary>The text a cell shows: its value through the column's display format.</summary>
@@ -817,10 +772,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             SetRowCellValue(rowHandle, m_columns.ColumnByFieldName(fieldName), value)
         End Sub
 
-        Public Sub SetFocusedRowCellValue(ByVal fieldName As String, ByVal value As Object)
-            SetRowCellValue(FocusedRowHandle, fieldName, value)
-        End Sub
-
         Friend Sub FireCellValueChanged(ByVal sender As Object, ByVal e As CellValueChangedEventArgs)
             RaiseEvent CellValueChanged(sender, e)
         End Sub
@@ -837,14 +788,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             Return True
         End Function
-
-        Public Sub CloseEditor()
-            CommitEditor()
-        End Sub
-
-        Public Sub PostEditor()
-            CommitEditor()
-        End Sub
 
         Friend Overridable Sub CommitEditor()
         End Sub
@@ -940,34 +883,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             If focused >= 0 Then FocusedRowHandle = GetRowHandle(focused)
         End Sub
 
-        Public Sub RefreshData()
-            Resort()
-        End Sub
-
         Public Sub BeginUpdate()
         End Sub
 
         Public Sub EndUpdate()
             DataChanged(True)
-        End Sub
-
-        Public Sub BeginSort()
-        End Sub
-
-        Public Sub EndSort()
-            Resort()
-        End Sub
-
-        Public Sub LayoutChanged()
-            ColumnsChanged()
-        End Sub
-
-        Public Sub RefreshRow(ByVal rowHandle As Integer)
-            DataChanged(False)
-        End Sub
-
-        Public Sub InvalidateRow(ByVal rowHandle As Integer)
-            DataChanged(False)
         End Sub
 
         ''' <summary>Rows or values changed; countChanged when rows came or went.</summary>

@@ -33,30 +33,20 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property ShowColumnHeaders As Boolean = True
         Public Property ShowIndicator As Boolean = True
         Public Property ShowFilterPanelMode As ShowFilterPanelMode
-        Public Property ShowDetailButtons As Boolean = True
         Public Property ColumnAutoWidth As Boolean = True
-        Public Property RowAutoHeight As Boolean
-        Public Property ShowAutoFilterRow As Boolean
         Public Property ShowHorzLines As Boolean = True
         Public Property ShowVertLines As Boolean = True
-        Public Property EnableAppearanceEvenRow As Boolean
-        Public Property EnableAppearanceOddRow As Boolean
     End Class
 
     Public Class GridOptionsDetail
         Public Property SmartDetailHeight As Boolean
         Public Property EnableDetailToolTip As Boolean
-        Public Property ShowDetailTabs As Boolean = True
-        Public Property EnableMasterViewMode As Boolean = True
-        Public Property AllowExpandEmptyDetails As Boolean
     End Class
 
     Public Class GridOptionsCustomization
         Public Property AllowGroup As Boolean = True
         Public Property AllowColumnMoving As Boolean = True
         Public Property AllowSort As Boolean = True
-        Public Property AllowFilter As Boolean = True
-        Public Property AllowColumnResizing As Boolean = True
     End Class
 
     Public Class GridOptionsFilter
@@ -73,13 +63,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Class GridViewAppearances
         Public ReadOnly Property FooterPanel As New AppearanceObject()
-        Public ReadOnly Property HeaderPanel As New AppearanceObject()
         Public ReadOnly Property Row As New AppearanceObject()
-        Public ReadOnly Property FocusedRow As New AppearanceObject()
-        Public ReadOnly Property SelectedRow As New AppearanceObject()
-        Public ReadOnly Property EvenRow As New AppearanceObject()
-        Public ReadOnly Property OddRow As New AppearanceObject()
-        Public ReadOnly Property GroupPanel As New AppearanceObject()
         Public ReadOnly Property ViewCaption As New AppearanceObject()
     End Class
 
@@ -114,7 +98,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Inherits EventArgs
         Public ReadOnly Property Point As Point
         Public ReadOnly Property HitInfo As GridHitInfo
-        Public Property Allow As Boolean = True
         Public Sub New(ByVal point As Point, ByVal hitInfo As GridHitInfo)
             Me.Point = point
             Me.HitInfo = hitInfo
@@ -213,9 +196,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public ReadOnly Property Appearance As New GridViewAppearances()
         Public Property DetailHeight As Integer = 350
         Public Property VertScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
-        Public Property HorzScrollVisibility As ScrollVisibility = ScrollVisibility.Auto
-        Public Property GroupPanelText As String = ""
-        Public Property RowHeight As Integer = -1
 
         Public Event RowCellStyle As RowCellStyleEventHandler
         Public Event CustomDrawCell As RowCellCustomDrawEventHandler
@@ -297,7 +277,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                           End Sub
             AddHandler m_dgv.ColumnWidthChanged, Sub(s As Object, e As DataGridViewColumnEventArgs) m_footer.Invalidate()
             AddHandler m_dgv.Scroll, Sub(s As Object, e As ScrollEventArgs) m_footer.Invalidate()
-            AddHandler m_dgv.HandleCreated, Sub(s As Object, e As EventArgs) SyncFocus()
+            AddHandler m_dgv.HandleCreated, Sub(s As Object, e As EventArgs)
+                                                If Columns.Count = 0 AndAlso DataSource IsNot Nothing Then Bind(DataSource, If(GridControl IsNot Nothing AndAlso GridControl.MainView Is Me, GridControl.DataMember, ""))
+                                                SyncFocus()
+                                            End Sub
             SyncColumns()
         End Sub
 
@@ -313,6 +296,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             m_dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
             m_footer.Visible = OptionsView.ShowFooter
             If Appearance.Row.Font IsNot Nothing Then m_dgv.DefaultCellStyle.Font = Appearance.Row.Font
+            If Not OptionsSelection.EnableAppearanceFocusedRow Then
+                ' The focused row is drawn like the others.
+                m_dgv.DefaultCellStyle.SelectionBackColor = m_dgv.DefaultCellStyle.BackColor
+                m_dgv.DefaultCellStyle.SelectionForeColor = m_dgv.DefaultCellStyle.ForeColor
+            End If
         End Sub
 
         ''' <summary>The type of values of a column: its unbound type or the property type of its field.</summary>
@@ -376,6 +364,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             m_syncing = False
             SyncFocus()
         End Sub
+
+        Friend Overrides Function IsShown() As Boolean
+            Return m_dgv IsNot Nothing AndAlso m_dgv.IsHandleCreated
+        End Function
 
         Friend Overrides Sub ColumnsChanged()
             m_columnsDirty = True
@@ -553,9 +545,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If m_syncing OrElse m_dgv.CurrentCell Is Nothing Then Return
             Dim row As Integer = m_dgv.CurrentCell.RowIndex
             If row <> m_focused Then
-                Dim prev As Integer = m_focused
                 m_focused = row
-                Src.FireFocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, row))
                 ShowDetail()
             End If
             m_dgv.InvalidateColumn(0)
@@ -581,10 +571,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Get
             Set(ByVal value As Integer)
                 If value = m_focused OrElse Not IsValidRowHandle(value) Then Return
-                Dim prev As Integer = m_focused
                 m_focused = value
                 SyncFocus()
-                Src.FireFocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, value))
                 ShowDetail()
             End Set
         End Property
@@ -621,10 +609,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If m_dgv IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < m_dgv.RowCount Then m_dgv.Rows(rowHandle).Selected = True
         End Sub
 
-        Public Sub UnselectRow(ByVal rowHandle As Integer)
-            If m_dgv IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < m_dgv.RowCount Then m_dgv.Rows(rowHandle).Selected = False
-        End Sub
-
         Public Sub ClearSelection()
             If m_dgv IsNot Nothing Then m_dgv.ClearSelection()
         End Sub
@@ -632,10 +616,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Sub SelectAll()
             If m_dgv IsNot Nothing Then m_dgv.SelectAll()
         End Sub
-
-        Public Function IsRowSelected(ByVal rowHandle As Integer) As Boolean
-            Return Array.IndexOf(GetSelectedRows(), rowHandle) >= 0
-        End Function
 
 #End Region
 

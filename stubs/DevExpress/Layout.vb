@@ -70,21 +70,16 @@ Namespace DevExpress.XtraLayout
 
     Public Class OptionsView
         Public Property UseDefaultDragAndDropRendering As Boolean = True
-        Public Property EnableIndentsInGroupsWithoutBorders As Boolean
-        Public Property DrawItemBorders As Boolean
-        Public Property HighlightFocusedItem As Boolean
     End Class
 
     Public Class OptionsCustomizationForm
         Public Property DesignTimeCustomizationFormPositionAndSize As Rectangle
-        Public Property ShowPropertyGrid As Boolean
     End Class
 
     Public Class LayoutAppearanceCollection
         Public ReadOnly Property DisabledLayoutItem As New AppearanceObject()
         Public ReadOnly Property DisabledLayoutGroupCaption As New AppearanceObject()
         Public ReadOnly Property Control As New AppearanceObject()
-        Public ReadOnly Property ControlDisabled As New AppearanceObject()
     End Class
 
     ''' <summary>An item of a layout: a position, a size and a caption.</summary>
@@ -116,7 +111,6 @@ Namespace DevExpress.XtraLayout
         Public Property TextAlignMode As TextAlignModeItem
         Public Property AllowHotTrack As Boolean = True
         Public Property AllowHide As Boolean = True
-        Public Property ShowInCustomizationForm As Boolean = True
         Public Property Image As Image
         Public Property ImageAlignment As ContentAlignment
         Public ReadOnly Property AppearanceItemCaption As New AppearanceObject()
@@ -351,7 +345,6 @@ Namespace DevExpress.XtraLayout
         Public Property ExpandButtonLocation As GroupElementLocation
         Public ReadOnly Property OptionsItemText As New OptionsItemText()
         Public ReadOnly Property AppearanceGroup As New AppearanceObject()
-        Public Property DefaultLayoutType As Integer
 
         Public Property Enabled As Boolean
             Get
@@ -427,18 +420,6 @@ Namespace DevExpress.XtraLayout
 
     Public Delegate Sub LayoutTabPageChangingEventHandler(ByVal sender As Object, ByVal e As LayoutTabPageChangingEventArgs)
 
-    Public Class LayoutTabPageChangedEventArgs
-        Inherits EventArgs
-        Public ReadOnly Property Page As LayoutGroup
-        Public ReadOnly Property PrevPage As LayoutGroup
-        Public Sub New(ByVal prevPage As LayoutGroup, ByVal page As LayoutGroup)
-            Me.PrevPage = prevPage
-            Me.Page = page
-        End Sub
-    End Class
-
-    Public Delegate Sub LayoutTabPageChangedEventHandler(ByVal sender As Object, ByVal e As LayoutTabPageChangedEventArgs)
-
     ''' <summary>Groups shown one at a time under a row of tabs.</summary>
     Public Class TabbedGroup
         Inherits BaseLayoutItem
@@ -463,7 +444,6 @@ Namespace DevExpress.XtraLayout
         End Function
 
         Public Event SelectedPageChanging As LayoutTabPageChangingEventHandler
-        Public Event SelectedPageChanged As LayoutTabPageChangedEventHandler
 
         Public Property SelectedTabPageIndex As Integer
             Get
@@ -480,7 +460,6 @@ Namespace DevExpress.XtraLayout
                 End If
                 m_selected = value
                 Refresh()
-                RaiseEvent SelectedPageChanged(Me, New LayoutTabPageChangedEventArgs(prev, e.Page))
             End Set
         End Property
 

@@ -37,11 +37,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property Name As String = ""
         Public Property AutoHeight As Boolean = True
         Public Property BorderStyle As BorderStyles
-        Public Property AllowFocused As Boolean = True
         Public ReadOnly Property Appearance As New AppearanceObject()
-        Public ReadOnly Property AppearanceDisabled As New AppearanceObject()
-        Public ReadOnly Property AppearanceReadOnly As New AppearanceObject()
-        Public ReadOnly Property AppearanceFocused As New AppearanceObject()
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel()
 
         Public Property [ReadOnly] As Boolean
@@ -196,8 +192,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
         End Property
 
-        Public Property ShowHeader As Boolean = True
-        Public Property ShowFooter As Boolean = True
     End Class
 
     Public Class RepositoryItemCheckEdit

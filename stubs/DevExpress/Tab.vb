@@ -23,14 +23,6 @@ Namespace DevExpress.XtraTab
             End Set
         End Property
 
-        Public Property PageEnabled As Boolean
-            Get
-                Return Enabled
-            End Get
-            Set(ByVal value As Boolean)
-                Enabled = value
-            End Set
-        End Property
     End Class
 
     Public Class XtraTabPageCollection
@@ -74,18 +66,6 @@ Namespace DevExpress.XtraTab
         End Sub
     End Class
 
-    Public Class TabPageChangedEventArgs
-        Inherits EventArgs
-        Public ReadOnly Property Page As XtraTabPage
-        Public ReadOnly Property PrevPage As XtraTabPage
-        Public Sub New(ByVal prevPage As XtraTabPage, ByVal page As XtraTabPage)
-            Me.PrevPage = prevPage
-            Me.Page = page
-        End Sub
-    End Class
-
-    Public Delegate Sub TabPageChangedEventHandler(ByVal sender As Object, ByVal e As TabPageChangedEventArgs)
-
     ''' <summary>Tabs over pages; only pages whose PageVisible is True show a tab.</summary>
     Public Class XtraTabControl
         Inherits TabControl
@@ -93,17 +73,13 @@ Namespace DevExpress.XtraTab
 
         Private ReadOnly m_pages As XtraTabPageCollection
         Private m_wanted As XtraTabPage
-        Private m_prev As XtraTabPage
         Private m_syncing As Boolean
 
         Public Sub New()
             m_pages = New XtraTabPageCollection(Me)
         End Sub
 
-        Public ReadOnly Property AppearancePage As New AppearanceObject()
         Public Property StyleController As Object
-
-        Public Event SelectedPageChanged As TabPageChangedEventHandler
 
         Public Shadows ReadOnly Property TabPages As XtraTabPageCollection
             Get
@@ -142,16 +118,12 @@ Namespace DevExpress.XtraTab
             If sel IsNot Nothing AndAlso MyBase.TabPages.Contains(sel) Then SelectedTab = sel
             ResumeLayout()
             m_syncing = False
-            m_prev = SelectedTabPage
         End Sub
 
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
             If m_syncing Then Return
             m_wanted = SelectedTabPage
-            Dim prev As XtraTabPage = m_prev
-            m_prev = SelectedTabPage
-            RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(prev, SelectedTabPage))
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

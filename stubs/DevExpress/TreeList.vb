@@ -103,12 +103,6 @@ Namespace DevExpress.XtraTreeList.Nodes
             End Get
         End Property
 
-        Public ReadOnly Property HasChildren As Boolean
-            Get
-                Return Nodes.Count > 0
-            End Get
-        End Property
-
         Private Function IndexOf(ByVal column As Object) As Integer
             If TypeOf column Is TreeListColumn Then Return DirectCast(column, TreeListColumn).AbsoluteIndex
             If TypeOf column Is Integer Then Return CInt(column)
@@ -148,17 +142,6 @@ Namespace DevExpress.XtraTreeList.Nodes
             TreeList = tree
         End Sub
 
-        Public ReadOnly Property FirstNode As TreeListNode
-            Get
-                Return If(Count > 0, Me(0), Nothing)
-            End Get
-        End Property
-
-        Public ReadOnly Property LastNode As TreeListNode
-            Get
-                Return If(Count > 0, Me(Count - 1), Nothing)
-            End Get
-        End Property
     End Class
 
 End Namespace
@@ -237,10 +220,10 @@ Namespace DevExpress.XtraTreeList
         Public Property StyleController As Object
 
         Public Event NodeCellStyle As GetCustomNodeCellStyleEventHandler
-        Public Event FocusedNodeChanged As EventHandler
 
         Public Sub ClearNodes()
             m_nodes.Clear()
+            m_focused = Nothing
             Rebuild()
         End Sub
 
@@ -264,19 +247,19 @@ Namespace DevExpress.XtraTreeList
             Return n
         End Function
 
-        Public Sub DeleteNode(ByVal node As TreeListNode)
-            If node.ParentNode Is Nothing Then m_nodes.Remove(node) Else node.ParentNode.Nodes.Remove(node)
-            Rebuild()
-        End Sub
+        Private m_focused As TreeListNode
 
+        ''' <summary>The node of the selected row.</summary>
         Public Property FocusedNode As TreeListNode
             Get
-                If SelectedItems.Count = 0 Then Return Nothing
-                Return DirectCast(SelectedItems(0).Tag, TreeListNode)
+                Return m_focused
             End Get
             Set(ByVal value As TreeListNode)
-                SelectedItems.Clear()
-                If value Is Nothing OrElse value.Item Is Nothing Then Return
+                m_focused = value
+                If value Is Nothing OrElse value.Item Is Nothing Then
+                    SelectedItems.Clear()
+                    Return
+                End If
                 value.Item.Selected = True
                 value.Item.Focused = True
                 value.Item.EnsureVisible()
@@ -285,7 +268,7 @@ Namespace DevExpress.XtraTreeList
 
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
-            RaiseEvent FocusedNodeChanged(Me, EventArgs.Empty)
+            If SelectedItems.Count > 0 Then m_focused = DirectCast(SelectedItems(0).Tag, TreeListNode)
         End Sub
 
         ''' <summary>Lays the columns and nodes out as list rows.</summary>
@@ -314,12 +297,11 @@ Namespace DevExpress.XtraTreeList
                 Dim it As New ListViewItem()
                 it.UseItemStyleForSubItems = False
                 it.Tag = n
-                it.IndentCount = n.Level
                 For i As Integer = 0 To shown.Count - 1
                     Dim text As String = n.GetDisplayText(shown(i))
                     Dim si As ListViewItem.ListViewSubItem
                     If i = 0 Then
-                        it.Text = text
+                        it.Text = New String(" "c, 4 * n.Level) & text
                         si = it.SubItems(0)
                     Else
                         si = it.SubItems.Add(text)

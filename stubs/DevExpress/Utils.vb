@@ -66,9 +66,6 @@ Namespace DevExpress.Utils
             Me.X = x
             Me.Y = y
         End Sub
-        Public Function ToPoint() As Point
-            Return New Point(CInt(X), CInt(Y))
-        End Function
     End Structure
 
     Public Class KeyShortcut
@@ -99,7 +96,6 @@ Namespace DevExpress.Utils
         Public Property Font As Font
         Public Property ForeColor As Color = Color.Empty
         Public Property BackColor As Color = Color.Empty
-        Public Property BackColor2 As Color = Color.Empty
         Public Property BorderColor As Color = Color.Empty
         Public Property Image As Image
         Public ReadOnly Property Options As New AppearanceOptions()
@@ -258,8 +254,6 @@ Namespace DevExpress.LookAndFeel
 
     Public Class UserLookAndFeel
         Public Property SkinName As String = ""
-        Public Property UseDefaultLookAndFeel As Boolean = True
-        Public Property UseWindowsXPTheme As Boolean
     End Class
 
     Public Class DefaultLookAndFeel

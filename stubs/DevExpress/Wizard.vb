@@ -18,18 +18,6 @@ Namespace DevExpress.XtraWizard
 
     Public Delegate Sub WizardCommandButtonClickEventHandler(ByVal sender As Object, ByVal e As WizardCommandButtonClickEventArgs)
 
-    Public Class WizardPageChangedEventArgs
-        Inherits EventArgs
-        Public ReadOnly Property PrevPage As BaseWizardPage
-        Public ReadOnly Property Page As BaseWizardPage
-        Public Sub New(ByVal prevPage As BaseWizardPage, ByVal page As BaseWizardPage)
-            Me.PrevPage = prevPage
-            Me.Page = page
-        End Sub
-    End Class
-
-    Public Delegate Sub WizardPageChangedEventHandler(ByVal sender As Object, ByVal e As WizardPageChangedEventArgs)
-
     ''' <summary>A page of a wizard. Visible says whether the wizard steps through it, not whether it is on screen.</summary>
     Public Class BaseWizardPage
         Inherits Panel
@@ -206,10 +194,7 @@ Namespace DevExpress.XtraWizard
         Public Property UseCancelButton As Boolean = True
 
         Public Event NextClick As WizardCommandButtonClickEventHandler
-        Public Event PrevClick As WizardCommandButtonClickEventHandler
         Public Event FinishClick As CancelEventHandler
-        Public Event CancelClick As CancelEventHandler
-        Public Event SelectedPageChanged As WizardPageChangedEventHandler
 
         Private Sub PlaceButtons()
             Dim y As Integer = (m_buttons.Height - 26) \ 2
@@ -232,24 +217,13 @@ Namespace DevExpress.XtraWizard
             End Get
             Set(ByVal value As BaseWizardPage)
                 If value Is m_selected Then Return
-                Dim prev As BaseWizardPage = m_selected
-                If prev IsNot Nothing Then prev.Display(False)
+                If m_selected IsNot Nothing Then m_selected.Display(False)
                 m_selected = value
                 If value IsNot Nothing Then
                     value.Display(True)
                     value.BringToFront()
                 End If
                 UpdateButtons()
-                RaiseEvent SelectedPageChanged(Me, New WizardPageChangedEventArgs(prev, value))
-            End Set
-        End Property
-
-        Public Property SelectedPageIndex As Integer
-            Get
-                Return m_pages.IndexOf(m_selected)
-            End Get
-            Set(ByVal value As Integer)
-                If value >= 0 AndAlso value < m_pages.Count Then SelectedPage = m_pages(value)
             End Set
         End Property
 
@@ -300,15 +274,11 @@ Namespace DevExpress.XtraWizard
 
         Private Sub GoBack()
             If m_selected Is Nothing Then Return
-            Dim e As New WizardCommandButtonClickEventArgs(m_selected)
-            RaiseEvent PrevClick(Me, e)
-            If Not e.Handled Then SetPreviousPage()
+            SetPreviousPage()
         End Sub
 
         Private Sub DoCancel()
-            Dim ce As New CancelEventArgs()
-            RaiseEvent CancelClick(Me, ce)
-            If Not ce.Cancel AndAlso FindForm() IsNot Nothing Then FindForm().Close()
+            If FindForm() IsNot Nothing Then FindForm().Close()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -6,9 +6,7 @@ Imports DevExpress.XtraPrinting.Drawing
 Namespace DevExpress.XtraReports.UI
 
     Public Enum XRColumnSortOrder
-        None
         Ascending
-        Descending
     End Enum
 
     Public Enum PageBreak
@@ -274,9 +272,9 @@ Namespace DevExpress.XtraReports.UI
             If PrintingSystem.Pages.Count = 0 Then CreateDocument()
         End Sub
 
-        Public Sub Print(Optional ByVal printerName As String = "")
+        Public Sub Print()
             EnsureDocument()
-            PrintingSystem.Print(printerName)
+            PrintingSystem.Print()
         End Sub
 
         Public Function PrintDialog() As DialogResult
@@ -302,23 +300,6 @@ Namespace DevExpress.XtraReports.UI
                 Return result
             End Using
         End Function
-
-        Private Function PreviewForm() As Form
-            EnsureDocument()
-            Dim f As New Form() With {.Text = "Print Preview", .Width = 1000, .Height = 800, .StartPosition = FormStartPosition.CenterScreen}
-            f.Controls.Add(New DevExpress.XtraPrinting.Control.PrintControl() With {.Dock = DockStyle.Fill, .PrintingSystem = PrintingSystem})
-            Return f
-        End Function
-
-        Public Sub ShowPreview()
-            PreviewForm().Show()
-        End Sub
-
-        Public Sub ShowPreviewDialog()
-            Using f As Form = PreviewForm()
-                f.ShowDialog()
-            End Using
-        End Sub
     End Class
 
 End Namespace

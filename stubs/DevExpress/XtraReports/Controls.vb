@@ -186,7 +186,6 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property FormattingRules As New List(Of FormattingRule)()
 
         Public Event BeforePrint As PrintEventHandler
-        Public Event AfterPrint As EventHandler
         Public Event Draw As DrawEventHandler
         Public Event PreviewClick As PreviewMouseEventHandler
         Public Event PrintOnPage As PrintOnPageEventHandler
@@ -198,12 +197,6 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property Controls As XRControlCollection
             Get
                 Return mControls
-            End Get
-        End Property
-
-        Public ReadOnly Property Parent As XRControl
-            Get
-                Return mParent
             End Get
         End Property
 
@@ -326,10 +319,6 @@ Namespace DevExpress.XtraReports.UI
             RaiseEvent BeforePrint(Me, e)
         End Sub
 
-        Friend Sub RaiseAfterPrint()
-            RaiseEvent AfterPrint(Me, EventArgs.Empty)
-        End Sub
-
         Friend Sub RaiseDraw()
             RaiseEvent Draw(Me, New DrawEventArgs())
         End Sub
@@ -369,10 +358,9 @@ Namespace DevExpress.XtraReports.UI
         End Sub
     End Class
 
-    ''' <summary>Binds a control property ("Text" or "Rtf") to a data member path, with an optional format string.</summary>
+    ''' <summary>Binds a control property ("Text" or "Rtf") to a data member path of the report's data, with an optional format string.</summary>
     Public Class XRBinding
         Public Property PropertyName As String
-        Public Property DataSource As Object
         Public Property DataMember As String
         Public Property FormatString As String
 
@@ -382,7 +370,6 @@ Namespace DevExpress.XtraReports.UI
 
         Public Sub New(ByVal propertyName As String, ByVal dataSource As Object, ByVal dataMember As String, ByVal formatString As String)
             Me.PropertyName = propertyName
-            Me.DataSource = dataSource
             Me.DataMember = dataMember
             Me.FormatString = formatString
         End Sub

@@ -162,8 +162,12 @@ Namespace DevExpress.XtraReports.UI
             If e.Cancel OrElse Not drb.Visible Then Return
             Dim ctx As DataContext = MakeContext(drb, If(drb.DataSource, report.DataSource), drb.DataMember, parent)
             If ctx.Rows.Count = 0 AndAlso Not drb.PrintOnEmptyDataSource Then Return
+            ' Without a DataMember the band has no list of its own: it prints once, on the master row.
+            If drb.DataMember = "" AndAlso ctx.Rows.Count = 0 Then
+                ctx.Rows.Add(parent.Current)
+                ctx.Member = parent.Member
+            End If
             Run(drb, ctx)
-            drb.RaiseAfterPrint()
         End Sub
 
 #End Region
@@ -210,13 +214,11 @@ Namespace DevExpress.XtraReports.UI
                 sorts.AddRange(gh.GroupFields)
             Next
             If detail IsNot Nothing Then sorts.AddRange(detail.SortFields)
-            sorts.RemoveAll(Function(f) f.SortOrder = XRColumnSortOrder.None)
             If sorts.Count > 0 AndAlso ctx.Rows.Count > 1 Then
                 Dim keyed = ctx.Rows.Select(Function(r, i) New With {.Row = r, .Pos = i, .Values = sorts.Select(Function(f) ValueOf(ctx, r, f.FieldName)).ToArray()}).ToList()
                 keyed.Sort(Function(a, b)
                                For k As Integer = 0 To sorts.Count - 1
                                    Dim c As Integer = ExpressionEvaluator.Compare(a.Values(k), b.Values(k))
-                                   If sorts(k).SortOrder = XRColumnSortOrder.Descending Then c = -c
                                    If c <> 0 Then Return c
                                Next
                                Return a.Pos.CompareTo(b.Pos)
@@ -433,7 +435,6 @@ Namespace DevExpress.XtraReports.UI
             If e.Cancel OrElse Not band.Visible Then Return Nothing
             Dim blk As New Block With {.Band = band, .Ctx = ctx}
             blk.Height = band.H + RenderChildren(band, ctx, 0, 0, blk)
-            band.RaiseAfterPrint()
             Return blk
         End Function
 
@@ -450,7 +451,6 @@ Namespace DevExpress.XtraReports.UI
                 Next
                 Dim h As Single = EmitControl(c, ctx, ox + c.X, oy + c.Y + shift, blk)
                 c.RaiseDraw()
-                c.RaiseAfterPrint()
                 If shift + h - c.H > 0.01F Then pushes.Add(New KeyValuePair(Of Single, Single)(c.Y + c.H, shift + h - c.H))
                 maxBottom = Math.Max(maxBottom, c.Y + shift + h)
             Next
@@ -508,14 +508,12 @@ Namespace DevExpress.XtraReports.UI
                             rowH = Math.Max(rowH, EmitControl(cell, ctx, cx, ty, blk))
                             cellItems.AddRange(blk.Items.Skip(start).Where(Function(it) it.Source Is cell))
                             cell.RaiseDraw()
-                            cell.RaiseAfterPrint()
                         End If
                         cx += cell.W
                     Next
                     For Each it As PageItem In cellItems
                         it.Bounds.Height = rowH
                     Next
-                    row.RaiseAfterPrint()
                     ty += rowH
                 Next
                 Return ty - y
