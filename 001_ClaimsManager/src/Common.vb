@@ -259,7 +259,7 @@ Public Class Common
     End Function
 
     Friend Shared Function usingOldICD9Codes(ByVal disdetails As DistributionDetails) As Boolean
-        Dim charge As FenneTor.ChargeAudit
+        Dim charge As FenneTor.ClientTransaction
         charge = disdetails.Charge
         If Not IsNothing(charge.CtrnDiagnosisPointers) And isUsingICD10 = False Then
             Return False

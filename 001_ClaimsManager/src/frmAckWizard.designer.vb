@@ -356,7 +356,7 @@ Partial Class frmAckWizard
         'colDiag4
         '
         Me.colDiag4.Caption = "Diag 4"
-        Me.colDiag4.FieldName = "DioagnosisCode4"
+        Me.colDiag4.FieldName = "DiagnosisCode4"
         Me.colDiag4.Name = "colDiag4"
         Me.colDiag4.Visible = True
         Me.colDiag4.VisibleIndex = 4

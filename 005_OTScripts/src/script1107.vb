@@ -27,6 +27,7 @@ Imports Migrator.Framework
         Database.AddColumn("TransactionCodes", "LookIdTPOS", DbType.Int32, ColumnProperty.Null)
 
         Database.AddColumn("EClaimInterchange", "UserIdCreated", DbType.Int32, ColumnProperty.Null)
+        Database.AddColumn("EClaimHeader", "DateCreated", DbType.DateTime, ColumnProperty.Null)
 
         Database.AddColumn("EClaimDetails", "DiagnosisCode5", DbType.String, 10, ColumnProperty.Null)
         Database.AddColumn("EClaimDetails", "DiagnosisCode6", DbType.String, 10, ColumnProperty.Null)
@@ -37,6 +38,8 @@ Imports Migrator.Framework
         Database.AddColumn("EClaimDetails", "DiagnosisCode11", DbType.String, 10, ColumnProperty.Null)
         Database.AddColumn("EClaimDetails", "DiagnosisCode12", DbType.String, 10, ColumnProperty.Null)
         Database.AddColumn("EClaimDetails", "CLIAReference", DbType.String, 50, ColumnProperty.Null)
+        Database.AddColumn("EClaimDetails", "ClaimAmount", DbType.Currency, ColumnProperty.Null)
+        Database.AddColumn("EClaimDetails", "ClaimDate", DbType.DateTime, ColumnProperty.Null)
 
         Database.AddColumn("EClaimServiceInfo", "DiagnosisCode5", DbType.String, 10, ColumnProperty.Null)
         Database.AddColumn("EClaimServiceInfo", "DiagnosisCode6", DbType.String, 10, ColumnProperty.Null)
@@ -173,6 +176,7 @@ Imports Migrator.Framework
         Database.RemoveColumn("TransactionCodes", "LookIdTPOS")
 
         Database.RemoveColumn("EClaimInterchange", "UserIdCreated")
+        Database.RemoveColumn("EClaimHeader", "DateCreated")
 
         Database.RemoveColumn("EClaimDetails", "DiagnosisCode5")
         Database.RemoveColumn("EClaimDetails", "DiagnosisCode6")
@@ -183,6 +187,8 @@ Imports Migrator.Framework
         Database.RemoveColumn("EClaimDetails", "DiagnosisCode11")
         Database.RemoveColumn("EClaimDetails", "DiagnosisCode12")
         Database.RemoveColumn("EClaimDetails", "CLIAReference")
+        Database.RemoveColumn("EClaimDetails", "ClaimAmount")
+        Database.RemoveColumn("EClaimDetails", "ClaimDate")
 
         Database.RemoveColumn("EClaimServiceInfo", "DiagnosisCode5")
         Database.RemoveColumn("EClaimServiceInfo", "DiagnosisCode6")

@@ -174,6 +174,7 @@ Namespace DevExpress.XtraBars
 
         Private m_value As Object
         Private m_box As ToolStripTextBox
+        Private m_setting As Boolean
 
         Public Property Edit As XtraEditors.Repository.RepositoryItem
 
@@ -185,7 +186,10 @@ Namespace DevExpress.XtraBars
             End Get
             Set(ByVal value As Object)
                 m_value = value
+                ' Mono raises TextChanged with an empty text first while the text is set from code.
+                m_setting = True
                 If m_box IsNot Nothing Then m_box.Text = If(value Is Nothing, "", value.ToString())
+                m_setting = False
                 RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
@@ -196,7 +200,7 @@ Namespace DevExpress.XtraBars
             m_box.Text = If(m_value Is Nothing, "", m_value.ToString())
             m_box.ToolTipText = Caption
             AddHandler m_box.TextChanged, Sub(s As Object, e As EventArgs)
-                                              If Object.Equals(If(m_value Is Nothing, "", m_value.ToString()), m_box.Text) Then Return
+                                              If m_setting OrElse Object.Equals(If(m_value Is Nothing, "", m_value.ToString()), m_box.Text) Then Return
                                               m_value = m_box.Text
                                               RaiseEvent EditValueChanged(Me, EventArgs.Empty)
                                           End Sub
@@ -426,6 +430,7 @@ Namespace DevExpress.XtraTabbedMdi
 
         Private m_parent As Form
         Private m_tabs As TabControl
+        Private m_removing As Boolean
         Private ReadOnly m_pages As New List(Of XtraMdiTabPage)
 
         Public Sub New()
@@ -462,8 +467,11 @@ Namespace DevExpress.XtraTabbedMdi
 
         Public Property SelectedPage As XtraMdiTabPage
             Get
-                If m_tabs Is Nothing OrElse m_tabs.SelectedTab Is Nothing Then Return Nothing
-                Return m_pages.Find(Function(p) p.Tab Is m_tabs.SelectedTab)
+                If m_tabs Is Nothing Then Return Nothing
+                Dim i As Integer = m_tabs.SelectedIndex
+                If i < 0 OrElse i >= m_tabs.TabPages.Count Then Return Nothing
+                Dim tp As TabPage = m_tabs.TabPages(i)
+                Return m_pages.Find(Function(p) p.Tab Is tp)
             End Get
             Set(ByVal value As XtraMdiTabPage)
                 If value Is Nothing OrElse m_tabs Is Nothing OrElse m_tabs.SelectedTab Is value.Tab Then Return
@@ -513,6 +521,7 @@ Namespace DevExpress.XtraTabbedMdi
 
         ''' <summary>Makes the form of the selected tab fill its page.</summary>
         Private Sub FitSelected()
+            If m_removing Then Return
             Dim page As XtraMdiTabPage = SelectedPage
             If page Is Nothing Then Return
             Dim r As Rectangle = m_tabs.DisplayRectangle
@@ -521,8 +530,20 @@ Namespace DevExpress.XtraTabbedMdi
 
         Private Sub RemoveChild(ByVal page As XtraMdiTabPage)
             If Not m_pages.Remove(page) Then Return
-            m_tabs.TabPages.Remove(page.Tab)
-            m_tabs.Visible = m_pages.Count > 0
+            m_removing = True
+            Try
+                ' Another tab is selected first: Mono's TabControl keeps a stale index when the selected page goes.
+                Dim i As Integer = m_tabs.TabPages.IndexOf(page.Tab)
+                If m_pages.Count = 0 Then
+                    m_tabs.Visible = False
+                ElseIf i = m_tabs.SelectedIndex Then
+                    m_tabs.SelectedIndex = If(i > 0, i - 1, 1)
+                End If
+                m_tabs.TabPages.Remove(page.Tab)
+            Finally
+                m_removing = False
+            End Try
+            FitSelected()
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -379,6 +379,12 @@ Namespace DevExpress.XtraEditors
             MyBase.OnKeyDown(e)
             If e.KeyCode = Keys.Delete Then EditValue = Nothing
         End Sub
+
+        ''' <summary>A date picked from the calendar counts even when it is the date the picker already held.</summary>
+        Protected Overrides Sub OnCloseUp(ByVal eventargs As EventArgs)
+            MyBase.OnCloseUp(eventargs)
+            If m_value Is Nothing Then EditValue = Value.Date
+        End Sub
     End Class
 
     ''' <summary>A drop-down list of Properties.Items.</summary>
@@ -482,7 +488,17 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             DropDownStyle = ComboBoxStyle.DropDownList
+            DrawMode = DrawMode.OwnerDrawFixed
             AddHandler m_props.Changed, AddressOf Fill
+        End Sub
+
+        ''' <summary>Draws the rows' display text, and NullText while nothing is chosen.</summary>
+        Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
+            e.DrawBackground()
+            Dim text As String = If(e.Index >= 0, Items(e.Index).ToString(), m_props.NullText)
+            Dim color As Color = If(e.Index >= 0, e.ForeColor, SystemColors.GrayText)
+            TextRenderer.DrawText(e.Graphics, text, e.Font, e.Bounds, color, TextFormatFlags.VerticalCenter Or TextFormatFlags.Left)
+            e.DrawFocusRectangle()
         End Sub
 
         Public ReadOnly Property Properties As RepositoryItemLookUpEdit
@@ -545,10 +561,6 @@ Namespace DevExpress.XtraEditors
             If Properties.IsLoading Then Return
             MyBase.OnSelectedIndexChanged(e)
             If Not m_filling AndAlso Not Properties.IsLoading Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
-            MyBase.OnPaint(e)
         End Sub
     End Class
 
@@ -744,10 +756,6 @@ Namespace DevExpress.XtraEditors
             Dim item As Object = Items(index)
             If String.IsNullOrEmpty(ValueMember) Then Return item
             Return MemberReader.GetValue(item, ValueMember)
-        End Function
-
-        Public Function GetItemText(ByVal index As Integer) As String
-            Return MyBase.GetItemText(Items(index))
         End Function
 
         ''' <summary>Binds the data source now, even before the control sits on a shown form.</summary>

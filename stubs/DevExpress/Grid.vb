@@ -123,7 +123,6 @@ Namespace DevExpress.XtraGrid
                 m_focusedView = value
                 If value Is Nothing Then Return
                 value.GridControl = Me
-                If Not ViewCollection.Contains(value) Then ViewCollection.Add(value)
                 value.Host.Dock = DockStyle.Fill
                 Controls.Add(value.Host)
                 value.Bind(m_dataSource, m_dataMember)
@@ -140,18 +139,8 @@ Namespace DevExpress.XtraGrid
             End Set
         End Property
 
-        Public ReadOnly Property DefaultView As BaseView
-            Get
-                Return m_mainView
-            End Get
-        End Property
-
         Friend Sub RaiseClickFromView()
             OnClick(EventArgs.Empty)
-        End Sub
-
-        Friend Sub RaiseDoubleClickFromView()
-            OnDoubleClick(EventArgs.Empty)
         End Sub
 
         Public Sub ForceInitialize()
@@ -205,7 +194,6 @@ Namespace DevExpress.XtraGrid.Columns
         Public ReadOnly Property Summary As New GridColumnSummaryItemCollection()
         Public Property SortOrder As ColumnSortOrder
         Public Property Fixed As FixedStyle
-        Public Property MinWidth As Integer
         Public Property ToolTip As String = ""
         Public Property Tag As Object
 
@@ -566,17 +554,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Event ShowingEditor As CancelEventHandler
         Public Event CellValueChanged As CellValueChangedEventHandler
         Public Event RowUpdated As RowObjectEventHandler
-        Public Event Click As EventHandler
-        Public Event DoubleClick As EventHandler
-
-        Friend Sub FireClick(ByVal sender As Object)
-            RaiseEvent Click(sender, EventArgs.Empty)
-        End Sub
-
-        Friend Sub FireDoubleClick(ByVal sender As Object)
-            RaiseEvent DoubleClick(sender, EventArgs.Empty)
-        End Sub
-
         Friend Function FireShowingEditor(ByVal sender As Object) As Boolean
             Dim e As New CancelEventArgs()
             RaiseEvent ShowingEditor(sender, e)
@@ -686,11 +663,6 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Public Function GetFocusedRow() As Object
             Return GetRow(FocusedRowHandle)
-        End Function
-
-        Public Function GetDataRow(ByVal rowHandle As Integer) As DataRow
-            Dim drv As DataRowView = TryCast(GetRow(rowHandle), DataRowView)
-            Return If(drv Is Nothing, Nothing, drv.Row)
         End Function
 
         ''' <summary>The value of a field for a data source row; unbound columns ask CustomUnboundColumnData.</summary>

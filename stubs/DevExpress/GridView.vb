@@ -34,8 +34,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property ShowIndicator As Boolean = True
         Public Property ShowFilterPanelMode As ShowFilterPanelMode
         Public Property ColumnAutoWidth As Boolean = True
-        Public Property ShowHorzLines As Boolean = True
-        Public Property ShowVertLines As Boolean = True
     End Class
 
     Public Class GridOptionsDetail
@@ -268,13 +266,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler m_dgv.Enter, Sub(s As Object, e As EventArgs) If GridControl IsNot Nothing Then GridControl.FocusedView = Me
             AddHandler m_dgv.Click, Sub(s As Object, e As EventArgs)
                                         If GridControl IsNot Nothing Then GridControl.FocusedView = Me
-                                        Src.FireClick(Me)
                                         If GridControl IsNot Nothing Then GridControl.RaiseClickFromView()
                                     End Sub
-            AddHandler m_dgv.DoubleClick, Sub(s As Object, e As EventArgs)
-                                              Src.FireDoubleClick(Me)
-                                              If GridControl IsNot Nothing Then GridControl.RaiseDoubleClickFromView()
-                                          End Sub
             AddHandler m_dgv.ColumnWidthChanged, Sub(s As Object, e As DataGridViewColumnEventArgs) m_footer.Invalidate()
             AddHandler m_dgv.Scroll, Sub(s As Object, e As ScrollEventArgs) m_footer.Invalidate()
             AddHandler m_dgv.HandleCreated, Sub(s As Object, e As EventArgs)
@@ -609,10 +602,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If m_dgv IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < m_dgv.RowCount Then m_dgv.Rows(rowHandle).Selected = True
         End Sub
 
-        Public Sub ClearSelection()
-            If m_dgv IsNot Nothing Then m_dgv.ClearSelection()
-        End Sub
-
         Public Sub SelectAll()
             If m_dgv IsNot Nothing Then m_dgv.SelectAll()
         End Sub
@@ -752,6 +741,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             m_detailCaption.Text = " " & caption
             m_detailView.Bind(detailList, "")
+            ' The detail takes at most half of the grid, so the master rows stay in view.
+            m_detailPanel.Height = Math.Min(Math.Max(120, Math.Min(DetailHeight, 250)), m_host.Height \ 2)
             m_detailPanel.Visible = True
             m_splitter.Visible = True
         End Sub

@@ -28,7 +28,6 @@ Namespace DevExpress.XtraTreeList.Columns
         Public Property Visible As Boolean
         Public Property VisibleIndex As Integer = -1
         Public Property Fixed As FixedStyle
-        Public Property MinWidth As Integer
         Public ReadOnly Property OptionsColumn As New TreeListOptionsColumn()
         Public ReadOnly Property AppearanceCell As New AppearanceObject()
         Public ReadOnly Property AppearanceHeader As New AppearanceObject()
@@ -152,8 +151,6 @@ Namespace DevExpress.XtraTreeList
         Public Property ShowIndicator As Boolean = True
         Public Property ShowRoot As Boolean = True
         Public Property ShowColumns As Boolean = True
-        Public Property ShowHorzLines As Boolean = True
-        Public Property ShowVertLines As Boolean = True
     End Class
 
     Public Class TreeListOptionsBehavior

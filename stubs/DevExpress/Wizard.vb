@@ -92,7 +92,6 @@ Namespace DevExpress.XtraWizard
             End Set
         End Property
 
-        Public Property ProceedText As String = ""
     End Class
 
     ''' <summary>The last page; shows FinishText at its top.</summary>
@@ -116,7 +115,6 @@ Namespace DevExpress.XtraWizard
             End Set
         End Property
 
-        Public Property ProceedText As String = ""
     End Class
 
     Public Class WizardPageCollection

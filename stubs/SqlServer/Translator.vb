@@ -252,6 +252,7 @@ Friend Class Translator
         InferSelects(t)
         Concat(t)
         TopToLimit(t)
+        UnionParens(t)
         If t.Count > 1 AndAlso t(0).IsWord("insert") AndAlso Not t(1).IsWord("into") Then t.Insert(1, New Tok(TK.Word, "INTO"))
         If t.Count > 1 AndAlso t(0).IsWord("delete") AndAlso Not t(1).IsWord("from") Then t.Insert(1, New Tok(TK.Word, "FROM"))
         NestedJoins(t)
@@ -335,17 +336,16 @@ Friend Class Translator
         End If
         For i = 0 To t.Count - 1
             If t(i).Kind <> TK.Str Then Continue For
-            Dim other As Tok = Nothing
-            If i >= 2 AndAlso t(i - 1).Kind = TK.Op AndAlso cmp.Contains(t(i - 1).Text) Then other = t(i - 2)
-            If other Is Nothing AndAlso i + 2 < t.Count AndAlso t(i + 1).Kind = TK.Op AndAlso cmp.Contains(t(i + 1).Text) Then
-                Dim j = i + 2
-                While j + 2 < t.Count AndAlso t(j + 1).IsOp(".") : j += 2 : End While
-                other = t(j)
+            Dim ty As SqlType = Nothing
+            If i >= 2 AndAlso t(i - 1).Kind = TK.Op AndAlso cmp.Contains(t(i - 1).Text) Then
+                ty = OperandType(t, i - 2, -1)
+            ElseIf i + 2 < t.Count AndAlso t(i + 1).Kind = TK.Op AndAlso cmp.Contains(t(i + 1).Text) Then
+                ty = OperandType(t, i + 2, 1)
+            ElseIf i >= 2 AndAlso t(i - 1).IsWord("between") Then
+                ty = OperandType(t, i - 2, -1)
+            ElseIf i >= 4 AndAlso t(i - 1).IsWord("and") AndAlso t(i - 3).IsWord("between") Then
+                ty = OperandType(t, i - 4, -1)
             End If
-            If other Is Nothing AndAlso i >= 2 AndAlso t(i - 1).IsWord("between") Then other = t(i - 2)
-            If other Is Nothing AndAlso i >= 4 AndAlso t(i - 1).IsWord("and") AndAlso t(i - 3).IsWord("between") Then other = t(i - 4)
-            If other Is Nothing Then Continue For
-            Dim ty = NameType(other)
             If ty Is Nothing OrElse ty.Name <> "datetime" Then Continue For
             Try
                 t(i) = New Tok(TK.Str, SqlSession.ParseDate(t(i).Text).ToString(SqlSession.DateFormat, CultureInfo.InvariantCulture))
@@ -353,6 +353,26 @@ Friend Class Translator
             End Try
         Next
     End Sub
+
+    ''' <summary>Type of the operand ending (dirn -1) or starting (dirn 1) at index at: a variable, a (qualified) name, or either in parentheses.</summary>
+    Private Function OperandType(t As List(Of Tok), at As Integer, dirn As Integer) As SqlType
+        If dirn > 0 AndAlso t(at).IsOp("(") Then Return ExprType(t.GetRange(at, CloseParen(t, at) - at + 1))
+        If dirn > 0 Then
+            While at + 2 < t.Count AndAlso t(at + 1).IsOp(".") : at += 2 : End While
+        ElseIf t(at).IsOp(")") Then
+            Dim d = 0, o = at
+            Do
+                If t(o).IsOp(")") Then d += 1
+                If t(o).IsOp("(") Then d -= 1
+                If d = 0 OrElse o = 0 Then Exit Do
+                o -= 1
+            Loop
+            ' a function's result is not its argument's type
+            If o > 0 AndAlso t(o - 1).Kind = TK.Word AndAlso Not t(o - 1).IsWord("where", "and", "or", "not", "on", "having", "when", "then", "else", "select") Then Return Nothing
+            Return ExprType(t.GetRange(o, at - o + 1))
+        End If
+        Return NameType(t(at))
+    End Function
 
     ''' <summary>Maps T-SQL built-ins and system variables onto SQLite or the registered tsql() function.</summary>
     Private Sub Functions(t As List(Of Tok))
@@ -475,6 +495,15 @@ Friend Class Translator
             Dim ins As New List(Of Tok) From {New Tok(TK.Word, "LIMIT")}
             ins.AddRange(lim)
             t.InsertRange(j, ins)
+        Next
+    End Sub
+
+    ''' <summary>UNION (SELECT ..) becomes UNION SELECT * FROM (SELECT ..), as SQLite takes no parenthesised member.</summary>
+    Private Sub UnionParens(t As List(Of Tok))
+        For i = t.Count - 2 To 1 Step -1
+            If Not (t(i).IsOp("(") AndAlso t(i + 1).IsWord("select") AndAlso t(i - 1).IsWord("union", "all", "except", "intersect")) Then Continue For
+            If t(i - 1).IsWord("all") AndAlso Not (i >= 2 AndAlso t(i - 2).IsWord("union")) Then Continue For
+            t.InsertRange(i, Lex("SELECT * FROM"))
         Next
     End Sub
 

@@ -47,11 +47,16 @@ Public Class ReportTests
 
     <Fact>
     Public Sub ManagedCareByClientListsActiveContracts()
-        Dim ds As DataSet = Run(New ManagedCareDetailByClient, "ManagedCareDetailByClient")
+        Dim rpt As New ManagedCareDetailByClient
+        Dim ds As DataSet = Run(rpt, "ManagedCareDetailByClient")
         Dim table As DataTable = ds.Tables("ManagedCareDetail")
         Assert.Equal(1, table.Rows.Count)
         Assert.Equal("Carter, Cathy", table.Rows(0)("ClntName"))
         Assert.Equal(18.0, CDbl(table.Rows(0)("CareVisitsRemaining")))
+        ' The sub-report lists the visits used under each contract.
+        rpt.CreateDocument()
+        Dim usage As ManagedCareUsageDS = CType(rpt.ManagedCareDetailSubReport.ReportSource.DataSource, ManagedCareUsageDS)
+        Assert.Equal({#3/2/2026#, #3/9/2026#}, usage.CareUsage.Rows.Cast(Of DataRow).Select(Function(r) CDate(r("CtrnDate"))).OrderBy(Function(d) d).ToArray())
     End Sub
 
     <Fact>
