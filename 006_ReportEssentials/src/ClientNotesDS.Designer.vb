@@ -291,7 +291,7 @@ End Class
 Namespace ClientNotesDSTableAdapters
     
     '''<summary>
-    '''Represents the connection and commands used to retrieve and save data.
+    '''The adapter type the designers name; Report.GetReportData loads the rows.
     '''</summary>
     <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
      Global.System.ComponentModel.ToolboxItem(true)>  _

@@ -25,18 +25,26 @@ Partial Public Class MonthlyTransactionDetailByClientReport
     End Sub
 
     Public Overrides Sub GenerateParentSQL()
-        Dim detail As New TransactionDetailByProviderReport
-        detail.DateFrom = DateFrom
-        detail.DateTo = DateTo
-        detail.ExcludeBilledCharges = ExcludeBilledCharges
-        detail.SelectedClients = SelectedClients
-        detail.ColClientID = ColClientID
-        detail.SelectedProviders = SelectedProviders
-        detail.ColProviderID = ColProviderID
-        detail.SelectedActions = SelectedActions
-        detail.ColActionsID = ColActionsID
-        detail.GenerateParentSQL()
-        ParentSQLStatement = detail.ParentSQLStatement
+        ParentSQLStatement = DetailSQL(Me)
     End Sub
+
+    ''' <summary>
+    ''' The transaction detail report's query for the report's dates and choices; the provider
+    ''' version reads it too.
+    ''' </summary>
+    Friend Shared Function DetailSQL(ByVal rpt As Report) As String
+        Dim detail As New TransactionDetailByProviderReport
+        detail.DateFrom = rpt.DateFrom
+        detail.DateTo = rpt.DateTo
+        detail.ExcludeBilledCharges = rpt.ExcludeBilledCharges
+        detail.SelectedClients = rpt.SelectedClients
+        detail.ColClientID = rpt.ColClientID
+        detail.SelectedProviders = rpt.SelectedProviders
+        detail.ColProviderID = rpt.ColProviderID
+        detail.SelectedActions = rpt.SelectedActions
+        detail.ColActionsID = rpt.ColActionsID
+        detail.GenerateParentSQL()
+        Return detail.ParentSQLStatement
+    End Function
 
 End Class

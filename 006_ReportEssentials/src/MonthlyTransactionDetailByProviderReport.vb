@@ -25,18 +25,7 @@ Partial Public Class MonthlyTransactionDetailByProviderReport
     End Sub
 
     Public Overrides Sub GenerateParentSQL()
-        Dim detail As New TransactionDetailByProviderReport
-        detail.DateFrom = DateFrom
-        detail.DateTo = DateTo
-        detail.ExcludeBilledCharges = ExcludeBilledCharges
-        detail.SelectedClients = SelectedClients
-        detail.ColClientID = ColClientID
-        detail.SelectedProviders = SelectedProviders
-        detail.ColProviderID = ColProviderID
-        detail.SelectedActions = SelectedActions
-        detail.ColActionsID = ColActionsID
-        detail.GenerateParentSQL()
-        ParentSQLStatement = detail.ParentSQLStatement
+        ParentSQLStatement = MonthlyTransactionDetailByClientReport.DetailSQL(Me)
     End Sub
 
 End Class

@@ -22,7 +22,6 @@ Partial Class frmMDIMain
         Me.mnuMain = New System.Windows.Forms.MenuStrip
         Me.mnuFile = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuConnection = New System.Windows.Forms.ToolStripMenuItem
-        Me.mnuExit = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuHelp = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuAbout = New System.Windows.Forms.ToolStripMenuItem
         Me.tvReports = New System.Windows.Forms.TreeView
@@ -40,7 +39,7 @@ Partial Class frmMDIMain
         '
         'mnuFile
         '
-        Me.mnuFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuConnection, Me.mnuExit})
+        Me.mnuFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuConnection})
         Me.mnuFile.Name = "mnuFile"
         Me.mnuFile.Text = "&File"
         '
@@ -48,11 +47,6 @@ Partial Class frmMDIMain
         '
         Me.mnuConnection.Name = "mnuConnection"
         Me.mnuConnection.Text = "&Database Connection..."
-        '
-        'mnuExit
-        '
-        Me.mnuExit.Name = "mnuExit"
-        Me.mnuExit.Text = "E&xit"
         '
         'mnuHelp
         '
@@ -104,7 +98,6 @@ Partial Class frmMDIMain
     Friend WithEvents mnuMain As System.Windows.Forms.MenuStrip
     Friend WithEvents mnuFile As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuConnection As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents mnuExit As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuHelp As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuAbout As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents tvReports As System.Windows.Forms.TreeView

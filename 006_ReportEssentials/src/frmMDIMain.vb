@@ -39,12 +39,6 @@ Public Class frmMDIMain
         If e.Node.Tag IsNot Nothing Then RunReport(CType(e.Node.Tag, OTTreeDS.RE_ReportsRow))
     End Sub
 
-    Private Sub tvReports_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles tvReports.KeyDown
-        If e.KeyCode = Keys.Enter AndAlso tvReports.SelectedNode IsNot Nothing AndAlso tvReports.SelectedNode.Tag IsNot Nothing Then
-            RunReport(CType(tvReports.SelectedNode.Tag, OTTreeDS.RE_ReportsRow))
-        End If
-    End Sub
-
     ''' <summary>
     ''' Creates the entry's report class, lets the user choose its filter, fetches its data and
     ''' previews it.
@@ -102,10 +96,6 @@ Public Class frmMDIMain
         Using frm As New frmAbout
             frm.ShowDialog(Me)
         End Using
-    End Sub
-
-    Private Sub mnuExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuExit.Click
-        Me.Close()
     End Sub
 
 End Class

@@ -160,8 +160,8 @@ Public Class ReportTests
         Dim results As New List(Of Object)
         AddHandler rpt.lblReportTotalAmtPd.SummaryGetResult, Sub(s, e) results.Add(e.Result)
         rpt.CreateDocument()
-        Assert.NotEmpty(results)
-        Assert.NotNull(results.Last())
+        ' Paid 60 + 0 + 100, less no write-offs.
+        Assert.Equal(160D, CDec(results.Last()))
     End Sub
 
     <Fact>
@@ -172,7 +172,8 @@ Public Class ReportTests
         Dim results As New List(Of Object)
         AddHandler rpt.lblProvTotalPaid.SummaryGetResult, Sub(s, e) results.Add(e.Result)
         rpt.CreateDocument()
-        Assert.NotEmpty(results)
+        ' Adams is paid 60 on two charges, Baker 100 on one.
+        Assert.Equal({60D, 100D}, results.Select(Function(r) CDec(r)).Distinct().ToArray())
     End Sub
 
     <Fact>
