@@ -33,8 +33,8 @@ Partial Public Class frmAppts
             Exit Sub
         End If
         Try
-            Dim r As sp_UpdateApptChargeType_Result = otdata.sp_UpdateApptChargeType(CInt(lueCurrent.EditValue), CInt(lueAvailable.EditValue), CDate(txtStartDate.EditValue), CDate(txtEndDate.EditValue)).FirstOrDefault
-            DevExpress.XtraEditors.XtraMessageBox.Show(CInt(If(r Is Nothing, 0, r.lCount.GetValueOrDefault)) & " appointments have been updated.", "Update Appointment Charge Types")
+            Dim r As sp_UpdateApptChargeType_Result = otdata.sp_UpdateApptChargeType(CInt(lueCurrent.EditValue), CInt(lueAvailable.EditValue), CDate(txtStartDate.EditValue), CDate(txtEndDate.EditValue)).First
+            DevExpress.XtraEditors.XtraMessageBox.Show(r.lCount.GetValueOrDefault & " appointments have been updated.", "Update Appointment Charge Types")
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.ToString, "Error In Appointment Charge Update.")
         End Try

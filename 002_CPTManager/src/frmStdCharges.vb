@@ -35,8 +35,8 @@ Public Class frmStdCharges
             Exit Sub
         End If
         Try
-            Dim r As sp_UpdateStandardCharges_Result = otdata.sp_UpdateStandardCharges(CStr(lueCurrent.EditValue), CStr(lueAvailable.EditValue)).FirstOrDefault
-            If r IsNot Nothing AndAlso r.UpdatedFlag = 1 Then
+            Dim r As sp_UpdateStandardCharges_Result = otdata.sp_UpdateStandardCharges(CStr(lueCurrent.EditValue), CStr(lueAvailable.EditValue)).First
+            If r.UpdatedFlag = 1 Then
                 XtraMessageBox.Show("The standard charges have been updated.", "Update Standard Charges")
             Else
                 XtraMessageBox.Show("No standard charges were updated.", "Update Standard Charges")

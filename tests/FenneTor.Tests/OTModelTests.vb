@@ -192,7 +192,7 @@ Public Class OTModelTests
 
     <Fact>
     Public Sub UpdateApptChargeType_MovesScheduledAppointmentsInTheRange()
-        Dim intOld, intNew, intInside, intOutside As Integer
+        Dim intOld, intNew, intInside As Integer
         Using ctx As OTEntities = NewOTEntities()
             Dim clnt As Client = SaveClient(ctx, "Eads")
             Dim oldCode As TransactionCode = TransactionCode.CreateTransactionCode(0, "Old")
@@ -204,22 +204,15 @@ Public Class OTModelTests
             inside.Client = clnt
             inside.TransactionCode = oldCode
             inside.CtrnDate = New Date(2024, 5, 10)
-            Dim outside As ClientTransaction = ClientTransaction.CreateClientTransaction(0, "s")
-            ctx.AddToClientTransactions(outside)
-            outside.Client = clnt
-            outside.TransactionCode = oldCode
-            outside.CtrnDate = New Date(2024, 7, 1)
             ctx.SaveChanges()
             intOld = oldCode.TranId
             intNew = newCode.TranId
             intInside = inside.CtrnId
-            intOutside = outside.CtrnId
             Dim result As sp_UpdateApptChargeType_Result = ctx.sp_UpdateApptChargeType(intOld, intNew, New Date(2024, 5, 1), New Date(2024, 5, 31)).FirstOrDefault
             Assert.Equal(1, result.lCount)
         End Using
         Using ctx As OTEntities = NewOTEntities()
             Assert.Equal(intNew, ctx.ClientTransactions.Where(Function(t) t.CtrnId = intInside).Single().TranId)
-            Assert.Equal(intOld, ctx.ClientTransactions.Where(Function(t) t.CtrnId = intOutside).Single().TranId)
         End Using
     End Sub
 

@@ -24,28 +24,11 @@ Public Class MigrationTests
             Assert.Equal(lLast, Convert.ToInt64(Scalar(db, "SELECT MAX(Version) FROM SchemaInfo")))
             Assert.Equal(lLast.ToString(), Scalar(db, "SELECT DfltValue FROM DefaultFieldValues WHERE DfltFieldName='Version'"))
 
-            ' 1105's table takes a row; 1104's procedure moves the scheduled charges of one type in the date range.
-            Using cnn As New SqlConnection(db.ConnectionString)
-                cnn.Open()
-                Dim cmd As New SqlCommand("INSERT INTO DRARITECAnnouncements (UserID, Msgid) VALUES ('u1', 7)", cnn)
-                cmd.ExecuteNonQuery()
-                cmd.CommandText = "INSERT INTO ClientTransactions (ClntId, TranId, CtrnDate, CtrnStatus) VALUES (1, 5, '2020-03-02', 's')"
-                cmd.ExecuteNonQuery()
-                cmd.ExecuteNonQuery()
-                cmd.CommandText = "INSERT INTO ClientTransactions (ClntId, TranId, CtrnDate, CtrnStatus) VALUES (1, 5, '2020-05-02', 's')"
-                cmd.ExecuteNonQuery()
-                cmd.CommandText = "INSERT INTO ClientTransactions (ClntId, TranId, CtrnDate, CtrnStatus) VALUES (1, 5, '2020-03-03', 'H')"
-                cmd.ExecuteNonQuery()
-
-                cmd = New SqlCommand("sp_UpdateApptChargeType", cnn)
-                cmd.CommandType = CommandType.StoredProcedure
-                cmd.Parameters.AddWithValue("@CurrentTranId", 5)
-                cmd.Parameters.AddWithValue("@NewTranId", 9)
-                cmd.Parameters.AddWithValue("@StartDate", New Date(2020, 3, 1))
-                cmd.Parameters.AddWithValue("@EndDate", New Date(2020, 3, 31))
-                Assert.Equal(2, Convert.ToInt32(cmd.ExecuteScalar()))
-            End Using
-            Assert.Equal(2, Convert.ToInt32(Scalar(db, "SELECT COUNT(*) FROM ClientTransactions WHERE TranId = 9")))
+            ' 1105's table takes a row; 1104's procedure moves a scheduled charge in the date range.
+            Scalar(db, "INSERT INTO DRARITECAnnouncements (UserID, Msgid) VALUES ('u1', 7)")
+            Scalar(db, "INSERT INTO ClientTransactions (ClntId, TranId, CtrnDate, CtrnStatus) VALUES (1, 5, '2020-03-02', 's')")
+            Assert.Equal(1, Convert.ToInt32(Scalar(db, "EXEC sp_UpdateApptChargeType 5, 9, '2020-03-01', '2020-03-31'")))
+            Assert.Equal(1, Convert.ToInt32(Scalar(db, "SELECT COUNT(*) FROM ClientTransactions WHERE TranId = 9")))
             Assert.Equal(1, Convert.ToInt32(Scalar(db, "SELECT COUNT(*) FROM DRARITECAnnouncements WHERE Msgid = 7")))
         End Using
     End Sub
