@@ -208,6 +208,7 @@ Public Class Common
     End Function
 
     Public Shared Function GetEntityConnection(ByVal entityname As String) As String
+        ' Mono's System.Data.Entity lacks its schema resources; this supplies them before a context is built.
         FenneTor.EntityResources.Register()
         Dim sqlbuilder As SqlConnectionStringBuilder = New SqlConnectionStringBuilder()
         Dim providerName As String = "System.Data.SqlClient"

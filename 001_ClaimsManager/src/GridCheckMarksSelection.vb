@@ -13,9 +13,6 @@ Public Class GridCheckMarksSelection
     Private _column As GridColumn
     Private _selection As New ArrayList
 
-    Public Sub New()
-    End Sub
-
     Public Property View() As GridView
         Get
             Return _view

@@ -137,7 +137,7 @@ Partial Public Class frmRemits
         If Selectdata IsNot Nothing Then
             ' ReasonCodes counts as a rule id only when it is numeric. Otherwise ruleid stays 0
             ' and the mismatch message is shown.
-            Dim sError = (From x In Selectdata Where x.ChargeId = CStr(strClientID) Select x.ReasonCodes).FirstOrDefault
+            Dim sError = (From x In Selectdata Where x.ChargeId = strClientID Select x.ReasonCodes).FirstOrDefault
             If sError IsNot Nothing Then
                 If IsNumeric(sError) Then
                     ruleid = CLng(sError)

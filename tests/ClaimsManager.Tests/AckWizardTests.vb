@@ -20,8 +20,7 @@ Public Class AckWizardTests
     ''' </summary>
     Private Function Produce837(ByRef transaction As List(Of String)) As String
         Dim rows As ClaimRows = fx.AddClaim("1234567893")
-        Dim ot As New FenneTor.OTEntities(Common.GetOTEntityConnection)
-        Dim processor As New ClaimsProcessor With {.DistributionList = (From d In ot.Distributions.OfType(Of FenneTor.InsuranceDistribution)() Where d.CCDiId = rows.CCDiId).ToList}
+        Dim processor As New ClaimsProcessor With {.DistributionList = ClaimRows.Distributions(rows.CCDiId)}
         Dim eclaim As EClaim = CType(processor.ProcessBy(New ElectronicFiling), EClaim)
         eclaim.FilePath = Path.Combine(fx.ClaimFolder, Guid.NewGuid().ToString("N") & ".837")
         eclaim.Print()

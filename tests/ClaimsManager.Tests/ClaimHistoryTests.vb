@@ -17,7 +17,7 @@ Public Class ClaimHistoryTests
         Dim electronic As ClaimRows = fx.AddClaim("1234567893")
         Dim paper As PaperRows = PaperRows.Insert(fx.Db.ConnectionString, "Paige", "Blue Paper Health", 107, 75D)
         Dim processor As New ClaimsProcessor
-        processor.DistributionList = PaperRows.Distributions(electronic.CCDiId, paper.CCDiId)
+        processor.DistributionList = ClaimRows.Distributions(electronic.CCDiId, paper.CCDiId)
         eclaim = processor.ProcessBy(New ElectronicFiling With {.ClaimFreqTypeCode = ClaimFreqTypeCode.Original})
         eclaim.FilePath = Common.GetEClaimFilePath()
         eclaim.Print()

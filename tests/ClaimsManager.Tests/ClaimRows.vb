@@ -44,7 +44,7 @@ Public Class ClaimRows
     ''' <summary>
     ''' Runs an insert with @p0, @p1 ... and returns the new identity (0 for a table without one).
     ''' </summary>
-    Private Shared Function Exec(ByVal conn As SqlConnection, ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+    Friend Shared Function Exec(ByVal conn As SqlConnection, ByVal sql As String, ByVal ParamArray values() As Object) As Integer
         Using cmd As New SqlCommand(sql & "; SELECT SCOPE_IDENTITY()", conn)
             For i As Integer = 0 To values.Length - 1
                 cmd.Parameters.AddWithValue("@p" & i, values(i))
@@ -53,5 +53,12 @@ Public Class ClaimRows
             If id Is Nothing OrElse IsDBNull(id) Then Return 0
             Return CInt(id)
         End Using
+    End Function
+
+    ''' <summary>The charges' insurance distributions, as frmSearch hands them to ClaimsProcessor.</summary>
+    Public Shared Function Distributions(ByVal ParamArray ids() As Integer) As List(Of FenneTor.InsuranceDistribution)
+        Dim otdata As New FenneTor.OTEntities(ClaimsManager.Common.GetOTEntityConnection)
+        Dim idList As List(Of Integer) = ids.ToList
+        Return (From d In otdata.Distributions.OfType(Of FenneTor.InsuranceDistribution)() Where idList.Contains(d.CCDiId) Order By d.CCDiId).ToList
     End Function
 End Class

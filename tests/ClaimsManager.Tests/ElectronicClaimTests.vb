@@ -11,11 +11,6 @@ Public Class ElectronicClaimTests
         fx = fixture
     End Sub
 
-    Private Shared Function Distributions(ByVal rows As ClaimRows) As List(Of FenneTor.InsuranceDistribution)
-        Dim ot As New FenneTor.OTEntities(Common.GetOTEntityConnection)
-        Return (From d In ot.Distributions.OfType(Of FenneTor.InsuranceDistribution)() Where d.CCDiId = rows.CCDiId).ToList
-    End Function
-
     ''' <summary>
     ''' Show Charges, tick the charge, Produce Claims: the 837 holds the envelopes, loops and values
     ''' of the charge, and the results dialog shows the count and the file.
@@ -80,7 +75,7 @@ Public Class ElectronicClaimTests
     <Fact>
     Public Sub ProduceClaims_ProviderWithoutNpi_ShowsTheNpiWarning()
         Dim rows As ClaimRows = fx.AddClaim(Nothing)
-        Dim processor As New ClaimsProcessor With {.DistributionList = Distributions(rows)}
+        Dim processor As New ClaimsProcessor With {.DistributionList = ClaimRows.Distributions(rows.CCDiId)}
         Dim eclaim As EClaim = Nothing
         Dim captions As List(Of String) = CloseMessages(Sub() eclaim = CType(processor.ProcessBy(New ElectronicFiling), EClaim))
         Assert.Contains("Missing NPI", captions)
@@ -96,7 +91,7 @@ Public Class ElectronicClaimTests
     <Fact>
     Public Sub MarkAsFiled_SetsTheFiledDateAndStatus()
         Dim rows As ClaimRows = fx.AddClaim("1234567893")
-        Dim processor As New ClaimsProcessor With {.DistributionList = Distributions(rows)}
+        Dim processor As New ClaimsProcessor With {.DistributionList = ClaimRows.Distributions(rows.CCDiId)}
         Dim eclaim As EClaim = CType(processor.ProcessBy(New ElectronicFiling), EClaim)
         Dim dlg As New frmClaimProcResult(New ClaimProcessResult(Nothing, eclaim, Nothing), False)
         Dim captions As List(Of String) = CloseMessages(Sub() CallPrivate(dlg, "btnMarkAsFiled_Click", dlg, EventArgs.Empty))

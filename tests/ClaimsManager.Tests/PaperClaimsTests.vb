@@ -1,5 +1,4 @@
 Imports System.Data.SqlClient
-Imports System.Reflection
 Imports ClaimsManager
 Imports Xunit
 
@@ -19,7 +18,7 @@ Public Class PaperClaimsTests
 
     ''' <summary>A report control or a claim's report, read from its WithEvents field.</summary>
     Private Shared Function Field(ByVal target As Object, ByVal name As String) As Object
-        Return target.GetType().GetField("_" & name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
+        Return GetPrivate(target, "_" & name)
     End Function
 
     ''' <summary>
@@ -31,7 +30,7 @@ Public Class PaperClaimsTests
         Dim smith As PaperRows = PaperRows.Insert(fx.Db.ConnectionString, "Smith", "Blue Paper Health", 107, 150D)
         Dim jones As PaperRows = PaperRows.Insert(fx.Db.ConnectionString, "Jones", "Old Form Mutual", 39, 120D)
         Dim electronic As ClaimRows = fx.AddClaim("1234567893")
-        Dim distributions = PaperRows.Distributions(smith.CCDiId, jones.CCDiId, electronic.CCDiId)
+        Dim distributions = ClaimRows.Distributions(smith.CCDiId, jones.CCDiId, electronic.CCDiId)
         Dim eclaim As EClaim = Produce(New ElectronicFiling, distributions)
         Dim claim0805 As PaperClaim = Produce(New PaperFiling, distributions)
         Dim claim0212 As PaperClaim0212 = Produce(New PaperFiling0212, distributions)
@@ -63,7 +62,7 @@ Public Class PaperClaimsTests
     Public Sub ClaimForms_BindTheBillingsBoxes()
         Dim smith As PaperRows = PaperRows.Insert(fx.Db.ConnectionString, "Smith", "Blue Paper Health", 107, 150D)
         Dim jones As PaperRows = PaperRows.Insert(fx.Db.ConnectionString, "Jones", "Old Form Mutual", 39, 120D)
-        Dim distributions = PaperRows.Distributions(smith.CCDiId, jones.CCDiId)
+        Dim distributions = ClaimRows.Distributions(smith.CCDiId, jones.CCDiId)
         Dim claim0805 As PaperClaim = Produce(New PaperFiling, distributions)
         Dim claim0212 As PaperClaim0212 = Produce(New PaperFiling0212, distributions)
 
@@ -90,7 +89,7 @@ Public Class PaperClaimsTests
     Public Sub Print0212_SortsByProviderOrPatientAsChosen()
         Dim zeta As PaperRows = PaperRows.Insert(fx.Db.ConnectionString, "Adams", "Zeta Health", 107, 90D)
         Dim blue As PaperRows = PaperRows.Insert(fx.Db.ConnectionString, "Smith", "Blue Paper Health", 107, 150D)
-        Dim claim As PaperClaim0212 = Produce(New PaperFiling0212, PaperRows.Distributions(zeta.CCDiId, blue.CCDiId))
+        Dim claim As PaperClaim0212 = Produce(New PaperFiling0212, ClaimRows.Distributions(zeta.CCDiId, blue.CCDiId))
 
         Dim order As New List(Of String)
         For Each sorted As Boolean In {True, False}
@@ -111,7 +110,7 @@ Public Class PaperClaimsTests
     <Fact>
     Public Sub FieldAlignment_SaveMovesTheFieldInTheRebuiltForm()
         Dim rows As PaperRows = PaperRows.Insert(fx.Db.ConnectionString, "Align", "Blue Paper Health", 107, 60D)
-        Dim claim As PaperClaim0212 = Produce(New PaperFiling0212, PaperRows.Distributions(rows.CCDiId))
+        Dim claim As PaperClaim0212 = Produce(New PaperFiling0212, ClaimRows.Distributions(rows.CCDiId))
         claim.Print()
         Dim form As CMSForm0212 = Field(claim, "cmsform")
         Dim preview As frmPreview = Field(claim, "preview")

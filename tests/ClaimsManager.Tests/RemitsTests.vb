@@ -36,11 +36,8 @@ Public Class RemitsTests
             Scalar("UPDATE CtrnChargeDistributions SET CCDiFixedAmount = 150, CCDiAdjustment = 0, CCDiAmountPaid = 0 WHERE CCDiId = " & rows.CCDiId)
             Scalar("INSERT INTO CtrnChargeDistributions (CtrnId, CCDiType, CCDiFixedAmount, CCDiAdjustment, CCDiNetDue, CCDiAmountDue, CCDiAmountPaid) VALUES (" & rows.CtrnId & ", 0, 0, 0, 0, 0, 0)")
         Next
-        Dim ids As Integer() = {full.CCDiId, part.CCDiId}
         Dim processor As New ClaimsProcessor
-        Dim ot As New FenneTor.OTEntities(Common.GetOTEntityConnection)
-        processor.DistributionList = (From d In ot.Distributions.OfType(Of FenneTor.InsuranceDistribution)()
-                                      Where ids.Contains(d.CCDiId)).ToList
+        processor.DistributionList = ClaimRows.Distributions(full.CCDiId, part.CCDiId)
         Dim eclaim As EClaim = processor.ProcessBy(New ElectronicFiling With {.ClaimFreqTypeCode = ClaimFreqTypeCode.Original})
         Assert.Equal(2, eclaim.DistributionList.Count)
 

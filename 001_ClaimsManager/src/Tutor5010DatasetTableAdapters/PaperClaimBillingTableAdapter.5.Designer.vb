@@ -140,7 +140,7 @@ Namespace Tutor5010DatasetTableAdapters
                 "c, bx9d, bx10a, bx10b, bx10bState, bx10c, bx10d, bx11, bx11aDOB, bx11aSex, bx11b"& _ 
                 ", bx11c, bx11d, bx12PatSign, bx12PatSignDate, bx13ProvSign, bx14CurrentIllnessDa"& _ 
                 "te, bx15FirstSymptomDate, bx16MissWorkFromDate, bx16MissWorkToDate, bx17RefProvN"& _ 
-                "ame, bx17aRefProvSecIDType, bx17aRefProvSecID, bx17bRefProvNPI, bx18HospFromDate"& _ 
+                "ame, bx98iXpoUlecZnkBMAuic, bx36cNxqAzynVcrUG, bx17bRefProvNPI, bx18HospFromDate"& _ 
                 ", bx18HospToDate, bx19Reserved, bx20LabInd, bx20LabCharges, bx21Diag1, bx21Diag2"& _ 
                 ", bx21Diag3, bx21Diag4, bx22ResubCode, bx22ResubNo, bx23PriorAuthNo, bx25ProvTax"& _ 
                 "IDType, bx25ProvTaxID, bx26ClientID, bx27AcceptAssign, bx30Override, bx30Copy28I"& _ 
