@@ -77,10 +77,8 @@ Namespace DevExpress.XtraBars
         Public Property Id As Integer
         Public Property Name As String = ""
         Public Property ImageIndex As Integer = -1
-        Public Property Glyph As Image
         Public Property PaintStyle As BarItemPaintStyle
         Public Property Alignment As BarItemLinkAlignment
-        Public Property Hint As String = ""
         Public Property Width As Integer
         Public Property Tag As Object
         Public ReadOnly Property Appearance As New AppearanceObject()
@@ -132,8 +130,8 @@ Namespace DevExpress.XtraBars
         Friend Overridable Function CreateStripItem(ByVal link As LinkPersistInfo, ByVal images As ImageCollection, ByVal vertical As Boolean) As ToolStripItem
             Dim b As New ToolStripButton(m_caption)
             Dim style As BarItemPaintStyle = If(link.PaintStyle <> BarItemPaintStyle.Standard, link.PaintStyle, PaintStyle)
-            Dim img As Image = Glyph
-            If img Is Nothing AndAlso images IsNot Nothing AndAlso ImageIndex >= 0 AndAlso ImageIndex < images.Images.Count Then img = images.Images(ImageIndex)
+            Dim img As Image = Nothing
+            If images IsNot Nothing AndAlso ImageIndex >= 0 AndAlso ImageIndex < images.Images.Count Then img = images.Images(ImageIndex)
             b.Image = img
             If TypeOf Me Is BarLargeButtonItem Then
                 b.TextImageRelation = TextImageRelation.ImageAboveText
@@ -143,7 +141,6 @@ Namespace DevExpress.XtraBars
                 b.DisplayStyle = If(img Is Nothing OrElse style = BarItemPaintStyle.CaptionGlyph, ToolStripItemDisplayStyle.ImageAndText, ToolStripItemDisplayStyle.Image)
                 If img Is Nothing Then b.DisplayStyle = ToolStripItemDisplayStyle.Text
             End If
-            b.ToolTipText = Hint
             AddHandler b.Click, Sub(s As Object, e As EventArgs) OnClick(link)
             Return b
         End Function
@@ -175,8 +172,6 @@ Namespace DevExpress.XtraBars
         Private m_value As Object
         Private m_box As ToolStripTextBox
         Private m_setting As Boolean
-
-        Public Property Edit As XtraEditors.Repository.RepositoryItem
 
         Public Event EditValueChanged As EventHandler
 
@@ -216,10 +211,6 @@ Namespace DevExpress.XtraBars
         Public Sub New(ByVal item As BarItem)
             Me.Item = item
         End Sub
-        Public Sub New(ByVal item As BarItem, ByVal beginGroup As Boolean)
-            Me.Item = item
-            Me.BeginGroup = beginGroup
-        End Sub
         Public Sub New(ByVal userDefine As BarLinkUserDefines, ByVal item As BarItem, ByVal paintStyle As BarItemPaintStyle)
             Me.Item = item
             Me.PaintStyle = paintStyle
@@ -255,7 +246,6 @@ Namespace DevExpress.XtraBars
         Public Property CanDockStyle As BarCanDockStyle = BarCanDockStyle.All
         Public Property DockCol As Integer
         Public Property DockRow As Integer
-        Public Property Offset As Integer
         Public ReadOnly Property LinksPersistInfo As New LinksPersistInfoCollection()
         Public ReadOnly Property OptionsBar As New OptionsBar()
         Public ReadOnly Property Appearance As New AppearanceObject()

@@ -73,17 +73,11 @@ Namespace DevExpress.XtraEditors
         Public Shared Function Show(ByVal text As String, ByVal caption As String) As DialogResult
             Return MessageBox.Show(text, caption)
         End Function
-        Public Shared Function Show(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons) As DialogResult
-            Return MessageBox.Show(text, caption, buttons)
-        End Function
         Public Shared Function Show(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
             Return MessageBox.Show(text, caption, buttons, icon)
         End Function
         Public Shared Function Show(ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon, ByVal defaultButton As MessageBoxDefaultButton) As DialogResult
             Return MessageBox.Show(text, caption, buttons, icon, defaultButton)
-        End Function
-        Public Shared Function Show(ByVal owner As IWin32Window, ByVal text As String, ByVal caption As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
-            Return MessageBox.Show(owner, text, caption, buttons, icon)
         End Function
     End Class
 
@@ -948,12 +942,9 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Width As Integer = -1
         Public Property Enabled As Boolean = True
         Public Property Visible As Boolean = True
-        Public Property IsLeft As Boolean
         Public Property ImageLocation As ImageLocation
         Public Property Image As Image
-        Public Property Shortcut As KeyShortcut
         Public Property Appearance As AppearanceObject = New AppearanceObject()
-        Public Property ToolTip As String = ""
         Public Property Tag As Object
 
         Public Sub New()
@@ -969,12 +960,9 @@ Namespace DevExpress.XtraEditors.Controls
             Me.Width = width
             Me.Enabled = enabled
             Me.Visible = visible
-            Me.IsLeft = isLeft
             Me.ImageLocation = imageLocation
             Me.Image = image
-            Me.Shortcut = shortcut
             If appearance IsNot Nothing Then Me.Appearance = appearance
-            Me.ToolTip = toolTip
             Me.Tag = tag
         End Sub
     End Class
@@ -993,8 +981,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Value As Object
         Public Property Description As String = ""
         Public Property Enabled As Boolean = True
-        Public Sub New()
-        End Sub
         Public Sub New(ByVal value As Object, ByVal description As String)
             Me.Value = value
             Me.Description = description
@@ -1009,15 +995,10 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property FormatString As String = ""
         Public Property Visible As Boolean = True
         Public Property Alignment As HorzAlignment
-        Public Sub New()
-        End Sub
-        Public Sub New(ByVal fieldName As String, ByVal caption As String)
-            Me.FieldName = fieldName
-            Me.Caption = caption
-        End Sub
         Public Sub New(ByVal fieldName As String, ByVal caption As String, ByVal width As Integer, ByVal formatType As FormatType,
                        ByVal formatString As String, ByVal visible As Boolean, ByVal alignment As HorzAlignment)
-            Me.New(fieldName, caption)
+            Me.FieldName = fieldName
+            Me.Caption = caption
             Me.Width = width
             Me.FormatType = formatType
             Me.FormatString = formatString

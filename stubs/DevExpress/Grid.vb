@@ -56,10 +56,6 @@ Namespace DevExpress.XtraGrid
             Me.FieldName = fieldName
             Me.DisplayFormat = displayFormat
         End Sub
-        Public Sub New(ByVal summaryType As SummaryItemType, ByVal fieldName As String, ByVal displayFormat As String, ByVal tag As Object)
-            Me.New(summaryType, fieldName, displayFormat)
-            Me.Tag = tag
-        End Sub
     End Class
 
     Public Class GridColumnSummaryItemCollection
@@ -168,7 +164,6 @@ Namespace DevExpress.XtraGrid.Columns
     End Enum
 
     Public Class OptionsColumn
-        Public Property AllowEdit As Boolean = True
         Public Property [ReadOnly] As Boolean
         Public Property AllowSort As DefaultBoolean = DefaultBoolean.Default
         Public Property AllowGroup As DefaultBoolean = DefaultBoolean.Default
@@ -190,11 +185,9 @@ Namespace DevExpress.XtraGrid.Columns
         Public ReadOnly Property DisplayFormat As New FormatInfo()
         Public ReadOnly Property OptionsColumn As New OptionsColumn()
         Public ReadOnly Property AppearanceCell As New AppearanceObject()
-        Public ReadOnly Property AppearanceHeader As New AppearanceObject()
         Public ReadOnly Property Summary As New GridColumnSummaryItemCollection()
         Public Property SortOrder As ColumnSortOrder
         Public Property Fixed As FixedStyle
-        Public Property ToolTip As String = ""
         Public Property Tag As Object
 
         ''' <summary>The view that holds the column.</summary>
@@ -287,7 +280,6 @@ Namespace DevExpress.XtraGrid.Columns
             c.ColumnEdit = ColumnEdit
             c.DisplayFormat.FormatType = DisplayFormat.FormatType
             c.DisplayFormat.FormatString = DisplayFormat.FormatString
-            c.OptionsColumn.AllowEdit = OptionsColumn.AllowEdit
             c.OptionsColumn.ReadOnly = OptionsColumn.ReadOnly
             c.Summary.AddRange(Summary)
             c.Tag = Tag
@@ -422,14 +414,12 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property RowHandle As Integer
         Public ReadOnly Property Column As GridColumn
         Public ReadOnly Property CellValue As Object
-        Public ReadOnly Property DisplayText As String
         Public ReadOnly Property Appearance As AppearanceObject
         Public Property Handled As Boolean
-        Public Sub New(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal cellValue As Object, ByVal displayText As String, ByVal appearance As AppearanceObject)
+        Public Sub New(ByVal rowHandle As Integer, ByVal column As GridColumn, ByVal cellValue As Object, ByVal appearance As AppearanceObject)
             Me.RowHandle = rowHandle
             Me.Column = column
             Me.CellValue = cellValue
-            Me.DisplayText = displayText
             Me.Appearance = appearance
         End Sub
     End Class
@@ -502,14 +492,12 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property AllowDeleteRows As DefaultBoolean = DefaultBoolean.Default
         Public Property SummariesIgnoreNullValues As Boolean
         Public Property EditorShowMode As EditorShowMode
-        Public Property AutoPopulateColumns As Boolean = True
     End Class
 
     Public Class OptionsSelection
         Public Property EnableAppearanceFocusedCell As Boolean = True
         Public Property EnableAppearanceFocusedRow As Boolean = True
         Public Property InvertSelection As Boolean
-        Public Property MultiSelect As Boolean
         Public Property MultiSelectMode As GridMultiSelectMode
         Public Property UseIndicatorForSelection As Boolean = True
     End Class
@@ -585,7 +573,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             m_boundList = TryCast(m_list, IBindingList)
             If m_boundList IsNot Nothing Then AddHandler m_boundList.ListChanged, AddressOf List_Changed
             m_unbound.Clear()
-            If m_columns.Count = 0 AndAlso m_list IsNot Nothing AndAlso OptionsBehavior.AutoPopulateColumns AndAlso IsShown() Then PopulateColumns()
+            If m_columns.Count = 0 AndAlso m_list IsNot Nothing AndAlso IsShown() Then PopulateColumns()
             Resort()
         End Sub
 
@@ -661,10 +649,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return m_list(i)
         End Function
 
-        Public Function GetFocusedRow() As Object
-            Return GetRow(FocusedRowHandle)
-        End Function
-
         ''' <summary>The value of a field for a data source row; unbound columns ask CustomUnboundColumnData.</summary>
         Public Function GetListSourceRowCellValue(ByVal listSourceRowIndex As Integer, ByVal column As GridColumn) As Object
             If m_list Is Nothing OrElse listSourceRowIndex < 0 OrElse listSourceRowIndex >= m_list.Count OrElse column Is Nothing Then Return Nothing
@@ -701,10 +685,6 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Function GetRowCellDisplayText(ByVal rowHandle As Integer, ByVal column As GridColumn) As String
             If column Is Nothing Then Return ""
             Return column.DisplayFormat.GetDisplayText(GetRowCellValue(rowHandle, column))
-        End Function
-
-        Public Function GetRowCellDisplayText(ByVal rowHandle As Integer, ByVal fieldName As String) As String
-            Return GetRowCellDisplayText(rowHandle, m_columns.ColumnByFieldName(fieldName))
         End Function
 
         Private Shared Function UnboundKey(ByVal column As GridColumn, ByVal listIndex As Integer) As String

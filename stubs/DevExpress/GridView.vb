@@ -10,12 +10,7 @@ Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
 
     Public Class GridHitInfo
         Public Property RowHandle As Integer = GridControl.InvalidRowHandle
-        Public Property Column As GridColumn
         Public Property InRow As Boolean
-        Public Property InRowCell As Boolean
-        Public Property InColumn As Boolean
-        Public Property InColumnPanel As Boolean
-        Public Property HitPoint As Point
     End Class
 
 End Namespace
@@ -33,7 +28,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Property ShowColumnHeaders As Boolean = True
         Public Property ShowIndicator As Boolean = True
         Public Property ShowFilterPanelMode As ShowFilterPanelMode
-        Public Property ColumnAutoWidth As Boolean = True
     End Class
 
     Public Class GridOptionsDetail
@@ -83,11 +77,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Class CustomFilterDialogEventArgs
         Inherits EventArgs
-        Public ReadOnly Property Column As GridColumn
         Public Property Handled As Boolean
-        Public Sub New(ByVal column As GridColumn)
-            Me.Column = column
-        End Sub
     End Class
 
     Public Delegate Sub CustomFilterDialogEventHandler(ByVal sender As Object, ByVal e As CustomFilterDialogEventArgs)
@@ -95,10 +85,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
     Public Class PopupMenuShowingEventArgs
         Inherits EventArgs
         Public ReadOnly Property Point As Point
-        Public ReadOnly Property HitInfo As GridHitInfo
-        Public Sub New(ByVal point As Point, ByVal hitInfo As GridHitInfo)
+        Public Sub New(ByVal point As Point)
             Me.Point = point
-            Me.HitInfo = hitInfo
         End Sub
     End Class
 
@@ -282,9 +270,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             m_dgv.RowHeadersVisible = OptionsView.ShowIndicator
             m_dgv.ColumnHeadersVisible = OptionsView.ShowColumnHeaders
             m_dgv.ReadOnly = Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly
-            m_dgv.MultiSelect = OptionsSelection.MultiSelect
-            m_dgv.SelectionMode = If(OptionsSelection.MultiSelect AndAlso OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect,
-                                     DataGridViewSelectionMode.CellSelect, DataGridViewSelectionMode.FullRowSelect)
+            m_dgv.MultiSelect = False
+            m_dgv.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             m_dgv.ScrollBars = If(VertScrollVisibility = ScrollVisibility.Never, ScrollBars.Horizontal, ScrollBars.Both)
             m_dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
             m_footer.Visible = OptionsView.ShowFooter
@@ -335,14 +322,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 dc.Tag = gc
                 dc.SortMode = If(OptionsCustomization.AllowSort AndAlso gc.OptionsColumn.AllowSort <> DefaultBoolean.False,
                                  DataGridViewColumnSortMode.Programmatic, DataGridViewColumnSortMode.NotSortable)
-                dc.ReadOnly = gc.OptionsColumn.ReadOnly OrElse Not gc.OptionsColumn.AllowEdit
+                dc.ReadOnly = gc.OptionsColumn.ReadOnly
                 dc.Frozen = False
                 If gc.AppearanceCell.TextOptions.HAlignment = HorzAlignment.Center Then dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
                 If gc.AppearanceCell.TextOptions.HAlignment = HorzAlignment.Far Then dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 totalWidth += dc.Width
                 m_dgv.Columns.Add(dc)
             Next
-            If OptionsView.ColumnAutoWidth AndAlso m_dgv.Columns.Count > 0 Then
+            If m_dgv.Columns.Count > 0 Then
                 m_dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
                 For Each dc As DataGridViewColumn In m_dgv.Columns
                     dc.FillWeight = Math.Max(1, dc.Width)
@@ -424,7 +411,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             app.Font = gc.AppearanceCell.Font
             Dim v As Object = GetRowCellValue(e.RowIndex, gc)
             Src.FireRowCellStyle(Me, New RowCellStyleEventArgs(e.RowIndex, gc, v, app))
-            Src.FireCustomDrawCell(Me, New RowCellCustomDrawEventArgs(e.RowIndex, gc, v, gc.DisplayFormat.GetDisplayText(v), app))
+            Src.FireCustomDrawCell(Me, New RowCellCustomDrawEventArgs(e.RowIndex, gc, v, app))
             If Not app.BackColor.IsEmpty Then
                 e.CellStyle.BackColor = app.BackColor
                 e.CellStyle.SelectionBackColor = app.BackColor
@@ -444,7 +431,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private Sub Dgv_CellBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
             Dim gc As GridColumn = GridColumnAt(e.ColumnIndex)
-            If gc Is Nothing OrElse Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly OrElse gc.OptionsColumn.ReadOnly OrElse Not gc.OptionsColumn.AllowEdit Then
+            If gc Is Nothing OrElse Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly OrElse gc.OptionsColumn.ReadOnly Then
                 e.Cancel = True
                 Return
             End If
@@ -482,43 +469,24 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If e.Button <> MouseButtons.Right OrElse GridControl Is Nothing Then Return
             GridControl.FocusedView = Me
             Dim pt As Point = GridControl.PointToClient(m_dgv.PointToScreen(e.Location))
-            Src.FirePopupMenuShowing(Me, New PopupMenuShowingEventArgs(pt, CalcHitInfo(pt)))
+            Src.FirePopupMenuShowing(Me, New PopupMenuShowingEventArgs(pt))
         End Sub
 
         Friend Sub FirePopupMenuShowing(ByVal sender As Object, ByVal e As PopupMenuShowingEventArgs)
             RaiseEvent PopupMenuShowing(sender, e)
         End Sub
 
-        Friend Sub FireCustomFilterDialog(ByVal sender As Object, ByVal e As CustomFilterDialogEventArgs)
-            RaiseEvent CustomFilterDialog(sender, e)
-        End Sub
-
         ''' <summary>What lies at a point given in GridControl coordinates.</summary>
         Public Function CalcHitInfo(ByVal pt As Point) As GridHitInfo
             Dim hi As New GridHitInfo()
-            hi.HitPoint = pt
             If m_dgv Is Nothing OrElse GridControl Is Nothing Then Return hi
             Dim p As Point = m_dgv.PointToClient(GridControl.PointToScreen(pt))
             Dim ht As DataGridView.HitTestInfo = m_dgv.HitTest(p.X, p.Y)
-            Select Case ht.Type
-                Case DataGridViewHitTestType.Cell
-                    hi.InRow = True
-                    hi.InRowCell = True
-                    hi.RowHandle = ht.RowIndex
-                    hi.Column = GridColumnAt(ht.ColumnIndex)
-                Case DataGridViewHitTestType.RowHeader
-                    hi.InRow = True
-                    hi.RowHandle = ht.RowIndex
-                Case DataGridViewHitTestType.ColumnHeader
-                    hi.InColumn = True
-                    hi.InColumnPanel = True
-                    hi.Column = GridColumnAt(ht.ColumnIndex)
-            End Select
+            If ht.Type = DataGridViewHitTestType.Cell OrElse ht.Type = DataGridViewHitTestType.RowHeader Then
+                hi.InRow = True
+                hi.RowHandle = ht.RowIndex
+            End If
             Return hi
-        End Function
-
-        Public Function CalcHitInfo(ByVal x As Integer, ByVal y As Integer) As GridHitInfo
-            Return CalcHitInfo(New Point(x, y))
         End Function
 
         Public Sub BestFitColumns()
@@ -586,25 +554,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Set
         End Property
 
-        ''' <summary>The handles of the selected rows; without multi-selection, the focused row.</summary>
+        ''' <summary>The handles of the selected rows: the focused row (the code sets no multi-selection).</summary>
         Public Overrides Function GetSelectedRows() As Integer()
-            If Not OptionsSelection.MultiSelect OrElse m_dgv Is Nothing Then
-                Return If(IsValidRowHandle(m_focused), New Integer() {m_focused}, New Integer() {})
-            End If
-            Dim rows As New SortedSet(Of Integer)
-            For Each c As DataGridViewCell In m_dgv.SelectedCells
-                rows.Add(c.RowIndex)
-            Next
-            Return rows.ToArray()
+            Return If(IsValidRowHandle(m_focused), New Integer() {m_focused}, New Integer() {})
         End Function
-
-        Public Sub SelectRow(ByVal rowHandle As Integer)
-            If m_dgv IsNot Nothing AndAlso rowHandle >= 0 AndAlso rowHandle < m_dgv.RowCount Then m_dgv.Rows(rowHandle).Selected = True
-        End Sub
-
-        Public Sub SelectAll()
-            If m_dgv IsNot Nothing Then m_dgv.SelectAll()
-        End Sub
 
 #End Region
 
@@ -758,12 +711,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             v.OptionsView.ShowFooter = OptionsView.ShowFooter
             v.OptionsView.ShowIndicator = OptionsView.ShowIndicator
             v.OptionsView.ShowColumnHeaders = OptionsView.ShowColumnHeaders
-            v.OptionsView.ColumnAutoWidth = OptionsView.ColumnAutoWidth
             v.OptionsBehavior.Editable = OptionsBehavior.Editable
             v.OptionsBehavior.ReadOnly = OptionsBehavior.ReadOnly
-            v.OptionsBehavior.AutoPopulateColumns = OptionsBehavior.AutoPopulateColumns
-            v.OptionsSelection.MultiSelect = OptionsSelection.MultiSelect
-            v.OptionsSelection.MultiSelectMode = OptionsSelection.MultiSelectMode
             v.OptionsCustomization.AllowSort = OptionsCustomization.AllowSort
             Dim cols As New List(Of GridColumn)
             For Each c As GridColumn In Columns

@@ -57,14 +57,7 @@ Namespace DevExpress.XtraLayout
         CustomSize
     End Enum
 
-    Public Enum TextAlignModeGroup
-        UseParentOptions
-        AlignLocal
-        AlignWithChildren
-    End Enum
-
     Public Class OptionsItemText
-        Public Property TextAlignMode As TextAlignModeGroup
         Public Property TextToControlDistance As Integer = 5
     End Class
 
@@ -344,7 +337,6 @@ Namespace DevExpress.XtraLayout
         Public Property Expanded As Boolean = True
         Public Property ExpandButtonLocation As GroupElementLocation
         Public ReadOnly Property OptionsItemText As New OptionsItemText()
-        Public ReadOnly Property AppearanceGroup As New AppearanceObject()
 
         Public Property Enabled As Boolean
             Get
@@ -387,7 +379,7 @@ Namespace DevExpress.XtraLayout
                         g.DrawRectangle(pen, b.Left, b.Top + If(TextVisible, 7, 0), b.Width - 1, b.Height - 1 - If(TextVisible, 7, 0))
                     End Using
                     If TextVisible AndAlso Text <> "" Then
-                        Dim font As Font = If(AppearanceGroup.Font, lc.Font)
+                        Dim font As Font = lc.Font
                         Dim sz As Size = TextRenderer.MeasureText(Text, font)
                         Dim r As New Rectangle(b.Left + 8, b.Top, sz.Width, sz.Height)
                         Using br As New SolidBrush(lc.BackColor)
@@ -410,10 +402,8 @@ Namespace DevExpress.XtraLayout
     Public Class LayoutTabPageChangingEventArgs
         Inherits EventArgs
         Public ReadOnly Property Page As LayoutGroup
-        Public ReadOnly Property PrevPage As LayoutGroup
         Public Property Cancel As Boolean
-        Public Sub New(ByVal prevPage As LayoutGroup, ByVal page As LayoutGroup)
-            Me.PrevPage = prevPage
+        Public Sub New(ByVal page As LayoutGroup)
             Me.Page = page
         End Sub
     End Class
@@ -451,8 +441,7 @@ Namespace DevExpress.XtraLayout
             End Get
             Set(ByVal value As Integer)
                 If value = m_selected OrElse value < 0 OrElse value >= m_pages.Count Then Return
-                Dim prev As LayoutGroup = SelectedTabPage
-                Dim e As New LayoutTabPageChangingEventArgs(prev, DirectCast(m_pages(value), LayoutGroup))
+                Dim e As New LayoutTabPageChangingEventArgs(DirectCast(m_pages(value), LayoutGroup))
                 RaiseEvent SelectedPageChanging(Me, e)
                 If e.Cancel Then
                     SyncStrip()

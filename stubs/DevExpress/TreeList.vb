@@ -13,7 +13,6 @@ Namespace DevExpress.XtraTreeList.Columns
 
     Public Class TreeListOptionsColumn
         Public Property FixedWidth As Boolean
-        Public Property AllowEdit As Boolean = True
         Public Property [ReadOnly] As Boolean
         Public Property AllowSort As Boolean = True
     End Class
@@ -30,7 +29,6 @@ Namespace DevExpress.XtraTreeList.Columns
         Public Property Fixed As FixedStyle
         Public ReadOnly Property OptionsColumn As New TreeListOptionsColumn()
         Public ReadOnly Property AppearanceCell As New AppearanceObject()
-        Public ReadOnly Property AppearanceHeader As New AppearanceObject()
         Public Property TreeList As TreeList
 
         ''' <summary>Its position among the columns of the tree, which is where node values sit.</summary>
@@ -150,7 +148,6 @@ Namespace DevExpress.XtraTreeList
     Public Class TreeListOptionsView
         Public Property ShowIndicator As Boolean = True
         Public Property ShowRoot As Boolean = True
-        Public Property ShowColumns As Boolean = True
     End Class
 
     Public Class TreeListOptionsBehavior
@@ -160,7 +157,6 @@ Namespace DevExpress.XtraTreeList
     Public Class TreeListOptionsSelection
         Public Property EnableAppearanceFocusedCell As Boolean = True
         Public Property EnableAppearanceFocusedRow As Boolean = True
-        Public Property MultiSelect As Boolean
     End Class
 
     Public Class GetCustomNodeCellStyleEventArgs
@@ -283,7 +279,7 @@ Namespace DevExpress.XtraTreeList
             For Each c As TreeListColumn In shown
                 MyBase.Columns.Add(c.Caption, c.Width)
             Next
-            HeaderStyle = If(OptionsView.ShowColumns, ColumnHeaderStyle.Nonclickable, ColumnHeaderStyle.None)
+            HeaderStyle = ColumnHeaderStyle.Nonclickable
             AddNodes(m_nodes, shown)
             EndUpdate()
             If focused IsNot Nothing Then FocusedNode = focused

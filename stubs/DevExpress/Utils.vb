@@ -195,13 +195,6 @@ Namespace DevExpress.Utils
             End Get
         End Property
 
-        ''' <summary>The underlying list, for controls that draw from it.</summary>
-        Public ReadOnly Property ImageList As ImageList
-            Get
-                Return m_list
-            End Get
-        End Property
-
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit

@@ -24,12 +24,8 @@ Namespace DevExpress.XtraWizard
 
         Private m_visible As Boolean = True
         Private m_allowNext As Boolean = True
-        Private m_allowBack As Boolean = True
 
         Public Property Wizard As WizardControl
-        Public Property DescriptionText As String = ""
-        Public Property AllowCancel As Boolean = True
-        Public Property AllowFinish As Boolean = True
 
         Public Shadows Property Visible As Boolean
             Get
@@ -47,16 +43,6 @@ Namespace DevExpress.XtraWizard
             End Get
             Set(ByVal value As Boolean)
                 m_allowNext = value
-                If Wizard IsNot Nothing Then Wizard.UpdateButtons()
-            End Set
-        End Property
-
-        Public Property AllowBack As Boolean
-            Get
-                Return m_allowBack
-            End Get
-            Set(ByVal value As Boolean)
-                m_allowBack = value
                 If Wizard IsNot Nothing Then Wizard.UpdateButtons()
             End Set
         End Property
@@ -94,27 +80,9 @@ Namespace DevExpress.XtraWizard
 
     End Class
 
-    ''' <summary>The last page; shows FinishText at its top.</summary>
+    ''' <summary>The last page.</summary>
     Public Class CompletionWizardPage
         Inherits WizardPage
-
-        Private ReadOnly m_finish As New Label()
-
-        Public Sub New()
-            m_finish.Dock = DockStyle.Top
-            m_finish.Height = 60
-            Controls.Add(m_finish)
-        End Sub
-
-        Public Property FinishText As String
-            Get
-                Return m_finish.Text
-            End Get
-            Set(ByVal value As String)
-                m_finish.Text = value
-            End Set
-        End Property
-
     End Class
 
     Public Class WizardPageCollection
@@ -147,7 +115,6 @@ Namespace DevExpress.XtraWizard
         Private ReadOnly m_pages As WizardPageCollection
         Private ReadOnly m_header As New Panel()
         Private ReadOnly m_title As New Label()
-        Private ReadOnly m_description As New Label()
         Private ReadOnly m_buttons As New Panel()
         Private ReadOnly m_back As New Button()
         Private ReadOnly m_next As New Button()
@@ -161,8 +128,6 @@ Namespace DevExpress.XtraWizard
             m_title.Dock = DockStyle.Top
             m_title.Height = 26
             m_title.Font = New Font(Font.FontFamily, 12, FontStyle.Bold)
-            m_description.Dock = DockStyle.Fill
-            m_header.Controls.Add(m_description)
             m_header.Controls.Add(m_title)
             m_buttons.Dock = DockStyle.Bottom
             m_buttons.Height = 44
@@ -189,7 +154,6 @@ Namespace DevExpress.XtraWizard
 
         Public Property WizardStyle As WizardStyle
         Public Property Image As Image
-        Public Property UseCancelButton As Boolean = True
 
         Public Event NextClick As WizardCommandButtonClickEventHandler
         Public Event FinishClick As CancelEventHandler
@@ -238,13 +202,10 @@ Namespace DevExpress.XtraWizard
         Friend Sub UpdateButtons()
             If m_selected Is Nothing Then Return
             m_title.Text = If(TypeOf m_selected Is WelcomeWizardPage AndAlso m_selected.Text = "", "Welcome", m_selected.Text)
-            m_description.Text = m_selected.DescriptionText
             Dim isLast As Boolean = Neighbour(1) Is Nothing
             m_next.Text = If(isLast, "Finish", "Next >")
-            m_next.Enabled = If(isLast, m_selected.AllowFinish, m_selected.AllowNext)
-            m_back.Enabled = Neighbour(-1) IsNot Nothing AndAlso m_selected.AllowBack
-            m_cancel.Enabled = m_selected.AllowCancel
-            m_cancel.Visible = UseCancelButton
+            m_next.Enabled = isLast OrElse m_selected.AllowNext
+            m_back.Enabled = Neighbour(-1) IsNot Nothing
         End Sub
 
         ''' <summary>Moves to the next page without raising NextClick.</summary>
@@ -253,10 +214,6 @@ Namespace DevExpress.XtraWizard
             If n IsNot Nothing Then SelectedPage = n
         End Sub
 
-        Public Sub SetPreviousPage()
-            Dim n As BaseWizardPage = Neighbour(-1)
-            If n IsNot Nothing Then SelectedPage = n
-        End Sub
 
         Private Sub GoNext()
             If m_selected Is Nothing Then Return
@@ -271,8 +228,8 @@ Namespace DevExpress.XtraWizard
         End Sub
 
         Private Sub GoBack()
-            If m_selected Is Nothing Then Return
-            SetPreviousPage()
+            Dim n As BaseWizardPage = Neighbour(-1)
+            If m_selected IsNot Nothing AndAlso n IsNot Nothing Then SelectedPage = n
         End Sub
 
         Private Sub DoCancel()

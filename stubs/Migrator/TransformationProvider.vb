@@ -122,11 +122,11 @@ Namespace Migrator.Framework
             Return NewCommand(sql).ExecuteReader()
         End Function
 
-        Public Function TableExists(ByVal table As String) As Boolean
+        Friend Function TableExists(ByVal table As String) As Boolean
             Return Count("Select Count(*) From SysObjects Where XType = 'U' And [Name] = @Table", "@Table", table) > 0
         End Function
 
-        Public Function ColumnExists(ByVal table As String, ByVal column As String) As Boolean
+        Private Function ColumnExists(ByVal table As String, ByVal column As String) As Boolean
             Using cmd As SqlCommand = NewCommand("Select Count(*) From SysColumns Col Inner Join SysObjects Tab On Tab.[ID] = Col.[ID]" &
                 " Where Tab.XType = 'U' And Tab.[Name] = @Table And Col.[Name] = @Column")
                 cmd.Parameters.AddWithValue("@Table", table)
@@ -170,23 +170,17 @@ Namespace Migrator.Framework
 
         Private Shared Function TypeSql(ByVal type As DbType, ByVal size As Integer) As String
             Select Case type
-                Case DbType.String, DbType.StringFixedLength
+                Case DbType.String
                     If size > 4000 Then Return "NVARCHAR(MAX)"
                     Return "NVARCHAR(" & If(size > 0, size, 255) & ")"
-                Case DbType.AnsiString, DbType.AnsiStringFixedLength
-                    If size > 8000 Then Return "VARCHAR(MAX)"
-                    Return "VARCHAR(" & If(size > 0, size, 255) & ")"
                 Case DbType.Int16 : Return "SMALLINT"
                 Case DbType.Int32 : Return "INT"
-                Case DbType.Int64 : Return "BIGINT"
                 Case DbType.Byte : Return "TINYINT"
                 Case DbType.Boolean : Return "BIT"
-                Case DbType.DateTime, DbType.Date : Return "DATETIME"
+                Case DbType.DateTime : Return "DATETIME"
                 Case DbType.Currency : Return "MONEY"
-                Case DbType.Decimal : Return "DECIMAL(19,5)"
                 Case DbType.Single : Return "REAL"
                 Case DbType.Double : Return "FLOAT"
-                Case DbType.Guid : Return "UNIQUEIDENTIFIER"
                 Case DbType.Binary : Return If(size > 0 AndAlso size <= 8000, "VARBINARY(" & size & ")", "VARBINARY(MAX)")
                 Case Else
                     Throw New NotSupportedException("DbType " & type.ToString())

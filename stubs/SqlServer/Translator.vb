@@ -126,7 +126,6 @@ Friend Class Translator
     Public ReadOnly UsedVars As New List(Of String)
     Public ReadOnly CatalogTables As New List(Of String)
 
-    Public Shared ReadOnly DateParts As String() = {"year", "yy", "yyyy", "quarter", "qq", "q", "month", "mm", "m", "dayofyear", "dy", "y", "day", "dd", "d", "week", "wk", "ww", "weekday", "dw", "hour", "hh", "minute", "mi", "n", "second", "ss", "s", "millisecond", "ms"}
     Private Shared ReadOnly Funcs As String() = {"len", "charindex", "left", "right", "datediff", "dateadd", "datepart", "datename", "space", "replicate", "str", "floor", "ceiling", "power", "square", "sqrt", "reverse", "isnumeric", "isdate", "newid", "serverproperty", "stuff", "patindex", "convert", "getdate", "month", "year", "day", "log", "exp", "sign", "pi", "ascii", "char", "nchar", "unicode", "datalength", "eomonth", "has_dbaccess"}
     Private Shared ReadOnly CatalogNames As String() = {"sysobjects", "syscolumns", "sysconstraints", "sysindexes", "sys_indexes", "sys_objects", "sys_tables", "sys_columns", "sys_databases", "sys_procedures", "sys_views", "sys_default_constraints", "sys_key_constraints", "sys_schemas", "information_schema_tables", "information_schema_columns", "information_schema_routines", "information_schema_views", "information_schema_table_constraints", "information_schema_key_column_usage"}
     Public Shared ReadOnly Starters As String() = {"select", "insert", "update", "delete", "create", "alter", "drop", "declare", "set", "if", "else", "begin", "end", "exec", "execute", "print", "return", "while", "truncate", "use", "commit", "rollback", "raiserror", "grant", "break", "continue", "dbcc", "checkpoint", "save"}
@@ -255,6 +254,7 @@ Friend Class Translator
         UnionParens(t)
         If t.Count > 1 AndAlso t(0).IsWord("insert") AndAlso Not t(1).IsWord("into") Then t.Insert(1, New Tok(TK.Word, "INTO"))
         If t.Count > 1 AndAlso t(0).IsWord("delete") AndAlso Not t(1).IsWord("from") Then t.Insert(1, New Tok(TK.Word, "FROM"))
+        IntegerColumns(t)
         NestedJoins(t)
         If t.Count > 0 AndAlso t(0).IsWord("update") Then UpdateFrom(t)
         SelectInto(t)
@@ -301,6 +301,61 @@ Friend Class Translator
             End If
             i += 1
         End While
+    End Sub
+
+    ''' <summary>INSERT .. (cols) VALUES and UPDATE .. SET: a value going to an int, smallint, tinyint or bit column is converted to its type, as SQL Server stores it.</summary>
+    Private Sub IntegerColumns(t As List(Of Tok))
+        Dim isInsert = t.Count > 3 AndAlso t(0).IsWord("insert") AndAlso t(3).IsOp("(")
+        If Not isInsert AndAlso Not (t.Count > 3 AndAlso t(0).IsWord("update") AndAlso t(2).IsWord("set")) Then Return
+        Dim tbl = t(If(isInsert, 2, 1)).Name
+        If tbl Is Nothing Then Return
+        Dim types As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        For Each r In mSession.Query("SELECT name, type FROM pragma_table_info(@p0)", tbl)
+            Dim ty = SqlType.Parse(Convert.ToString(r(1)))
+            If ty IsNot Nothing AndAlso {"int", "smallint", "tinyint", "bit"}.Contains(ty.Name) Then types(CStr(r(0))) = ty.Name
+        Next
+        If types.Count = 0 Then Return
+        Dim wrap = Function(col As Tok, e As List(Of Tok)) As List(Of Tok)
+                       If col Is Nothing OrElse col.Name Is Nothing OrElse Not types.ContainsKey(col.Text) OrElse e.Count = 0 OrElse (e.Count = 1 AndAlso e(0).IsWord("default", "null")) Then Return e
+                       Dim r = Lex("tsql('convert', '" & types(col.Text) & "',")
+                       r.AddRange(e) : r.Add(New Tok(TK.Op, ")"))
+                       Return r
+                   End Function
+        If isInsert Then
+            Dim c3 = CloseParen(t, 3)
+            Dim cols = SplitCommas(t, 4, c3)
+            If c3 + 1 >= t.Count OrElse Not t(c3 + 1).IsWord("values") Then Return
+            Dim p = c3 + 2
+            While p < t.Count AndAlso t(p).IsOp("(")
+                Dim c = CloseParen(t, p)
+                Dim vals = SplitCommas(t, p + 1, c)
+                Dim row As New List(Of Tok)
+                For j = 0 To vals.Count - 1
+                    If j > 0 Then row.Add(New Tok(TK.Op, ","))
+                    row.AddRange(If(j < cols.Count AndAlso cols(j).Count > 0, wrap(cols(j).Last(), vals(j)), vals(j)))
+                Next
+                t.RemoveRange(p + 1, c - p - 1) : t.InsertRange(p + 1, row)
+                p = CloseParen(t, p) + 1
+                If p < t.Count AndAlso t(p).IsOp(",") Then p += 1
+            End While
+        Else
+            Dim upto = 3, d = 0
+            While upto < t.Count
+                If t(upto).IsOp("(") Then d += 1
+                If t(upto).IsOp(")") Then d -= 1
+                If d = 0 AndAlso (t(upto).IsWord("from", "where", "option") OrElse t(upto).IsOp(";")) Then Exit While
+                upto += 1
+            End While
+            Dim sets As New List(Of Tok)
+            For Each s In SplitCommas(t, 3, upto)
+                If sets.Count > 0 Then sets.Add(New Tok(TK.Op, ","))
+                Dim eq = s.FindIndex(Function(k) k.IsOp("="))
+                If eq < 1 Then sets.AddRange(s) : Continue For
+                sets.AddRange(s.GetRange(0, eq + 1))
+                sets.AddRange(wrap(s(eq - 1), s.GetRange(eq + 1, s.Count - eq - 1)))
+            Next
+            t.RemoveRange(3, upto - 3) : t.InsertRange(3, sets)
+        End If
     End Sub
 
     ''' <summary>A string compared with a datetime column is read as a date, as SQL Server converts it.</summary>

@@ -22,7 +22,6 @@ Namespace Client
         Public Class LoopArgs
             Inherits EventArgs
             Public Property LocalFile As String
-            Public Property RemoteFile As String
             Public Property Skip As Boolean
         End Class
 
@@ -92,9 +91,9 @@ Namespace Client
 
         Private Sub PutFolder(ByVal localPath As String, ByVal remotePath As String, ByVal level As Integer)
             For Each f As String In Directory.GetFiles(localPath)
-                Dim args As New LoopArgs With {.LocalFile = f, .RemoteFile = RemoteName(remotePath, f)}
+                Dim args As New LoopArgs With {.LocalFile = f}
                 RaiseEvent LoopItemEvent(Me, args)
-                If Not args.Skip Then Upload(f, args.RemoteFile)
+                If Not args.Skip Then Upload(f, RemoteName(remotePath, f))
             Next
             If level > 1 Then
                 For Each d As String In Directory.GetDirectories(localPath)
