@@ -379,7 +379,7 @@ Partial Class ClaimLogReport
         'CalculatedField1
         '
         Me.CalculatedField1.DataSource = Me.BindingSource1
-        Me.CalculatedField1.Expression = "[ClientTransaction.Client.ClntLastName]  +  ', ' + [ClientTransaction.Client.Cli" & _
+        Me.CalculatedField1.Expression = "[ClientTransaction.Client.ClntLastName]  +  ', ' + [ClientTransaction.Client.Cl" & _
             "ntFirstName]"
         Me.CalculatedField1.Name = "CalculatedField1"
         '

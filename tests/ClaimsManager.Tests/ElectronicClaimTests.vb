@@ -66,6 +66,9 @@ Public Class ElectronicClaimTests
         Dim dlg As New frmClaimProcResult(result, False)
         Assert.Equal("No. of charges filed electronically=1", dlg.lblEClaim.Text)
         Assert.Equal(path, dlg.lblEClaimPath.Text)
+        Dim log As New ClaimLogReport("Electronic Claims", result.ElectClaim.DistributionList)
+        log.CreateDocument()
+        Assert.Equal("Carter, Sam", CType(GetPrivate(log, "_XrLabel11"), DevExpress.XtraReports.UI.XRLabel).Text)
     End Sub
 
     ''' <summary>
