@@ -226,7 +226,7 @@ Namespace DevExpress.XtraEditors
         End Property
     End Class
 
-    ''' <summary>A text editor with buttons at its right edge that raise ButtonClick.</summary>
+    ''' <summary>A text editor with buttons at its right edge that raise ButtonClick, then Click on the editor.</summary>
     Public Class ButtonEdit
         Inherits TextEdit
 
@@ -264,7 +264,10 @@ Namespace DevExpress.XtraEditors
                 If eb.Image IsNot Nothing Then b.Image = eb.Image : b.Text = ""
                 b.Tag = eb
                 b.Cursor = Cursors.Default
-                AddHandler b.Click, Sub(s As Object, a As EventArgs) RaiseEvent ButtonClick(Me, New ButtonPressedEventArgs(DirectCast(DirectCast(s, Button).Tag, EditorButton)))
+                AddHandler b.Click, Sub(s As Object, a As EventArgs)
+                                        RaiseEvent ButtonClick(Me, New ButtonPressedEventArgs(DirectCast(DirectCast(s, Button).Tag, EditorButton)))
+                                        OnClick(a)
+                                    End Sub
                 m_buttons.Add(b)
                 Controls.Add(b)
             Next

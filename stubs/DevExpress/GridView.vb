@@ -396,10 +396,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
+        ''' <summary>Set while a value from the cell editor is being stored, so committing the editor then does not push it again.</summary>
+        Private m_pushing As Boolean
+
         Private Sub Dgv_CellValuePushed(ByVal sender As Object, ByVal e As DataGridViewCellValueEventArgs)
             Dim gc As GridColumn = GridColumnAt(e.ColumnIndex)
             If gc Is Nothing Then Return
-            SetRowCellValue(e.RowIndex, gc, e.Value)
+            m_pushing = True
+            Try
+                SetRowCellValue(e.RowIndex, gc, e.Value)
+            Finally
+                m_pushing = False
+            End Try
         End Sub
 
         Private Sub Dgv_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
@@ -445,7 +453,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Friend Overrides Sub CommitEditor()
-            If m_dgv IsNot Nothing AndAlso m_dgv.IsCurrentCellInEditMode Then m_dgv.EndEdit()
+            If m_dgv IsNot Nothing AndAlso m_dgv.IsCurrentCellInEditMode AndAlso Not m_pushing Then m_dgv.EndEdit()
         End Sub
 
         Private Sub Dgv_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)

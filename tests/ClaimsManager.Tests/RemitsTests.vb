@@ -176,6 +176,36 @@ Public Class RemitsTests
     End Sub
 
     ''' <summary>
+    ''' Amounts typed into frmOTUpdate's split grid are committed once each and move the footer sum;
+    ''' Save refuses a sum other than the allowed fee and stores a matching split.
+    ''' </summary>
+    <Fact>
+    Public Sub TypedSplit_MovesTheSumAndSavesWhenItMatchesTheAllowedFee()
+        Dim full As ClaimRows = Nothing, part As ClaimRows = Nothing
+        PaidCharges(full, part)
+        Dim update As New frmOTUpdate(part.CCDiId)
+        update.Show()
+        Application.DoEvents()
+        Dim changes As Integer
+        AddHandler update.GridView1.CellValueChanged, Sub() changes += 1
+        Dim dgv As DataGridView = update.grdResults.Controls(0).Controls.OfType(Of DataGridView)().Single
+        Dim col As Integer = dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Tag Is update.colFixedDue).Index
+        For h As Integer = 0 To 1
+            dgv.CurrentCell = dgv(col, h)
+            dgv.BeginEdit(True)
+            dgv.EditingControl.Text = If(CStr(update.GridView1.GetRowCellValue(h, "Role")) = "Self", "20", "110")
+            dgv.EndEdit()
+        Next
+        Assert.Equal(2, changes)
+        Assert.Equal(130D, CDec(update.GridView1.Columns("FixedDue").SummaryItem.SummaryValue))
+
+        Assert.Equal({"Save Changes"}, CloseMessages(Sub() CallPrivate(update, "cmdSave_Click", update, EventArgs.Empty)))
+        update.txtAllowedFee.Text = "130.00"
+        CallPrivate(update, "cmdSave_Click", update, EventArgs.Empty)
+        Assert.Equal(110D, CDec(Scalar("SELECT CCDiFixedAmount FROM CtrnChargeDistributions WHERE CCDiId = " & part.CCDiId)))
+    End Sub
+
+    ''' <summary>
     ''' View Unprocessed Payments finds the imported remit by its import date and payer, and Show
     ''' Payments lists its lines again.
     ''' </summary>
