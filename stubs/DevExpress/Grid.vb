@@ -659,7 +659,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                 m_unbound.TryGetValue(key, stored)
                 Dim e As New CustomColumnDataEventArgs(column, listSourceRowIndex, row, stored, True)
                 Source.FireCustomUnboundColumnData(Me, e)
-                Return e.Value
+                ' A value the handler leaves unset is the bound row's property of the column's field, where it has one.
+                Return If(e.Value, XtraEditors.MemberReader.GetValue(row, column.FieldName))
             End If
             Return XtraEditors.MemberReader.GetValue(row, column.FieldName)
         End Function

@@ -163,6 +163,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private m_detailCaption As Label
         Private m_splitter As Splitter
         Private m_detailView As GridView
+        Private m_detailOpen As Boolean
+        Private m_masterView As GridView
         Private m_focused As Integer = GridControl.InvalidRowHandle
         Private m_syncing As Boolean
         Private m_columnsDirty As Boolean = True
@@ -210,6 +212,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private Sub CreateHost()
             m_host = New Panel()
+            m_host.AutoScroll = True
             m_dgv = New DataGridView()
             m_dgv.Dock = DockStyle.Fill
             m_dgv.VirtualMode = True
@@ -272,7 +275,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             m_dgv.ReadOnly = Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly
             m_dgv.MultiSelect = False
             m_dgv.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-            m_dgv.ScrollBars = If(VertScrollVisibility = ScrollVisibility.Never, ScrollBars.Horizontal, ScrollBars.Both)
+            ' A detail shows all its rows at its master's width, so it needs no scroll bars.
+            m_dgv.ScrollBars = If(m_masterView IsNot Nothing, ScrollBars.None, If(VertScrollVisibility = ScrollVisibility.Never, ScrollBars.Horizontal, ScrollBars.Both))
             m_dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
             m_footer.Visible = OptionsView.ShowFooter
             If Appearance.Row.Font IsNot Nothing Then m_dgv.DefaultCellStyle.Font = Appearance.Row.Font
@@ -680,24 +684,48 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     End If
                 End If
             End If
-            If detailList Is Nothing OrElse template Is Nothing Then
+            m_detailOpen = detailList IsNot Nothing AndAlso template IsNot Nothing
+            If Not m_detailOpen Then
                 m_detailPanel.Visible = False
                 m_splitter.Visible = False
+                FitDetail()
                 Return
             End If
             If m_detailView Is Nothing OrElse m_detailView.Source IsNot template Then
                 If m_detailView IsNot Nothing Then m_detailPanel.Controls.Remove(m_detailView.Host)
                 m_detailView = template.CloneView(GridControl)
+                m_detailView.m_masterView = Me
                 m_detailView.Host.Dock = DockStyle.Fill
                 m_detailPanel.Controls.Add(m_detailView.Host)
                 m_detailView.Host.BringToFront()
             End If
             m_detailCaption.Text = " " & caption
             m_detailView.Bind(detailList, "")
-            ' The detail takes at most half of the grid, so the master rows stay in view.
-            m_detailPanel.Height = Math.Min(Math.Max(120, Math.Min(DetailHeight, 250)), m_host.Height \ 2)
             m_detailPanel.Visible = True
             m_splitter.Visible = True
+            FitDetail()
+        End Sub
+
+        ''' <summary>The height that shows the header, rows of the given height, the footer and the open detail.</summary>
+        Private Function NeededHeight(ByVal rowsHeight As Integer) As Integer
+            Dim h As Integer = rowsHeight + 2
+            If m_dgv.ColumnHeadersVisible Then h += m_dgv.ColumnHeadersHeight
+            If OptionsView.ShowFooter Then h += m_footer.Height
+            If m_detailOpen Then h += m_splitter.Height + m_detailPanel.Height
+            Return h
+        End Function
+
+        ''' <summary>
+        ''' Gives the open detail the room for all its rows and the detail it holds, and has the master view do the same.
+        ''' The top view keeps room for one row of its own and scrolls the rest; its host scrolls when the whole does not fit.
+        ''' </summary>
+        Private Sub FitDetail()
+            If m_detailOpen Then m_detailPanel.Height = m_detailCaption.Height + m_detailView.NeededHeight(m_detailView.m_dgv.Rows.GetRowsHeight(DataGridViewElementStates.Visible))
+            If m_masterView IsNot Nothing Then
+                m_masterView.FitDetail()
+            Else
+                m_host.AutoScrollMinSize = New Size(0, NeededHeight(m_dgv.RowTemplate.Height + SystemInformation.HorizontalScrollBarHeight))
+            End If
         End Sub
 
         ''' <summary>A copy of this template view for one detail; its events reach the template's handlers.</summary>

@@ -25,8 +25,8 @@ Public Class ClaimHistoryTests
     End Sub
 
     ''' <summary>
-    ''' Today's claims show in both grids, the paper batch down to its service lines; a day with
-    ''' no claims shows empty grids.
+    ''' Today's claims show in both grids, the electronic batch with its billing provider's first
+    ''' name, the paper batch down to its service lines; a day with no claims shows empty grids.
     ''' </summary>
     <Fact>
     Public Sub ClaimHistory_ListsTheClaimsOfTheChosenDate()
@@ -38,6 +38,11 @@ Public Class ClaimHistoryTests
 
         Dim interchanges = CType(frm.grdElecClaims.DataSource, TorteDex.Interchange())
         Assert.Contains(eclaim.ClaimRootID, From i In interchanges Select i.Interkey)
+        frm.grdvwElecMain.FocusedRowHandle = Array.FindIndex(interchanges, Function(i) i.Interkey = eclaim.ClaimRootID)
+        Application.DoEvents()
+        Dim firstNames = From g In Grids(frm.grdElecClaims) From c In g.Columns.Cast(Of DataGridViewColumn)()
+                         Where c.HeaderText = frm.colBillProvFirstName.Caption Select g(c.Index, 0).Value
+        Assert.Equal("Dana", firstNames.Single)
         Dim headers = CType(frm.grdPaperClaims.DataSource, TorteDex.PaperClaimHeader())
         Dim handle As Integer = Array.FindIndex(headers, Function(h) h.HeaderKey = pclaim.ClaimRootID)
         Assert.True(handle >= 0)
@@ -52,6 +57,11 @@ Public Class ClaimHistoryTests
         Assert.Empty(CType(frm.grdPaperClaims.DataSource, TorteDex.PaperClaimHeader()))
         frm.Close()
     End Sub
+
+    ''' <summary>The tables shown inside a control, the open detail levels included.</summary>
+    Private Shared Function Grids(ByVal ctl As Control) As IEnumerable(Of DataGridView)
+        Return ctl.Controls.OfType(Of DataGridView).Concat(ctl.Controls.Cast(Of Control).SelectMany(AddressOf Grids))
+    End Function
 
     ''' <summary>
     ''' Reproduce Claim writes a new 837 with the same claims as the original.
