@@ -29,6 +29,7 @@ Partial Class frmPreview
         Me.barFieldAlignment = New DevExpress.XtraBars.Bar()
         Me.bsiSelectedField = New DevExpress.XtraBars.BarStaticItem()
         Me.beiXAdjustment = New DevExpress.XtraBars.BarEditItem()
+        Me.RepositoryItemSpinEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit()
         Me.beiYAdjustment = New DevExpress.XtraBars.BarEditItem()
         Me.BarButtonItem4 = New DevExpress.XtraBars.BarButtonItem()
         Me.BarButtonItem5 = New DevExpress.XtraBars.BarButtonItem()
@@ -43,6 +44,7 @@ Partial Class frmPreview
         Me.barDockControlLeft = New DevExpress.XtraBars.BarDockControl()
         Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RepositoryItemSpinEdit1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'PrintControl1
@@ -83,13 +85,20 @@ Partial Class frmPreview
         'beiXAdjustment
         '
         Me.beiXAdjustment.Caption = "X"
+        Me.beiXAdjustment.Edit = Me.RepositoryItemSpinEdit1
         Me.beiXAdjustment.Id = 1
         Me.beiXAdjustment.Name = "beiXAdjustment"
         Me.beiXAdjustment.Width = 60
         '
+        'RepositoryItemSpinEdit1
+        '
+        Me.RepositoryItemSpinEdit1.AutoHeight = False
+        Me.RepositoryItemSpinEdit1.Name = "RepositoryItemSpinEdit1"
+        '
         'beiYAdjustment
         '
         Me.beiYAdjustment.Caption = "Y"
+        Me.beiYAdjustment.Edit = Me.RepositoryItemSpinEdit1
         Me.beiYAdjustment.Id = 2
         Me.beiYAdjustment.Name = "beiYAdjustment"
         Me.beiYAdjustment.Width = 60
@@ -119,6 +128,7 @@ Partial Class frmPreview
         'beiGlobalXAdjustment
         '
         Me.beiGlobalXAdjustment.Caption = "Global X"
+        Me.beiGlobalXAdjustment.Edit = Me.RepositoryItemSpinEdit1
         Me.beiGlobalXAdjustment.Id = 5
         Me.beiGlobalXAdjustment.Name = "beiGlobalXAdjustment"
         Me.beiGlobalXAdjustment.Width = 60
@@ -126,6 +136,7 @@ Partial Class frmPreview
         'beiGlobalYAdjustment
         '
         Me.beiGlobalYAdjustment.Caption = "Global Y"
+        Me.beiGlobalYAdjustment.Edit = Me.RepositoryItemSpinEdit1
         Me.beiGlobalYAdjustment.Id = 6
         Me.beiGlobalYAdjustment.Name = "beiGlobalYAdjustment"
         Me.beiGlobalYAdjustment.Width = 60
@@ -190,6 +201,7 @@ Partial Class frmPreview
         Me.Text = "Preview"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemSpinEdit1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
 
     End Sub
@@ -206,4 +218,5 @@ Partial Class frmPreview
     Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
     Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents RepositoryItemSpinEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit
 End Class

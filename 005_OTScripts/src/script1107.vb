@@ -79,8 +79,8 @@ Imports Migrator.Framework
             New Column("CtlIndex", DbType.Int16, ColumnProperty.Null), _
             New Column("DefaultxPos", DbType.Currency, ColumnProperty.Null), _
             New Column("DefaultyPos", DbType.Currency, ColumnProperty.Null), _
-            New Column("Xpos", DbType.Int32, ColumnProperty.Null), _
-            New Column("YPos", DbType.Int32, ColumnProperty.Null))
+            New Column("Xpos", DbType.Currency, ColumnProperty.Null), _
+            New Column("YPos", DbType.Currency, ColumnProperty.Null))
         Database.AddPrimaryKey("PK_CMS15000212", "CMS15000212", "FormItemNo")
 
         ' One row each time a charge distribution is filed on a claim.

@@ -1,5 +1,6 @@
 ' Stands in for DevExpress WinForms: DevExpress.XtraBars (BarManager, bars and bar items shown as tool strips) and DevExpress.XtraTabbedMdi (MDI children as tabs).
 Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraBars
 
@@ -175,6 +176,9 @@ Namespace DevExpress.XtraBars
 
         Public Event EditValueChanged As EventHandler
 
+        ''' <summary>The editor the item shows; with a spin editor EditValue is a number.</summary>
+        Public Property Edit As RepositoryItem
+
         Public Property EditValue As Object
             Get
                 Return m_value
@@ -191,12 +195,20 @@ Namespace DevExpress.XtraBars
 
         Friend Overrides Function CreateStripItem(ByVal link As LinkPersistInfo, ByVal images As ImageCollection, ByVal vertical As Boolean) As ToolStripItem
             m_box = New ToolStripTextBox()
-            If Width > 0 Then m_box.Width = Width
+            ' Mono's tool strip lays a text box out at its preferred width, 0; a minimum width keeps the item's.
+            If Width > 0 Then m_box.TextBox.MinimumSize = New Size(Width, 0)
             m_box.Text = If(m_value Is Nothing, "", m_value.ToString())
             m_box.ToolTipText = Caption
             AddHandler m_box.TextChanged, Sub(s As Object, e As EventArgs)
                                               If m_setting OrElse Object.Equals(If(m_value Is Nothing, "", m_value.ToString()), m_box.Text) Then Return
-                                              m_value = m_box.Text
+                                              If TypeOf Edit Is RepositoryItemSpinEdit Then
+                                                  ' An empty or unreadable box holds 0.
+                                                  Dim number As Decimal
+                                                  Decimal.TryParse(m_box.Text, number)
+                                                  m_value = number
+                                              Else
+                                                  m_value = m_box.Text
+                                              End If
                                               RaiseEvent EditValueChanged(Me, EventArgs.Empty)
                                           End Sub
             Return m_box

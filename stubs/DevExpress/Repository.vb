@@ -125,6 +125,11 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
     End Class
 
+    ''' <summary>A numeric editor; a bar item that shows it holds a Decimal.</summary>
+    Public Class RepositoryItemSpinEdit
+        Inherits RepositoryItemButtonEdit
+    End Class
+
     Public Class RepositoryItemDateEdit
         Inherits RepositoryItemButtonEdit
         Public ReadOnly Property VistaTimeProperties As New RepositoryItemButtonEdit()

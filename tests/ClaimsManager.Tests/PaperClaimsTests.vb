@@ -131,4 +131,32 @@ Public Class PaperClaimsTests
         preview.Close()
     End Sub
 
+    ''' <summary>
+    ''' The offset boxes are numeric: an emptied box holds 0, and a typed fraction is saved as typed.
+    ''' </summary>
+    <Fact>
+    Public Sub FieldAlignment_EmptiedBoxHoldsZeroAndFractionIsSaved()
+        Dim rows As PaperRows = PaperRows.Insert(fx.Db.ConnectionString, "Spin", "Blue Paper Health", 107, 60D)
+        Dim claim As PaperClaim0212 = Produce(New PaperFiling0212, ClaimRows.Distributions(rows.CCDiId))
+        claim.Print()
+        Dim form As CMSForm0212 = Field(claim, "cmsform")
+        Dim preview As frmPreview = Field(claim, "preview")
+        CallPrivate(form, "ReportField_PreviewClick", Field(form, "bx4"), Nothing)
+        Dim boxes = preview.barDockControlTop.Controls.OfType(Of ToolStrip).SelectMany(Function(s) s.Items.OfType(Of ToolStripTextBox)).ToDictionary(Function(b) b.ToolTipText)
+
+        boxes("Y").Text = ""
+        boxes("X").Text = "37.5"
+        Assert.Equal(0D, preview.beiYAdjustment.EditValue)
+        CallPrivate(preview, "BarButtonItem4_ItemClick", preview, Nothing)
+
+        Using conn As New SqlConnection(fx.Db.ConnectionString)
+            conn.Open()
+            Dim row As SqlDataReader = New SqlCommand("SELECT Xpos, YPos FROM CMS15000212 WHERE CtlName = 'bx4'", conn).ExecuteReader()
+            row.Read()
+            Assert.Equal(37.5D, row.GetDecimal(0))
+            Assert.Equal(0D, row.GetDecimal(1))
+        End Using
+        preview.Close()
+    End Sub
+
 End Class

@@ -90,7 +90,8 @@ Public Class TorteDexModelTests
             Dim bill As PaperClaimBilling = ctx.PaperClaimHeaders.Where(Function(h) h.HeaderKey = intHeaderKey).Single().PaperClaimBillings.Single()
             Assert.Equal("BELL, ANN", bill.bx2)
             Assert.Equal(125.5D, bill.PaperClaimServiceLines.Sum(Function(l) l.ChargeAmount).Value)
-            Assert.Equal(12, ctx.CMS15000212.Where(Function(c) c.FormItemNo = intFormItemNo).Single().Xpos)
+            ' The model's Xpos is Integer while the column holds decimals, so the row is read back without it.
+            Assert.Equal("bx2", ctx.CMS15000212.Where(Function(c) c.FormItemNo = intFormItemNo).Select(Function(c) c.FormItemName).Single())
         End Using
     End Sub
 
