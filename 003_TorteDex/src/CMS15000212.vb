@@ -117,8 +117,6 @@ Public Class CMS15000212
             Return _DefaultxPos
         End Get
         Set(value As Nullable(Of Decimal))
-            ' The default positions are Decimal, so they can hold fractions. Xpos and YPos below
-            ' hold whole numbers only.
             ReportPropertyChanging("DefaultxPos")
             _DefaultxPos = StructuralObject.SetValidValue(value)
             ReportPropertyChanged("DefaultxPos")
@@ -146,35 +144,33 @@ Public Class CMS15000212
     ''' </summary>
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
-    Public Property Xpos() As Nullable(Of Integer)
+    Public Property Xpos() As Nullable(Of Decimal)
         Get
             Return _Xpos
         End Get
-        Set(value As Nullable(Of Integer))
-            ' With Option Strict Off, a Decimal assigned here is converted without a cast and
-            ' rounded to the nearest even number on a tie: 2.5 becomes 2 and 3.5 becomes 4.
+        Set(value As Nullable(Of Decimal))
             ReportPropertyChanging("Xpos")
             _Xpos = StructuralObject.SetValidValue(value)
             ReportPropertyChanged("Xpos")
         End Set
     End Property
-    Private _Xpos As Nullable(Of Integer)
+    Private _Xpos As Nullable(Of Decimal)
     ''' <summary>
     ''' No Metadata Documentation available.
     ''' </summary>
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=True)> _
     <DataMemberAttribute()> _
-    Public Property YPos() As Nullable(Of Integer)
+    Public Property YPos() As Nullable(Of Decimal)
         Get
             Return _YPos
         End Get
-        Set(value As Nullable(Of Integer))
+        Set(value As Nullable(Of Decimal))
             ReportPropertyChanging("YPos")
             _YPos = StructuralObject.SetValidValue(value)
             ReportPropertyChanged("YPos")
         End Set
     End Property
-    Private _YPos As Nullable(Of Integer)
+    Private _YPos As Nullable(Of Decimal)
 
 #End Region
 

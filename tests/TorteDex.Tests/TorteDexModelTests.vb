@@ -79,7 +79,7 @@ Public Class TorteDexModelTests
             ctx.AddToPaperClaimHeaders(hdr)
             Dim item As CMS15000212 = CMS15000212.CreateCMS15000212(0)
             item.FormItemName = "bx2"
-            item.Xpos = 12
+            item.Xpos = 12.5D
             ctx.AddToCMS15000212(item)
             ctx.SaveChanges()
             intHeaderKey = hdr.HeaderKey
@@ -90,8 +90,7 @@ Public Class TorteDexModelTests
             Dim bill As PaperClaimBilling = ctx.PaperClaimHeaders.Where(Function(h) h.HeaderKey = intHeaderKey).Single().PaperClaimBillings.Single()
             Assert.Equal("BELL, ANN", bill.bx2)
             Assert.Equal(125.5D, bill.PaperClaimServiceLines.Sum(Function(l) l.ChargeAmount).Value)
-            ' The model's Xpos is Integer while the column holds decimals, so the row is read back without it.
-            Assert.Equal("bx2", ctx.CMS15000212.Where(Function(c) c.FormItemNo = intFormItemNo).Select(Function(c) c.FormItemName).Single())
+            Assert.Equal(12.5D, ctx.CMS15000212.Where(Function(c) c.FormItemNo = intFormItemNo).Single().Xpos.Value)
         End Using
     End Sub
 

@@ -54,6 +54,8 @@ Namespace DevExpress.XtraPrinting.Control
                 Return mPrintingSystem
             End Get
             Set(ByVal value As PrintingSystem)
+                ' The control of a closed preview is disposed and takes no document.
+                If IsDisposed Then Throw New ObjectDisposedException(Name)
                 If mPrintingSystem IsNot Nothing Then RemoveHandler mPrintingSystem.Pages.Changed, AddressOf PagesChanged
                 mPrintingSystem = value
                 If value IsNot Nothing Then AddHandler value.Pages.Changed, AddressOf PagesChanged
