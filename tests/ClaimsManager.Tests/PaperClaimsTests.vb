@@ -104,8 +104,9 @@ Public Class PaperClaimsTests
     End Sub
 
     ''' <summary>
-    ''' A click on a field of the 02/12 preview selects it for alignment; saving its offsets writes
-    ''' the field's CMS15000212 row and the rebuilt form prints the field there.
+    ''' A click on a field of the 02/12 preview selects it for alignment; the offset boxes are numeric
+    ''' (an emptied box holds 0) and saving writes the typed offsets, fraction included, to the field's
+    ''' CMS15000212 row, and the rebuilt form prints the field there. Closed, the preview opens anew.
     ''' </summary>
     <Fact>
     Public Sub FieldAlignment_SaveMovesTheFieldInTheRebuiltForm()
@@ -118,45 +119,24 @@ Public Class PaperClaimsTests
         CallPrivate(form, "ReportField_PreviewClick", label, Nothing)
         Assert.True(preview.barFieldAlignment.Visible)
 
-        preview.beiXAdjustment.EditValue = 40
-        preview.beiYAdjustment.EditValue = 120
+        Dim boxes = preview.barDockControlTop.Controls.OfType(Of ToolStrip).SelectMany(Function(s) s.Items.OfType(Of ToolStripTextBox)).ToDictionary(Function(b) b.ToolTipText)
+        boxes("Y").Text = ""
+        Assert.Equal(0D, preview.beiYAdjustment.EditValue)
+        boxes("X").Text = "40.5"
+        boxes("Y").Text = "120"
         CallPrivate(preview, "BarButtonItem4_ItemClick", preview, Nothing)
 
         Using conn As New SqlConnection(fx.Db.ConnectionString)
             conn.Open()
-            Assert.Equal(40D, CDec(New SqlCommand("SELECT Xpos FROM CMS15000212 WHERE CtlName = 'bx2'", conn).ExecuteScalar()))
+            Assert.Equal(40.5D, CDec(New SqlCommand("SELECT Xpos FROM CMS15000212 WHERE CtlName = 'bx2'", conn).ExecuteScalar()))
         End Using
         Dim rebuilt As CMSForm0212 = Field(claim, "cmsform")
-        Assert.Equal(New Drawing.PointF(40, 120), CType(Field(rebuilt, "bx2"), DevExpress.XtraReports.UI.XRLabel).LocationF)
+        Assert.Equal(New Drawing.PointF(40.5, 120), CType(Field(rebuilt, "bx2"), DevExpress.XtraReports.UI.XRLabel).LocationF)
+        ' Printing again after the preview is closed opens a new one.
         preview.Close()
-    End Sub
-
-    ''' <summary>
-    ''' The offset boxes are numeric: an emptied box holds 0, and a typed fraction is saved as typed.
-    ''' </summary>
-    <Fact>
-    Public Sub FieldAlignment_EmptiedBoxHoldsZeroAndFractionIsSaved()
-        Dim rows As PaperRows = PaperRows.Insert(fx.Db.ConnectionString, "Spin", "Blue Paper Health", 107, 60D)
-        Dim claim As PaperClaim0212 = Produce(New PaperFiling0212, ClaimRows.Distributions(rows.CCDiId))
         claim.Print()
-        Dim form As CMSForm0212 = Field(claim, "cmsform")
-        Dim preview As frmPreview = Field(claim, "preview")
-        CallPrivate(form, "ReportField_PreviewClick", Field(form, "bx4"), Nothing)
-        Dim boxes = preview.barDockControlTop.Controls.OfType(Of ToolStrip).SelectMany(Function(s) s.Items.OfType(Of ToolStripTextBox)).ToDictionary(Function(b) b.ToolTipText)
-
-        boxes("Y").Text = ""
-        boxes("X").Text = "37.5"
-        Assert.Equal(0D, preview.beiYAdjustment.EditValue)
-        CallPrivate(preview, "BarButtonItem4_ItemClick", preview, Nothing)
-
-        Using conn As New SqlConnection(fx.Db.ConnectionString)
-            conn.Open()
-            Dim row As SqlDataReader = New SqlCommand("SELECT Xpos, YPos FROM CMS15000212 WHERE CtlName = 'bx4'", conn).ExecuteReader()
-            row.Read()
-            Assert.Equal(37.5D, row.GetDecimal(0))
-            Assert.Equal(0D, row.GetDecimal(1))
-        End Using
-        preview.Close()
+        Assert.NotSame(preview, Field(claim, "preview"))
+        CType(Field(claim, "preview"), Form).Close()
     End Sub
 
 End Class
