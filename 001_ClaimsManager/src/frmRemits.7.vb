@@ -91,8 +91,11 @@ Partial Public Class frmRemits
                 Dim dist As CtrnChargeDistribution = (From d In Paymentdata.CtrnChargeDistributions Where d.CCDiId = ccdiId).First
                 Dim charge As ClientTransaction = dist.ClientTransaction
                 Dim paid As Decimal = line.LinePaymentAmount_2110_SVC03.GetValueOrDefault
-                Dim patResp As Decimal = (From a In line.RemitServiceLineAdjustments Where a.AdjCode_2110_CAS01 = "PR" Select a.AdjAmount_2110_CAS03.GetValueOrDefault).Sum
+                ' only what the charge does not hold yet: the patient responsibility beyond the client's
+                ' portion, and the allowed fee beyond the ERA's allowed amount (else the other CAS amounts)
+                Dim patResp As Decimal = Math.Max(0, check.AdjAmount.GetValueOrDefault - check.CCDiIDNetDue.GetValueOrDefault)
                 Dim otherAdj As Decimal = (From a In line.RemitServiceLineAdjustments Where a.AdjCode_2110_CAS01 <> "PR" Select a.AdjAmount_2110_CAS03.GetValueOrDefault).Sum
+                If check.AllowedAmt835.HasValue Then otherAdj = Math.Max(0, check.OTAllowedAmt.GetValueOrDefault - check.AllowedAmt835.Value)
 
                 Dim payment As New ClientTransaction
                 With payment

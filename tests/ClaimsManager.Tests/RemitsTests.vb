@@ -22,7 +22,8 @@ Public Class RemitsTests
 
     ''' <summary>
     ''' Two charges filed electronically, each with a client share, and the 835 that pays them: the
-    ''' first in full, the second less a patient responsibility of 20.00; a third line names no charge.
+    ''' first in full, the second 110.00 of an allowed 130.00 (contractual reduction 20.00, patient
+    ''' responsibility 20.00); a third line names no charge.
     ''' </summary>
     Private Function PaidCharges(ByRef full As ClaimRows, ByRef part As ClaimRows) As String
         full = fx.AddClaim("1234567893")
@@ -44,13 +45,13 @@ Public Class RemitsTests
         Dim segs As New List(Of String) From {
             "ISA*00*          *00*          *ZZ*BHH01          *ZZ*SENDER01       *240320*1200*^*00501*000000101*0*P*:",
             "GS*HP*BHH01*SENDER01*20240320*1200*101*X*005010X221A1", "ST*835*0001",
-            "BPR*I*280*C*ACH*CCP*01*999999999*DA*123456*1512345678**01*888888888*DA*654321*20240320",
+            "BPR*I*260*C*ACH*CCP*01*999999999*DA*123456*1512345678**01*888888888*DA*654321*20240320",
             "TRN*1*EFT7788*1512345678", "DTM*405*20240320", "N1*PR*Blue Harbor Health", "N3*PO Box 100", "N4*Albany*NY*12201",
             "N1*PE*Harbor Therapy Group*XX*1234567893", "LX*1",
             "CLP*" & full.ClntId & "*1*150*150*0*12*PAYER1*11*1", "NM1*QC*1*Carter*Sam****MI*MEM12345", "NM1*82*1*Reyes*Dana****XX*1234567893",
             "SVC*HC:90837*150*150**1", "DTM*472*20240304", "REF*6R*" & full.CCDiId, "AMT*B6*150",
-            "CLP*" & part.ClntId & "*1*150*130*20*12*PAYER2*11*1", "NM1*QC*1*Carter*Sam****MI*MEM12345", "NM1*82*1*Reyes*Dana****XX*1234567893",
-            "SVC*HC:90837*150*130**1", "DTM*472*20240304", "CAS*PR*2*20", "REF*6R*" & part.CCDiId, "AMT*B6*150",
+            "CLP*" & part.ClntId & "*1*150*110*20*12*PAYER2*11*1", "NM1*QC*1*Carter*Sam****MI*MEM12345", "NM1*82*1*Reyes*Dana****XX*1234567893",
+            "SVC*HC:90837*150*110**1", "DTM*472*20240304", "CAS*CO*45*20", "CAS*PR*2*20", "REF*6R*" & part.CCDiId, "AMT*B6*130",
             "CLP*999*1*90*0*0*12*PAYER3*11*1", "NM1*QC*1*Nobody*Ned****MI*X1",
             "SVC*HC:90837*90*0**1", "DTM*472*20240304", "REF*6R*999999", "AMT*B6*90"}
         segs.Add("SE*" & (segs.Count - 1) & "*0001")
@@ -98,7 +99,8 @@ Public Class RemitsTests
 
     ''' <summary>
     ''' Process Payments posts the checked lines: a payment with its allocation to each charge's
-    ''' insurance share, the patient responsibility moved to the client's share, and the lines
+    ''' insurance share, reduced by the contractual and patient-responsibility amounts, the latter
+    ''' moved to the client's share, and the lines
     ''' marked processed; the line with no charge is reported and left unposted.
     ''' </summary>
     <Fact>
@@ -115,10 +117,11 @@ Public Class RemitsTests
         Assert.Contains("Nobody", Common.AlertError)
         Assert.Equal(150D, CDec(Scalar("SELECT CCDiAmountPaid FROM CtrnChargeDistributions WHERE CCDiId = " & full.CCDiId)))
         Assert.Equal(0D, CDec(Scalar("SELECT CCDiAmountDue FROM CtrnChargeDistributions WHERE CCDiId = " & full.CCDiId)))
-        Assert.Equal(130D, CDec(Scalar("SELECT CCDiAmountPaid FROM CtrnChargeDistributions WHERE CCDiId = " & part.CCDiId)))
-        Assert.Equal(-20D, CDec(Scalar("SELECT CCDiAdjustment FROM CtrnChargeDistributions WHERE CCDiId = " & part.CCDiId)))
+        Assert.Equal(110D, CDec(Scalar("SELECT CCDiAmountPaid FROM CtrnChargeDistributions WHERE CCDiId = " & part.CCDiId)))
+        Assert.Equal(-40D, CDec(Scalar("SELECT CCDiAdjustment FROM CtrnChargeDistributions WHERE CCDiId = " & part.CCDiId)))
+        Assert.Equal(0D, CDec(Scalar("SELECT CCDiAmountDue FROM CtrnChargeDistributions WHERE CCDiId = " & part.CCDiId)))
         Assert.Equal(20D, CDec(Scalar("SELECT CCDiAmountDue FROM CtrnChargeDistributions WHERE CCDiType = 0 AND CtrnId = " & part.CtrnId)))
-        Assert.Equal(130D, CDec(Scalar("SELECT SUM(PallAmount) FROM PaymentAllocations WHERE CCDiId = " & part.CCDiId)))
+        Assert.Equal(110D, CDec(Scalar("SELECT SUM(PallAmount) FROM PaymentAllocations WHERE CCDiId = " & part.CCDiId)))
         Assert.Equal(2, CInt(Scalar("SELECT COUNT(*) FROM RemitServiceLineDetails WHERE ProcessedOn IS NOT NULL AND LineItemControlNum_2110_REF02 IN ('" & full.CCDiId & "', '" & part.CCDiId & "')")))
         ' only the unposted alert line is left in the list
         Assert.Equal(1, frm.grdvClaims.DataRowCount)
@@ -141,17 +144,17 @@ Public Class RemitsTests
 
     ''' <summary>
     ''' Comparing the line shows the ERA beside the charge; its charge, opened in frmOTUpdate, takes a
-    ''' new split of the allowed fee, and Save writes the shares and the charge's balance.
+    ''' new split of the allowed fee, and Save writes the shares and the charge's balance; the line
+    ''' then posts without taking the ERA's adjustments a second time.
     ''' </summary>
     <Fact>
     Public Sub CompareAndCorrectCharge_SavesTheNewSplit()
         Dim full As ClaimRows = Nothing, part As ClaimRows = Nothing
         Dim frm As frmRemits = ShowClaims(PaidCharges(full, part))
         Dim lineKey As Integer = Scalar("SELECT MAX(ServiceLineKey) FROM RemitServiceLineDetails WHERE LineItemControlNum_2110_REF02 = '" & part.CCDiId & "'")
-        frm.Close()
 
         Dim compare As New frmRemitCompare(lineKey)
-        Assert.Equal("130.00", compare.txt835PaymentAmt.Text)
+        Assert.Equal("110.00", compare.txt835PaymentAmt.Text)
         Assert.Equal("20.00", compare.txt835PatientResponse.Text)
         Assert.Equal("150.00", compare.txtOTAllowedFee.Text)
         Assert.Contains("patient responsibility", compare.lblShowAlerts.Text)
@@ -173,6 +176,17 @@ Public Class RemitsTests
         Assert.Equal(-20D, CDec(Scalar("SELECT CtrnFeeAdjustment FROM ClientTransactions WHERE CtrnId = " & part.CtrnId)))
         Assert.Equal(130D, CDec(Scalar("SELECT CtrnSumOfCCDIAmountDue FROM ClientTransactions WHERE CtrnId = " & part.CtrnId)))
         compare.Close()
+
+        For h As Integer = 0 To frm.grdvClaims.DataRowCount - 1
+            If CStr(frm.grdvClaims.GetRowCellValue(h, "ControlID")) = CStr(part.CCDiId) Then frm.CheckSelection.SelectRow(h, True)
+        Next
+        CloseMessages(Sub() CallPrivate(frm, "cmdProcessPayment_Click", frm, EventArgs.Empty))
+        Assert.Equal(0D, CDec(Scalar("SELECT CCDiAdjustment FROM CtrnChargeDistributions WHERE CCDiId = " & part.CCDiId)))
+        Assert.Equal(0D, CDec(Scalar("SELECT CCDiAmountDue FROM CtrnChargeDistributions WHERE CCDiId = " & part.CCDiId)))
+        Assert.Equal(20D, CDec(Scalar("SELECT CCDiFixedAmount FROM CtrnChargeDistributions WHERE CCDiType = 0 AND CtrnId = " & part.CtrnId)))
+        Assert.Equal(110D, CDec(Scalar("SELECT CtrnSumOfCCDIAmountPaid FROM ClientTransactions WHERE CtrnId = " & part.CtrnId)))
+        Assert.Equal(20D, CDec(Scalar("SELECT CtrnSumOfCCDIAmountDue FROM ClientTransactions WHERE CtrnId = " & part.CtrnId)))
+        frm.Close()
     End Sub
 
     ''' <summary>
