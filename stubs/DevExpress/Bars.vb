@@ -124,6 +124,10 @@ Namespace DevExpress.XtraBars
         End Property
 
         Friend Sub OnClick(ByVal link As LinkPersistInfo)
+            ' A click on an item of the manager ends the editing in its edit items first.
+            For Each it As BarItem In Manager.Items
+                If TypeOf it Is BarEditItem Then CType(it, BarEditItem).PostEdit()
+            Next
             RaiseEvent ItemClick(Manager, New ItemClickEventArgs(Me, link))
         End Sub
 
@@ -166,13 +170,12 @@ Namespace DevExpress.XtraBars
         End Function
     End Class
 
-    ''' <summary>An editor in a bar; EditValue is what it holds.</summary>
+    ''' <summary>An editor in a bar; EditValue is what it holds, posted from its box when the editing ends.</summary>
     Public Class BarEditItem
         Inherits BarItem
 
         Private m_value As Object
         Private m_box As ToolStripTextBox
-        Private m_setting As Boolean
 
         Public Event EditValueChanged As EventHandler
 
@@ -185,13 +188,23 @@ Namespace DevExpress.XtraBars
             End Get
             Set(ByVal value As Object)
                 m_value = value
-                ' Mono raises TextChanged with an empty text first while the text is set from code.
-                m_setting = True
                 If m_box IsNot Nothing Then m_box.Text = If(value Is Nothing, "", value.ToString())
-                m_setting = False
                 RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
+
+        ''' <summary>Takes what was typed into the box as EditValue; the box then shows EditValue.</summary>
+        Friend Sub PostEdit()
+            If m_box Is Nothing OrElse Object.Equals(If(m_value Is Nothing, "", m_value.ToString()), m_box.Text) Then Return
+            If TypeOf Edit Is RepositoryItemSpinEdit Then
+                ' An empty or unreadable box holds 0.
+                Dim number As Decimal
+                Decimal.TryParse(m_box.Text, number)
+                EditValue = number
+            Else
+                EditValue = m_box.Text
+            End If
+        End Sub
 
         Friend Overrides Function CreateStripItem(ByVal link As LinkPersistInfo, ByVal images As ImageCollection, ByVal vertical As Boolean) As ToolStripItem
             m_box = New ToolStripTextBox()
@@ -199,18 +212,10 @@ Namespace DevExpress.XtraBars
             If Width > 0 Then m_box.TextBox.MinimumSize = New Size(Width, 0)
             m_box.Text = If(m_value Is Nothing, "", m_value.ToString())
             m_box.ToolTipText = Caption
-            AddHandler m_box.TextChanged, Sub(s As Object, e As EventArgs)
-                                              If m_setting OrElse Object.Equals(If(m_value Is Nothing, "", m_value.ToString()), m_box.Text) Then Return
-                                              If TypeOf Edit Is RepositoryItemSpinEdit Then
-                                                  ' An empty or unreadable box holds 0.
-                                                  Dim number As Decimal
-                                                  Decimal.TryParse(m_box.Text, number)
-                                                  m_value = number
-                                              Else
-                                                  m_value = m_box.Text
-                                              End If
-                                              RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-                                          End Sub
+            AddHandler m_box.KeyDown, Sub(s As Object, e As KeyEventArgs)
+                                          If e.KeyCode = Keys.Enter Then PostEdit()
+                                      End Sub
+            AddHandler m_box.Leave, Sub(s As Object, e As EventArgs) PostEdit()
             Return m_box
         End Function
     End Class

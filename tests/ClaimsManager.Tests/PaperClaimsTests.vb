@@ -105,8 +105,9 @@ Public Class PaperClaimsTests
 
     ''' <summary>
     ''' A click on a field of the 02/12 preview selects it for alignment; the offset boxes are numeric
-    ''' (an emptied box holds 0) and saving writes the typed offsets, fraction included, to the field's
-    ''' CMS15000212 row, and the rebuilt form prints the field there. Closed, the preview opens anew.
+    ''' and post on Enter (a negative offset becomes 0, an emptied box holds 0); Save Field posts the
+    ''' typed offsets, fraction included, and writes them to the field's CMS15000212 row, and the
+    ''' rebuilt form prints the field there. Closed, the preview opens anew.
     ''' </summary>
     <Fact>
     Public Sub FieldAlignment_SaveMovesTheFieldInTheRebuiltForm()
@@ -119,12 +120,19 @@ Public Class PaperClaimsTests
         CallPrivate(form, "ReportField_PreviewClick", label, Nothing)
         Assert.True(preview.barFieldAlignment.Visible)
 
-        Dim boxes = preview.barDockControlTop.Controls.OfType(Of ToolStrip).SelectMany(Function(s) s.Items.OfType(Of ToolStripTextBox)).ToDictionary(Function(b) b.ToolTipText)
+        Dim items = preview.barDockControlTop.Controls.OfType(Of ToolStrip).SelectMany(Function(s) s.Items.OfType(Of ToolStripItem))
+        Dim boxes = items.OfType(Of ToolStripTextBox).ToDictionary(Function(b) b.ToolTipText)
+        For Each typed As String In {"-", "-2", "-25"} : boxes("X").Text = typed : Next
+        Assert.Equal("-25", boxes("X").Text)
         boxes("Y").Text = ""
+        CallPrivate(boxes("X").TextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        CallPrivate(boxes("Y").TextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.Equal("0", boxes("X").Text)
+        Assert.Equal(0D, CDec(preview.beiXAdjustment.EditValue))
         Assert.Equal(0D, preview.beiYAdjustment.EditValue)
         boxes("X").Text = "40.5"
         boxes("Y").Text = "120"
-        CallPrivate(preview, "BarButtonItem4_ItemClick", preview, Nothing)
+        items.Single(Function(i) i.Text = "Save Field").PerformClick()
 
         Using conn As New SqlConnection(fx.Db.ConnectionString)
             conn.Open()
