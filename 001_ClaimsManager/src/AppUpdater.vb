@@ -23,8 +23,13 @@ Public Class AppUpdater
     Private Function GetNewVersionInfo() As String
         Dim oInfo As String = ""
         Dim oReader As XmlDocument = New XmlDocument
-        oReader.Load("http://www.updates.example/programs/OT10Update/OTUpdate.xml")
-        oInfo = oReader.GetElementsByTagName("CMVersion").Item(0).InnerXml
+        Try
+            oReader.Load("http://www.updates.example/programs/OT10Update/OTUpdate.xml")
+            Dim oNode As XmlNode = oReader.GetElementsByTagName("CMVersion").Item(0)
+            If oNode IsNot Nothing Then oInfo = oNode.InnerXml
+        Catch ex As Exception
+            oInfo = ""
+        End Try
         Return oInfo
     End Function
 
@@ -34,6 +39,7 @@ Public Class AppUpdater
     Public Function IsNewVersionAvailable() As Boolean
         If IsConnectionAvailable() Then
             Dim newVersion As String = GetNewVersionInfo()
+            If newVersion = "" Then Return False
             Dim CurrentVersion As String = Application.ProductVersion
             Dim newversionformat As New Version(newVersion)
             Dim currentversionformat As New Version(CurrentVersion)
