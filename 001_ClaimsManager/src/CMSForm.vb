@@ -32,7 +32,7 @@ Partial Public Class CMSForm
     Private Sub bx20LabCharges_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles bx20LabCharges.BeforePrint
         ' Prints the lab charge with a space in place of the decimal point, so 125.5 becomes "125
         ' 50".
-        bx20LabCharges.Text = CDec(GetCurrentColumnValue("bx20LabCharges")).ToString("#####0.00").Replace(".", " ")
+        bx20LabCharges.Text = CDec(GetCurrentColumnValue("bx20LabCharges")).ToString("#####0.00").Replace(Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator, " ")
     End Sub
 
     Private Sub bx33BillPhone_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles bx33BillPhone.BeforePrint
@@ -114,7 +114,7 @@ Partial Public Class CMSForm
                     ' The first three characters go in the left box. The right box starts at index
                     ' 4, skipping the character at index 3, so "250.01" prints as "250" and "01".
                     ' A code of exactly four characters leaves the right box empty.
-                    bx21Diag1L.Text = .bx21Diag1.Substring(0, 3)
+                    bx21Diag1L.Text = Mid(.bx21Diag1, 1, 3)
                     If (.bx21Diag1.Length > 3) Then
                         bx21Diag1R.Text = .bx21Diag1.Substring(4)
                     Else
@@ -127,7 +127,7 @@ Partial Public Class CMSForm
                     bx21Diag1R.Text = ""
                 End If
                 If (Not .bx21Diag2 Is Nothing) Then
-                    bx21Diag2L.Text = .bx21Diag2.Substring(0, 3)
+                    bx21Diag2L.Text = Mid(.bx21Diag2, 1, 3)
                     If (.bx21Diag2.Length > 3) Then
                         bx21Diag2R.Text = .bx21Diag2.Substring(4)
                     Else
@@ -138,7 +138,7 @@ Partial Public Class CMSForm
                     bx21Diag2R.Text = ""
                 End If
                 If (Not .bx21Diag3 Is Nothing) Then
-                    bx21Diag3L.Text = .bx21Diag3.Substring(0, 3)
+                    bx21Diag3L.Text = Mid(.bx21Diag3, 1, 3)
                     If (.bx21Diag3.Length > 3) Then
                         bx21Diag3R.Text = .bx21Diag3.Substring(4)
                     Else
@@ -149,7 +149,7 @@ Partial Public Class CMSForm
                     bx21Diag3R.Text = ""
                 End If
                 If (Not .bx21Diag4 Is Nothing) Then
-                    bx21Diag4L.Text = .bx21Diag4.Substring(0, 3)
+                    bx21Diag4L.Text = Mid(.bx21Diag4, 1, 3)
                     If (.bx21Diag4.Length > 3) Then
                         bx21Diag4R.Text = .bx21Diag4.Substring(4)
                     Else
