@@ -37,8 +37,9 @@ Partial Public Class CMSForm0212
             ' Two spaces go after the first three characters: "5551234567" prints as "555
             ' 1234567". Mid returns empty past the end, so short text does not fail.
             Me.bx7Phone.Text = Mid(Me.bx7Phone.Text, 1, 3) & "  " & Mid(Me.bx7Phone.Text, 4)
+            CheckAlignMode(sender, e)
         Else
-            ' This label is not in CheckAlignMode's Handles list, so only this branch reaches it.
+            ' This label is not in CheckAlignMode's Handles list, so both branches call it here.
             CheckAlignMode(sender, e)
         End If
     End Sub
@@ -63,6 +64,7 @@ Partial Public Class CMSForm0212
     Private Sub bx33BillPhone_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles bx33BillPhone.BeforePrint
         If Not isAlignMode Then
             Me.bx33BillPhone.Text = Mid(Me.bx33BillPhone.Text, 1, 3) & "  " & Mid(Me.bx33BillPhone.Text, 4)
+            CheckAlignMode(sender, e)
         Else
             ' The twelve-character sample is spaced the same way as real numbers, so the alignment
             ' preview shows the printed width.
@@ -157,6 +159,7 @@ Partial Public Class CMSForm0212
             End If
             ' This also applies to override text, so an override of "10.00" prints as "10 00".
             Me.bx30.Text = Me.bx30.Text.Replace(System.Globalization.CultureInfo.CurrentUICulture.NumberFormat.NumberDecimalSeparator, " ")
+            CheckAlignMode(sender, e)
         Else
             CheckAlignMode(sender, e)
         End If
