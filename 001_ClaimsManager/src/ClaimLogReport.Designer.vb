@@ -326,7 +326,7 @@ Partial Class ClaimLogReport
         Me.XrLabel10.StylePriority.UseFont = False
         XrSummary1.FormatString = "{0}"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel10.Summary = XrSummary1
         Me.XrLabel10.Text = "XrLabel10"
         '
