@@ -15,8 +15,8 @@ Public Class Common
     End Structure
 
     Private Shared _sqlServerName As String
-    Private Shared _sqlServerLogin As String
-    Private Shared _sqlServerPassword As String
+    Private Shared _sqlServerLogin As String = "OTMaster"
+    Private Shared _sqlServerPassword As String = "<password>"
     Private Shared _sqlDatabaseName As String
     Private Shared _OTUser As String
     Private Shared _AlertError As String
@@ -216,8 +216,8 @@ Public Class Common
         sqlbuilder.DataSource = _sqlServerName
         sqlbuilder.InitialCatalog = _sqlDatabaseName
         sqlbuilder.IntegratedSecurity = False
-        sqlbuilder.UserID = "OTMaster"
-        sqlbuilder.Password = "<password>"
+        sqlbuilder.UserID = _sqlServerLogin
+        sqlbuilder.Password = _sqlServerPassword
         sqlbuilder.MultipleActiveResultSets = True
         connStr = sqlbuilder.ToString()
         Dim entityBuilder As New EntityClient.EntityConnectionStringBuilder()
@@ -237,7 +237,7 @@ Public Class Common
             entityBuilder.Metadata = "res://*/PaymentsModel.csdl|res://*/PaymentsModel.ssdl|res://*/PaymentsModel.msl"
         ElseIf entityname = "ClientChargeEntities" Then
             entityBuilder.Metadata = "res://*/ClientChargeDist.csdl|res://*/ClientChargeDist.ssdl|res://*/ClientChargeDist.msl"
-        ElseIf entityname = "SettingsModel" Then
+        ElseIf entityname = "SettingsModel" OrElse entityname = "SettingsEntities" Then
             entityBuilder.Metadata = "res://*/SettingsModel.csdl|res://*/SettingsModel.ssdl|res://*/SettingsModel.msl"
         End If
         Return entityBuilder.ToString()
@@ -276,13 +276,17 @@ Public Class Common
         Dim sqlComm As New SqlCommand("SELECT DfltFieldName, DfltValue FROM DefaultFieldValues WHERE DfltFieldName='UseICD10'", sqlConn)
         isUsingICD10 = False
 
-        sqlConn.Open()
-        Dim reader As SqlDataReader = sqlComm.ExecuteReader()
-        While reader.Read()
-            If reader.Item("DfltValue") = 1 Then isUsingICD10 = True
-        End While
-        sqlConn.Dispose()
-        sqlComm.Dispose()
+        Try
+            sqlConn.Open()
+            Using reader As SqlDataReader = sqlComm.ExecuteReader()
+                While reader.Read()
+                    If reader.Item("DfltValue") = 1 Then isUsingICD10 = True
+                End While
+            End Using
+        Finally
+            sqlConn.Dispose()
+            sqlComm.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
