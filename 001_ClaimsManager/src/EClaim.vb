@@ -14,7 +14,7 @@ Partial Public Class EClaim
 
     Public Overrides Sub Print()
 
-        Dim m_DBContext As New ElectronicClaimEntities(GetElecClaimEntityConnection)
+        Using m_DBContext As New ElectronicClaimEntities(GetElecClaimEntityConnection)
 
         Dim strPath As String = AppDomain.CurrentDomain.BaseDirectory
         Dim stringArray() As String
@@ -343,12 +343,12 @@ Partial Public Class EClaim
                             If Not curSubciber.PayerSecIDValues Is Nothing Then
                                 ' The value is read as "qualifier,value" pairs separated by "|".
                                 ' For example, "G2,123|LU,AB" gives REF(1) G2/123 and REF(2)
-                                ' LU/AB. Every entry must contain a comma, or secIDValues(1)
-                                ' throws IndexOutOfRangeException; this includes the single empty
-                                ' entry that an empty string produces.
+                                ' LU/AB. An entry without a comma is skipped; this includes the
+                                ' single empty entry that an empty string produces.
                                 stringArray = Split(curSubciber.PayerSecIDValues, "|")
                                 For Each sid As String In stringArray
                                     Dim secIDValues() As String = Split(sid, ",")
+                                    If secIDValues.Length < 2 Then Continue For
                                     AdditionalIDCtr = AdditionalIDCtr + 1
                                     ediDataSegment.Set(segGS, ediTRXHDR.CreateDataSegment("HL\NM1(2)\REF(" & AdditionalIDCtr & ")"))
                                     segGS.DataElementValue(1) = secIDValues(0)
@@ -365,6 +365,7 @@ Partial Public Class EClaim
                                 stringArray = Split(curSubciber.BillProvSecIDValues, "|")
                                 For Each sid As String In stringArray
                                     Dim secIDValues() As String = Split(sid, ",")
+                                    If secIDValues.Length < 2 Then Continue For
                                     AdditionalIDCtr = AdditionalIDCtr + 1
                                     ediDataSegment.Set(segGS, ediTRXHDR.CreateDataSegment("HL\NM1(2)\REF(" & AdditionalIDCtr & ")"))
                                     segGS.DataElementValue(1) = secIDValues(0)
@@ -387,7 +388,7 @@ Partial Public Class EClaim
                                 ediDataSegment.Set(segGS, ediTRXHDR.CreateDataSegment("HL\PAT"))
                                 segGS.DataElementValue(1) = curDependent.PatRelToSubscriber
 
-                                ediDataSegment.Set(segGS, ediTRXHDR.CreateDataSegment("HL\NM1"))
+                                ediDataSegment.Set(segGS, ediTRXHDR.CreateDataSegment("HL\NM1\NM1"))
                                 segGS.DataElementValue(1) = "QC"
                                 segGS.DataElementValue(2) = "1"
                                 segGS.DataElementValue(3) = curDependent.DepLastName
@@ -448,6 +449,7 @@ Partial Public Class EClaim
             ' interchange processed.
             oEdiDoc.Save(strEDIFile)
         End If
+        End Using
     End Sub
 
 End Class
