@@ -810,6 +810,7 @@ Public Class ElectronicFiling
             eclaim.ClaimRootID = header.FuncGroup.Interchange.Interkey
 
         End If
+        eclaimsdata.Dispose()
 
         ' Warnings appear one dialog at a time in this fixed order. The same texts are joined with
         ' "<BR/>" for Common.ElectronicErrors, which ends up empty when no warning is active.
