@@ -58,7 +58,7 @@ Public MustInherit Class Filing
             'parse address1, address2, and csz fields
             'looking for if present, city , state, zipcode
             result.Name = name
-            Dim pattern As String = "(.*),\s{0,3}([A-Z]{2})\s{0,3}-{0,1}\s{0,3}(\d{5})-{0,1}(\d{4}){0,1}"
+            Dim pattern As String = "(.*),\s{0,3}([A-Z]{2})\s{0,3}-{0,1}\s{0,3}(\d{5})-{0,1}((?:\d{4}){0,1})"
             Dim parsed As String()
             parsed = Text.RegularExpressions.Regex.Split(addr1, pattern)
             'parsed array will be test,csz match then city,state,zip,zipexit
@@ -145,7 +145,7 @@ Public MustInherit Class Filing
             pntr = Integer.Parse(pntrstr)
         Catch ex As Exception
             'try converting from char
-            pntr = Convert.ToInt32(Asc(pntrstr) - 64)
+            If Not String.IsNullOrEmpty(pntrstr) Then pntr = Convert.ToInt32(Asc(pntrstr) - 64)
         End Try
 
         If Not clntdiag Is Nothing Then
