@@ -152,7 +152,11 @@ Public Class FilterSettings
         For Each item In idList
             iclause = iclause & item & ", "
         Next
-        iclause = iclause.Remove(iclause.Length - 2)
+        If idList.Count > 0 Then
+            iclause = iclause.Remove(iclause.Length - 2)
+        Else
+            iclause = iclause & "NULL"
+        End If
         iclause = iclause & ") "
 
         Return iclause
