@@ -29,6 +29,8 @@ Partial Friend Class MyApplication
         Dim i As Integer = 0
         Dim sArg2 As String = ""
         Dim jetdbpath As String = ""
+        Dim loginGiven As Boolean = False
+        Dim passwordGiven As Boolean = False
         Try
             If myCommandLine.Count > 0 Then
                 While i < myCommandLine.Count
@@ -45,9 +47,11 @@ Partial Friend Class MyApplication
                     ElseIf sArg = "-u" Or sArg = "-sqluser" Then
                         i += 1
                             Common.SqlServerLogin = myCommandLine.Item(i)
+                            loginGiven = True
                     ElseIf sArg = "-p" Or sArg = "-sqlpassword" Then
                         i += 1
                             Common.SqlServerPassword = myCommandLine.Item(i)
+                            passwordGiven = True
                     ElseIf sArg = "-a" Or sArg = "-action" Then
                         i += 1
                             sArg2 = myCommandLine.Item(i)
@@ -68,8 +72,12 @@ Partial Friend Class MyApplication
                     End If
                     i += 1
                 End While
-                Common.SqlServerLogin = "OTMaster"
-                Common.SqlServerPassword = "<SQL_PASSWORD>"
+                If Not loginGiven Then
+                    Common.SqlServerLogin = "OTMaster"
+                End If
+                If Not passwordGiven Then
+                    Common.SqlServerPassword = "<SQL_PASSWORD>"
+                End If
 
                 ' The action value is not lowercased, so only "wizard" or "wiz" exactly opens the
                 ' wizard; any other action does nothing here.
@@ -87,9 +95,9 @@ Partial Friend Class MyApplication
                 e.Cancel = True
             End If
         Catch ex As Exception
-            ' The error is only shown; e.Cancel stays unset, so startup continues to the main
-            ' form.
+            ' The error is shown and startup is cancelled, so the main form does not open.
             MessageBox.Show(ex.ToString, "Application Startup Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, CType(&H40000, System.Windows.Forms.MessageBoxOptions))
+            e.Cancel = True
             If ex.InnerException Is Nothing Then
             Else
 
