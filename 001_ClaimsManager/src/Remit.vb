@@ -99,6 +99,7 @@ Public Class Remit
         Dim remitServiceLineAmount As RemitServiceLineAmount
         Dim remitServiceLineRemark As RemitServiceLineRemark
 
+        Try
         While Not useg Is Nothing
             ' Area splits the transaction as this method uses it. Area 0 carries the envelope, of
             ' which only IEA is read. Area 1 is the header with BPR, TRN, REF, DTM and the N1
@@ -820,8 +821,10 @@ Public Class Remit
 
         End While
 
-        ' Closed before saving. If an exception is thrown earlier, this line is skipped.
-        udoc.Close()
+        ' Closed before saving, and also when an exception is thrown in the loop.
+        Finally
+            udoc.Close()
+        End Try
         ' Every entity from the file is written by this single SaveChanges at the end. Any
         ' exception raised earlier leaves the loop before this line, so nothing from the file is
         ' stored. That includes a Decimal.Parse, CInt or Date.ParseExact failure on a malformed
