@@ -9,8 +9,8 @@ Public Class RemitCalcs
         Dim intSecondaryCCDiID As Integer = 0
         Dim intCtrnID As Integer = 0
         Try
-            Dim OTE As New FenneTor.OTEntities(Common.GetEntityConnection("OTEntities"))
-            Dim PE As New TorteDex.PaymentEntities(Common.GetEntityConnection("PaymentEntities"))
+            Using OTE As New FenneTor.OTEntities(Common.GetEntityConnection("OTEntities")), _
+                  PE As New TorteDex.PaymentEntities(Common.GetEntityConnection("PaymentEntities"))
 
             Dim CtrnId As Integer = (From t In OTE.Distributions
                         Where t.CCDiId = intCCDiID
@@ -29,6 +29,7 @@ Public Class RemitCalcs
                     intSecondaryCCDiID = CCDiId
                 End If
             End If
+            End Using
 
         Catch ex As Exception
             intSecondaryCCDiID = 0
