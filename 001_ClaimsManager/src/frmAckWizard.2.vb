@@ -10,16 +10,18 @@ Partial Public Class frmAckWizard
 
     Private Sub btnedtAckFile_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles btnedtAckFile.ButtonClick
         dlgFile.Filter = "Acknowledgement Files (*.999)|*.999|All files (*.*)|*.*"
-        dlgFile.ShowDialog()
-        btnedtAckFile.Text = dlgFile.FileName
-        ackfilepath = dlgFile.FileName
+        If dlgFile.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            btnedtAckFile.Text = dlgFile.FileName
+            ackfilepath = dlgFile.FileName
+        End If
     End Sub
 
     Private Sub btnedtClaimFile_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles btnedtClaimFile.ButtonClick
         dlgFile.Filter = "Claim Files (*.837)|*.837|All files (*.*)|*.*"
-        dlgFile.ShowDialog()
-        btnedtClaimFile.Text = dlgFile.FileName
-        clmfilepath = dlgFile.FileName
+        If dlgFile.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+            btnedtClaimFile.Text = dlgFile.FileName
+            clmfilepath = dlgFile.FileName
+        End If
     End Sub
 
     Private Sub rdgrpClaimFileExists_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdgrpClaimFileExist.SelectedIndexChanged
@@ -88,11 +90,13 @@ Partial Public Class frmAckWizard
         seDocA.ElementTerminator = "*"
         seDocA.CompositeTerminator = ":"
         seDocA.ReleaseIndicator = "\"
+        Try
         seDocA.LoadEdi(strfileLoc)
 
         seSeg = seDocA.FirstDataSegment
         tlstAckContent.ClearNodes()
         tlstAckContent.BeginUnboundLoad()
+        Try
 
         ' trno stays Nothing, so every node is appended at the root and the tree is a flat list.
         trno = Nothing
@@ -170,8 +174,12 @@ Partial Public Class frmAckWizard
             ediDataSegment.Set(seSeg, seSeg.Next)
         End While
 
+        Finally
         tlstAckContent.EndUnboundLoad()
+        End Try
+        Finally
         seDocA.Close()
+        End Try
 
     End Sub
 
@@ -223,11 +231,13 @@ Partial Public Class frmAckWizard
         seDocA.ElementTerminator = "*"
         seDocA.CompositeTerminator = ":"
         seDocA.ReleaseIndicator = "\"
+        Try
         seDocA.LoadEdi(strfileLoc)
 
         seSeg = seDocA.FirstDataSegment
         tlstClmContent.ClearNodes()
         tlstClmContent.BeginUnboundLoad()
+        Try
 
         trno = Nothing
         segline = 1
@@ -272,8 +282,12 @@ Partial Public Class frmAckWizard
             ediDataSegment.Set(seSeg, seSeg.Next)
         End While
 
+        Finally
         tlstClmContent.EndUnboundLoad()
+        End Try
+        Finally
         seDocA.Close()
+        End Try
 
     End Sub
 
