@@ -93,7 +93,7 @@ Partial Public Class frmAckWizard
                 Dim clm As Interchange = CType(grdvwElecMain.GetRow(0), Interchange)
                 If clm IsNot Nothing Then
                     wpReprodProgress.Visible = True
-                    ReproduceClaimWorker.RunWorkerAsync(clm.Interkey)
+                    If Not ReproduceClaimWorker.IsBusy Then ReproduceClaimWorker.RunWorkerAsync(clm.Interkey)
                 Else
                     wpReprodProgress.Visible = False
                 End If
@@ -124,6 +124,10 @@ Partial Public Class frmAckWizard
     ''' Raised on the UI thread, so the claim tree can be filled here.
     ''' </summary>
     Private Sub ReproduceClaimWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles ReproduceClaimWorker.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, "Claim Reproduction")
+            Exit Sub
+        End If
         clmfilepath = e.Result
         LoadClaimFile(clmfilepath)
         wizAckRead.SetNextPage()
