@@ -95,11 +95,13 @@ Public Class frmClaimProcResult
             End If
         End If
 
-        ' The 02/12 checks run after the 1500 checks, so their visibility settings override the
-        ' 1500 block. Only the noOfPClms step below turns the paper row back on.
+        ' The 02/12 checks run after the 1500 checks, so when a 02/12 claim is present its
+        ' visibility settings override the 1500 block. Only the noOfPClms step below turns the paper row back on.
         If pprClaim0212 Is Nothing Then
-            lcPClaimLabel.ContentVisible = False
-            lcPClaimPrint.ContentVisible = False
+            If pprClaim Is Nothing Then
+                lcPClaimLabel.ContentVisible = False
+                lcPClaimPrint.ContentVisible = False
+            End If
         Else
             If (pprClaim0212.DistributionList.Count = 0) And (pprClaim0212.ClaimRootID > 0) Then
                 If isReproduced Then
