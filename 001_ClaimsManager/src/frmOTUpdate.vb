@@ -49,6 +49,7 @@ Public Class frmOTUpdate
 
     Private Sub txtProviderFee_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtProviderFee.TextChanged
         CalculateAllowed()
+        bUpdated = True
 
     End Sub
     Private Sub CalculateAllowed()
@@ -91,7 +92,7 @@ Public Class frmOTUpdate
         If bUpdated = True Then
             ' The allowed fee must equal the footer sum of the fixed amounts. For example, an
             ' allowed fee of 90.00 passes with rows of 60.00 and 30.00.
-            If CDec(txtAllowedFee.Text) <> CDec(GridView1.Columns("FixedDue").SummaryItem.SummaryValue) Then
+            If Not IsNumeric(txtAllowedFee.Text) OrElse CDec(txtAllowedFee.Text) <> CDec(GridView1.Columns("FixedDue").SummaryItem.SummaryValue) Then
                 XtraMessageBox.Show("The allowed amount must equal the total fixed amount due.", "Save Changes")
             Else
                 ProcessChanges()
@@ -158,8 +159,8 @@ Public Class frmOTUpdate
             ' The reduction is stored negated, so a 30.00 reduction is saved as -30.00.
             oTransaction.CtrnFeeAdjustment = CType(txtFeeReduction.Text * -1, Decimal)
             ' For example, an allowed fee of 90.00 with no adjustments and 20.00 paid gives 70.00.
-            oTransaction.CtrnSumOfCCDIAmountDue = CDec(txtAllowedFee.Text) - decTotAdjustment - decTotAmountPaid
-            oTransaction.CtrnSumOfCCDINetDue = decFixedSum - decTotAdjustment
+            oTransaction.CtrnSumOfCCDIAmountDue = CDec(txtAllowedFee.Text) + decTotAdjustment - decTotAmountPaid
+            oTransaction.CtrnSumOfCCDINetDue = decFixedSum + decTotAdjustment
             oTransaction.LastModifiedDate = Date.Now
             oTransaction.UserIdLastModified = OTUser
             intClientId = CType(oTransaction.ClntId, Integer)
