@@ -32,8 +32,9 @@ Public Class frmRemitCompare
         Me.Close()
     End Sub
     Private Sub lnkViewCharges_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkViewCharges.LinkClicked
-        Dim objfrmOTUpdate As New frmOTUpdate(p_intCCDid)
-        objfrmOTUpdate.ShowDialog()
+        Using objfrmOTUpdate As New frmOTUpdate(p_intCCDid)
+            objfrmOTUpdate.ShowDialog()
+        End Using
         ' Reloads only after the modal edit dialog closes, so its changes are read back.
         Load835Info(p_intServiceLineKey)
     End Sub
