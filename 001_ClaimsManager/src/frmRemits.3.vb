@@ -64,9 +64,9 @@ Partial Public Class frmRemits
         Dim claimstatus As Common.strucValidityCheck = Nothing
         Dim strException As String = ""
         Dim sControlID As String = ""
-        ' sender is the view raising the event, so GetRow is late-bound. Rows are looked up by
-        ' list source index, not row handle.
-        RemitInfo = sender.GetRow(e.ListSourceRowIndex)
+        ' sender is the view raising the event, so GetRow is late-bound. The list source index
+        ' is turned into a row handle before the row is looked up.
+        RemitInfo = sender.GetRow(sender.GetRowHandle(e.ListSourceRowIndex))
 
         If RemitInfo IsNot Nothing Then
             If e.Column.Name = "colPatName" And e.IsGetData Then
