@@ -644,7 +644,7 @@ Partial Class frmRemits
         'colPaymentDate
         '
         Me.colPaymentDate.Caption = "Payment Date"
-        Me.colPaymentDate.DisplayFormat.FormatString = "MM/dd/yyyy hh:mm:ss"
+        Me.colPaymentDate.DisplayFormat.FormatString = "MM/dd/yyyy HH:mm:ss"
         Me.colPaymentDate.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.colPaymentDate.FieldName = "PaymentDate"
         Me.colPaymentDate.Name = "colPaymentDate"
