@@ -12,6 +12,10 @@ Partial Public Class frmSearch
     Inherits DevExpress.XtraEditors.XtraForm
 
     Dim otdata As New OTEntities(Common.GetOTEntityConnection)
+    Private _clmFreqIndex As Integer = -1
+    Private _clmFreqItem As Object
+    Private _clmRefNumber As String
+    Private _useCarriageReturn As Boolean
 
     Public Sub New()
         InitializeComponent()
@@ -23,6 +27,11 @@ Partial Public Class frmSearch
 
 #Region "Button Event Handlers"
     Private Sub btnProcessClaims_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnProduceClaims.Click
+        If ClaimProcessWorker.IsBusy Then Return
+        _clmFreqIndex = cbxClmFreqTypeCode.SelectedIndex
+        _clmFreqItem = cbxClmFreqTypeCode.SelectedItem
+        _clmRefNumber = txtClmRefNumber.Text
+        _useCarriageReturn = ckCarriageReturn.Checked
         barProgress.Visible = True
         ClaimProcessWorker.RunWorkerAsync()
 
@@ -75,21 +84,21 @@ Partial Public Class frmSearch
                 eclaim.Mode = Common.FilingMode
                 eclaim.Submissionno = Nothing
                 ' When no frequency code is chosen, the claim is sent as Original.
-                If cbxClmFreqTypeCode.SelectedIndex = -1 Then
+                If _clmFreqIndex = -1 Then
                     eclaim.ClaimFreqTypeCode = ClaimFreqTypeCode.Original
                 Else
-                    eclaim.ClaimFreqTypeCode = CType(cbxClmFreqTypeCode.SelectedItem, ClaimFreqTypeCode)
+                    eclaim.ClaimFreqTypeCode = CType(_clmFreqItem, ClaimFreqTypeCode)
                 End If
 
                 ' An empty reference box is passed as Nothing, not as an empty string.
-                If String.IsNullOrEmpty(txtClmRefNumber.Text) Then
+                If String.IsNullOrEmpty(_clmRefNumber) Then
                     eclaim.ClaimRefNumber = Nothing
                 Else
-                    eclaim.ClaimRefNumber = txtClmRefNumber.Text
+                    eclaim.ClaimRefNumber = _clmRefNumber
                 End If
                 eclaimFiling = CType(Processor.ProcessBy(eclaim), EClaim)
 
-                eclaimFiling.bUseCarriageReturn = ckCarriageReturn.Checked
+                eclaimFiling.bUseCarriageReturn = _useCarriageReturn
                 ' The electronic file is written only when the processor left at least one
                 ' distribution for electronic filing.
                 If eclaimFiling.DistributionList.Count > 0 Then
