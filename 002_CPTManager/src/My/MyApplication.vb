@@ -63,6 +63,7 @@ Partial Class MyApplication
             End If
         Catch ex As Exception
             MessageBox.Show(ex.ToString, "Application Startup Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, CType(262144, MessageBoxOptions))
+            e.Cancel = True
             If ex.InnerException Is Nothing Then
             Else
             End If
