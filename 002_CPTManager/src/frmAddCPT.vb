@@ -58,7 +58,7 @@ Public Class frmAddCPT
                     strExpirationDate = CStr(GridView1.GetListSourceRowCellValue(intRowHandle, "ExpirationDate"))
                     ' Only the exact text "Yes" marks an add-on; any other value, including a
                     ' blank, stores 0.
-                    If GridView1.GetListSourceRowCellValue(intRowHandle, "AddOn") = "Yes" Then
+                    If Convert.ToString(GridView1.GetListSourceRowCellValue(intRowHandle, "AddOn")) = "Yes" Then
                         intAddOn = 1
                     Else
                         intAddOn = 0
@@ -75,7 +75,7 @@ Public Class frmAddCPT
                         AddProcCode(strProcCode, strDescription, strEffectiveDate, strExpirationDate, intAddOn)
                         intAdded += 1
                     Else
-                        If GridView1.GetListSourceRowCellValue(intRowHandle, "OverWrite") = "Yes" Then
+                        If Convert.ToString(GridView1.GetListSourceRowCellValue(intRowHandle, "OverWrite")) = "Yes" Then
                             ' An empty date in the XML leaves the stored date as it is instead of
                             ' clearing it.
                             If strEffectiveDate.Length > 0 Then
@@ -186,7 +186,12 @@ Public Class frmAddCPT
         'Add the code with the linq domain context
         otdata.AddToProcedureCodes(pproc)
         'Save all changes
-        otdata.SaveChanges()
+        Try
+            otdata.SaveChanges()
+        Catch
+            otdata.Detach(pproc)
+            Throw
+        End Try
     End Sub
 
     Private Function AddTransCode(ByVal strTranName As String, ByVal strTranDescription As String) As String
@@ -230,7 +235,12 @@ Public Class frmAddCPT
 
                 otdata.AddToTransactionCodes(pt)
                 'Save all changes
-                otdata.SaveChanges()
+                Try
+                    otdata.SaveChanges()
+                Catch
+                    otdata.Detach(pt)
+                    Throw
+                End Try
             End If
         End If
 
