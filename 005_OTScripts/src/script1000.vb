@@ -559,6 +559,8 @@ Public Class script1000 : Inherits Migration
             Database.ExecuteNonQuery("ALTER TABLE [dbo].[ClientInsurancePolicies] DROP CONSTRAINT [" & strContraintName & "]")
         End If
 
+        Database.ExecuteNonQuery("update dbo.ClientInsurancePolicies SET CPOLAcceptAssign = '1' where CPolAcceptAssign ='Y'")
+        Database.ExecuteNonQuery("update dbo.ClientInsurancePolicies SET CPOLAcceptAssign = '0' where CPolAcceptAssign ='N'")
         ' Every stored value must convert to smallint for this statement to succeed; NULL, '0'
         ' and '1' do.
         Database.ExecuteNonQuery("ALTER TABLE [dbo].[ClientInsurancePolicies] ALTER COLUMN [CPolAcceptAssign] [smallint] NULL")
@@ -578,6 +580,7 @@ Public Class script1000 : Inherits Migration
         Database.RemoveColumn("Company", "CompFTPUser")
 
         'ProviderInsuranceIDs table changes
+        Database.ExecuteNonQuery("delete from ProviderInsuranceIDs where AllInsurances = 1")
         Database.RemoveColumn("ProviderInsuranceIDs", "AllInsurances")
         Database.RemoveColumn("ProviderInsuranceIDs", "CommercialNum")
         Database.RemoveColumn("ProviderInsuranceIDs", "LocationNum")
@@ -639,6 +642,8 @@ Public Class script1000 : Inherits Migration
         Database.RemoveTable("PaperClaimHeader")
         Database.RemoveTable("PaperClaimBilling")
         Database.RemoveTable("PaperClaimServiceLines")
+
+        Database.ExecuteNonQuery("delete from LookupValues where LookCode='CFIC' and LookID in (105,106)")
 
         ' This puts the version marker back to 903, the value Down treats as the state before
         ' this migration.
