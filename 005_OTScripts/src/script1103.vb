@@ -42,6 +42,11 @@ Imports Migrator.Framework
     End Sub
 
     Public Overrides Sub Down()
+        Database.RemoveColumn("Clients", "Deceased")
+        Database.RemoveColumn("ProcedureCodes", "AddOn")
+        Database.RemoveColumn("ProcedureCodes", "ExpirationDate")
+        Database.RemoveColumn("ProcedureCodes", "EffectiveDate")
+        Database.ExecuteNonQuery("drop PROCEDURE [dbo].[sp_UpdateStandardCharges]")
         Database.ExecuteNonQuery("update DefaultFieldValues Set DfltValue='1102' where DfltFieldName='Version'")
     End Sub
 End Class
