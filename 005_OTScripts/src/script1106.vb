@@ -27,6 +27,13 @@ Imports Migrator.Framework
     End Sub
 
     Public Overrides Sub Down()
+        Database.ExecuteNonQuery("DROP INDEX IX_ClientTransactions_DAmount ON ClientTransactions;")
+        Database.ExecuteNonQuery("DROP INDEX IX_PaymentAllocations_DPallAmount ON PaymentAllocations;")
+        Database.ExecuteNonQuery("DROP INDEX IX_CtrnChargeDist_DCCDiNetDue ON CtrnChargeDistributions;")
+        Database.ExecuteNonQuery("DROP INDEX IX_CtrnChargeDist_DCCDid ON CtrnChargeDistributions;")
+        Database.ExecuteNonQuery("DROP INDEX IX_PaymentAllocations_DPallID ON PaymentAllocations;")
+        Database.ExecuteNonQuery("DROP INDEX IX_ClientTransactions_DCtrnID ON ClientTransactions;")
+        Database.ExecuteNonQuery("DROP INDEX IX_CtrnChargeDist_DCCDIAdjustment ON CtrnChargeDistributions;")
         Database.ExecuteNonQuery("update DefaultFieldValues Set DfltValue='1105' where DfltFieldName='Version'")
     End Sub
 
