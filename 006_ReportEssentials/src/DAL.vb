@@ -146,6 +146,11 @@ Public Class DAL
                       "UserLastName + ', '+ UserFirstName+' ('+UserCode+')' As [Name] " + _
                       "from users " + _
                       "order by UserLastName,userFirstName"
+        Else
+            strSQL = strSQL + "select UserID As [User ID], " + _
+                      "UserLastName & ', ' & UserFirstName & ' (' & UserCode & ')' As [Name] " + _
+                      "from users " + _
+                      "order by UserLastName,userFirstName"
         End If
 
         Using da As DbDataAdapter = NewDataAdapter(strSQL)
