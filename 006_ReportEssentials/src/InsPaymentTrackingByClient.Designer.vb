@@ -564,7 +564,7 @@ Partial Class InsPaymentTrackingByClient
         Me.XrLabel17.StylePriority.UseFont = False
         Me.XrLabel17.StylePriority.UseForeColor = False
         XrSummary3.FormatString = "{0:c2}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel17.Summary = XrSummary3
         Me.XrLabel17.Text = "XrLabel17"
         Me.XrLabel17.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -602,7 +602,7 @@ Partial Class InsPaymentTrackingByClient
         Me.XrLabel28.StylePriority.UseFont = False
         Me.XrLabel28.StylePriority.UseForeColor = False
         XrSummary4.FormatString = "{0:c2}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel28.Summary = XrSummary4
         Me.XrLabel28.Text = "XrLabel28"
         Me.XrLabel28.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
