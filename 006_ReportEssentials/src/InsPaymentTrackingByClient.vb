@@ -66,7 +66,7 @@ Public Class InsPaymentTrackingByClient
             SQLStr &= "WHERE "
             ' The group opened here is closed by the "))" in the policy-type branch below. Both
             ' branches must keep that closing text, or the later AND clauses break the statement.
-            SQLStr &= "(((ClientTransactions.CtrnDate)>=#" & Me.DateFrom & "# And (ClientTransactions.CtrnDate)<=#" & Me.DateTo & "#) "
+            SQLStr &= "(((ClientTransactions.CtrnDate)>=#" & CDate(Me.DateFrom).ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "# And (ClientTransactions.CtrnDate)<=#" & CDate(Me.DateTo).ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "#) "
             SQLStr &= "AND ((CtrnChargeDistributions.CCDiType)=1) AND ((TransactionCodes.TranType) = 'P') "
             ' Any internal name containing "primary" selects type 'P'. Every other name selects
             ' 'S'. The child query uses the same test, so the two must stay in step.
@@ -106,7 +106,7 @@ Public Class InsPaymentTrackingByClient
             SQLStr &= "LEFT JOIN PaymentMethods ON ClientTransactions.PMetId = PaymentMethods.PMetId "
             SQLStr &= "LEFT JOIN TransactionCodes ON ClientTransactions.TranId = TransactionCodes.TranId "
             SQLStr &= "WHERE "
-            SQLStr &= "(((ClientTransactions.CtrnDate)>='" & Me.DateFrom & "' And (ClientTransactions.CtrnDate)<='" & Me.DateTo & "') "
+            SQLStr &= "(((ClientTransactions.CtrnDate)>='" & CDate(Me.DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And (ClientTransactions.CtrnDate)<='" & CDate(Me.DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "') "
             SQLStr &= "AND ((CtrnChargeDistributions.CCDiType)=1) AND (TransactionCodes.TranType = 'P') "
             If Me.ReportInternalName.ToLower.Contains("primary") Then
                 SQLStr &= "AND ((ClientInsurancePolicies.CPolType)='P')) "
@@ -153,7 +153,7 @@ Public Class InsPaymentTrackingByClient
             Else
                 SqlStr &= "WHERE CpolType='S' "
             End If
-            SqlStr &= "And Payments.CtrnDate >= #" & Me.DateFrom & "# and Payments.CtrnDate <= #" & Me.DateTo & "# "
+            SqlStr &= "And Payments.CtrnDate >= #" & CDate(Me.DateFrom).ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "# and Payments.CtrnDate <= #" & CDate(Me.DateTo).ToString("MM/dd/yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & "# "
         Else
             SqlStr &= "SELECT Payments.CtrnID AS PaymentID, Charges.CtrnID as ChargeID, Charges.CtrnDate as ChargeDate, "
             SqlStr &= "Payments.CtrnDate As PaymentDate, ChargeCodes.TranName, CCdiNetDue, CCdiAmountPaid, (CASE WHEN PallAmount IS NOT NULL THEN PallAmount ELSE 0 END) AS PallAmount, PallAmountToDeductible "
@@ -168,7 +168,7 @@ Public Class InsPaymentTrackingByClient
             Else
                 SqlStr &= "WHERE CpolType='S' "
             End If
-            SqlStr &= "And Payments.CtrnDate >= '" & Me.DateFrom & "' and Payments.CtrnDate <= '" & Me.DateTo & "' "
+            SqlStr &= "And Payments.CtrnDate >= '" & CDate(Me.DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' and Payments.CtrnDate <= '" & CDate(Me.DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' "
         End If
         Me.ChildSQLStatement = SqlStr
     End Sub
