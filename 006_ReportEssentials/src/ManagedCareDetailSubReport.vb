@@ -49,9 +49,8 @@ Public Class ManagedCareDetailSubReport
             sql &= "FROM ClientTransactions LEFT JOIN TransactionCodes ON ClientTransactions.TranId = TransactionCodes.TranId "
             sql &= "WHERE "
             sql &= "ClntId = " & curRow.clntid & " "
-            ' JET needs # date delimiters. The dates are written in the current culture's short
-            ' format.
-            sql &= "AND CtrnDate >= #" & curRow.CareFromDate.ToShortDateString & "#  And CtrnDate<=#" & curRow.CareToDate.ToShortDateString & "# "
+            ' JET needs # date delimiters. The dates are written month-first, as JET reads them.
+            sql &= "AND CtrnDate >= #" & curRow.CareFromDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#  And CtrnDate<=#" & curRow.CareToDate.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "# "
             sql &= "AND CtrnStatus <> 'S'   AND TranType & '' = 'C'  AND TranPrintChargesInd= 1 "
             If curRow.CareCommaDelimProvIds.Length > 0 Then
                 ' The ids arrive separated by "|" with a trailing separator. Replace keeps the
@@ -78,7 +77,7 @@ Public Class ManagedCareDetailSubReport
             sql &= "FROM ClientTransactions LEFT JOIN TransactionCodes ON ClientTransactions.TranId = TransactionCodes.TranId "
             sql &= "WHERE "
             sql &= "ClntId = " & curRow.clntid & " "
-            sql &= "AND CtrnDate >= '" & curRow.CareFromDate.ToShortDateString & "'  And CtrnDate<='" & curRow.CareToDate.ToShortDateString & "' "
+            sql &= "AND CtrnDate >= '" & curRow.CareFromDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'  And CtrnDate<='" & curRow.CareToDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' "
             sql &= "AND CtrnStatus <> 'S'   AND TranType + '' = 'C'  AND TranPrintChargesInd= 1 "
             If curRow.CareCommaDelimProvIds.Length > 0 Then
                 sql &= "and ProvID in (" & curRow.CareCommaDelimProvIds.Replace("|", ",").Remove(curRow.CareCommaDelimProvIds.Length - 1) & ") "
@@ -91,6 +90,8 @@ Public Class ManagedCareDetailSubReport
                 sql &= "WHERE CareId = " & curRow.CareId.ToString & ") "
             End If
         End If
+
+        sql &= "ORDER BY CtrnDate, CtrnId "
 
         Me.ParentSQLStatement = sql
 
