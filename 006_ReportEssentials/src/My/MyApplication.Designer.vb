@@ -81,6 +81,7 @@ Namespace My
 
             Catch ex As Exception
                 Me.HideSplashScreen()
+                e.Cancel = True
                 MessageBox.Show(ex.Message, "Application Startup Information", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 If ex.InnerException Is Nothing Then
                     Me.Log.WriteEntry(ex.Message + NewLine + NewLine + "Error occurred in method: " + ex.TargetSite.ToString(), TraceEventType.Critical)
