@@ -1009,7 +1009,7 @@ Partial Public Class PaymentTrackingDetailByInsuranceReport
         Me.XrLabel37.StylePriority.UseFont = False
         Me.XrLabel37.StylePriority.UseForeColor = False
         XrSummary12.FormatString = "{0:c2}"
-        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel37.Summary = XrSummary12
         Me.XrLabel37.Text = "XrLabel37"
         Me.XrLabel37.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -1048,7 +1048,7 @@ Partial Public Class PaymentTrackingDetailByInsuranceReport
         Me.XrLabel32.StylePriority.UseFont = False
         Me.XrLabel32.StylePriority.UseForeColor = False
         XrSummary2.FormatString = "{0:c2}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel32.Summary = XrSummary2
         Me.XrLabel32.Text = "XrLabel32"
         Me.XrLabel32.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -1086,7 +1086,7 @@ Partial Public Class PaymentTrackingDetailByInsuranceReport
         Me.XrLabel30.StylePriority.UseFont = False
         Me.XrLabel30.StylePriority.UseForeColor = False
         XrSummary3.FormatString = "{0:c2}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel30.Summary = XrSummary3
         Me.XrLabel30.Text = "XrLabel35"
         Me.XrLabel30.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -1124,7 +1124,7 @@ Partial Public Class PaymentTrackingDetailByInsuranceReport
         Me.XrLabel35.StylePriority.UseFont = False
         Me.XrLabel35.StylePriority.UseForeColor = False
         XrSummary4.FormatString = "{0:c2}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel35.Summary = XrSummary4
         Me.XrLabel35.Text = "XrLabel35"
         Me.XrLabel35.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
