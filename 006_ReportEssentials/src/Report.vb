@@ -4,6 +4,7 @@ Public Class Report
     Private _parentSqlStatement As String = ""
     Private _childSqlStatement As String = ""
     Private _datasetType As String = Nothing
+    Private _dataSourceType As Type = Nothing
 
     Private _reportTitle As String = ""
     Private _showBasicTab As Boolean
@@ -432,7 +433,8 @@ Public Class Report
         GenerateChildSQL()
 
         '' create a copy of the existing DataSet without data
-        datasetObject = CType(Activator.CreateInstance(Me.DataSource.GetType()), DataSet)
+        If Me.DataSource IsNot Nothing Then _dataSourceType = Me.DataSource.GetType()
+        datasetObject = CType(Activator.CreateInstance(_dataSourceType), DataSet)
 
         If datasetObject.Tables.Count > 1 Then
             If datasetObject.Relations.Count = 1 Then
