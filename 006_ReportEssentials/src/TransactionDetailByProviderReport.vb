@@ -68,9 +68,9 @@ Partial Public Class TransactionDetailByProviderReport
             ' Access needs # around date literals; both ends of the range are inclusive.
             strSQL &= "(CtrnDate >= #" & DateFrom & "# And CtrnDate <= #" & DateTo & "#) "
             strSQL &= "and CtrnStatus <> 'S' "
-            ' Together with the <> 'S' test, this keeps only rows whose status is 'C', whatever
-            ' their TranType, not just charges.
-            If ExcludeBilledCharges Then strSQL &= "and CtrnStatus='C' "
+            ' Together with the <> 'S' test, this keeps charges only when their status is 'C';
+            ' rows of other TranTypes are not filtered by status here.
+            If ExcludeBilledCharges Then strSQL &= "and (TranType <> 'C' Or TranType Is Null Or CtrnStatus='C') "
             Select Case SelectedClients
                 Case 0  'ONLY ACTIVE
                     strSQL &= "AND ClntActiveInd = 1 "
@@ -125,7 +125,7 @@ Partial Public Class TransactionDetailByProviderReport
             ' format the server parses.
             strSQL &= "(CtrnDate >= '" & DateFrom & "' And CtrnDate <= '" & DateTo & "') "
             strSQL &= "and CtrnStatus <> 'S' "
-            If ExcludeBilledCharges Then strSQL &= "and CtrnStatus='C' "
+            If ExcludeBilledCharges Then strSQL &= "and (TranType <> 'C' Or TranType Is Null Or CtrnStatus='C') "
             Select Case SelectedClients
                 Case 0  'ONLY ACTIVE
                     strSQL &= "AND ClntActiveInd = 1 "
