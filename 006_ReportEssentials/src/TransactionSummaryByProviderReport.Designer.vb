@@ -445,7 +445,7 @@ Partial Public Class TransactionSummaryByProviderReport
         Me.XrLabel9.StylePriority.UseFont = False
         Me.XrLabel9.StylePriority.UseForeColor = False
         XrSummary1.FormatString = "{0:c2}"
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel9.Summary = XrSummary1
         Me.XrLabel9.Text = "XrLabel9"
         Me.XrLabel9.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -483,7 +483,7 @@ Partial Public Class TransactionSummaryByProviderReport
         Me.XrLabel7.StylePriority.UseFont = False
         Me.XrLabel7.StylePriority.UseForeColor = False
         XrSummary2.FormatString = "{0:c2}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel7.Summary = XrSummary2
         Me.XrLabel7.Text = "XrLabel7"
         Me.XrLabel7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -521,7 +521,7 @@ Partial Public Class TransactionSummaryByProviderReport
         Me.XrLabel5.StylePriority.UseFont = False
         Me.XrLabel5.StylePriority.UseForeColor = False
         XrSummary3.FormatString = "{0:c2}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel5.Summary = XrSummary3
         Me.XrLabel5.Text = "XrLabel5"
         Me.XrLabel5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -559,7 +559,7 @@ Partial Public Class TransactionSummaryByProviderReport
         Me.XrLabel32.StylePriority.UseFont = False
         Me.XrLabel32.StylePriority.UseForeColor = False
         XrSummary4.FormatString = "{0:c2}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel32.Summary = XrSummary4
         Me.XrLabel32.Text = "XrLabel32"
         Me.XrLabel32.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -597,7 +597,7 @@ Partial Public Class TransactionSummaryByProviderReport
         Me.XrLabel30.StylePriority.UseFont = False
         Me.XrLabel30.StylePriority.UseForeColor = False
         XrSummary5.FormatString = "{0:c2}"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel30.Summary = XrSummary5
         Me.XrLabel30.Text = "XrLabel30"
         Me.XrLabel30.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -635,7 +635,7 @@ Partial Public Class TransactionSummaryByProviderReport
         Me.XrLabel35.StylePriority.UseFont = False
         Me.XrLabel35.StylePriority.UseForeColor = False
         XrSummary6.FormatString = "{0:c2}"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel35.Summary = XrSummary6
         Me.XrLabel35.Text = "XrLabel35"
         Me.XrLabel35.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
