@@ -11,7 +11,13 @@ Public Class frmConnectionString
         ' Index 0 is the "Access" item of the radio group; every other index builds the SQL Server
         ' string instead.
         If radGrpDBType.SelectedIndex = 0 Then
-            Common.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & txtDatabaseConnection.Text & ";Persist Security Info=True;Jet OLEDB:Database Password=" & txtPassword.Text
+            ' OleDb's own builder is not implemented under Mono; this one quotes values the same way.
+            Dim csb As New System.Data.Common.DbConnectionStringBuilder()
+            csb("Provider") = "Microsoft.Jet.OLEDB.4.0"
+            csb("Data Source") = txtDatabaseConnection.Text
+            csb("Persist Security Info") = True
+            csb("Jet OLEDB:Database Password") = txtPassword.Text
+            Common.ConnectionString = csb.ConnectionString
             Common.DBType = DBTypes.Access
         Else
             Common.ConnectionString = "Provider=SQLOLEDB;Server=" & cmbServerList.Text & ";Database=" & cmbDatabaseList.Text & ";Uid=<sql-user>; Pwd=<sql-password>;"
