@@ -122,18 +122,18 @@ Partial Public Class frmReportFilter
     End Sub
 
     Private Sub btnThisMonth_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnThisMonth.Click
-        ' The dates are built as month/day/year strings and converted to DateTime when assigned.
+        ' The dates are built directly as DateTime values from the year, month and day.
         ' DaysInMonth gives the last day, for example 28 or 29 for February depending on leap
         ' year.
-        dateFrom.DateTime = Now().Month & "/01/" & Now.Year
-        dateTo.DateTime = Now().Month & "/" & DateTime.DaysInMonth(Now.Year, Now.Month) & "/" & Now().Year
+        dateFrom.DateTime = New DateTime(Now.Year, Now.Month, 1)
+        dateTo.DateTime = New DateTime(Now.Year, Now.Month, DateTime.DaysInMonth(Now.Year, Now.Month))
     End Sub
 
     Private Sub btnThisYear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnThisYear.Click
-        ' DaysInMonth for December is always 31. The same month/day/year string form as the month
-        ' button is used.
-        dateFrom.DateTime = "01/01/" & Now.Year
-        dateTo.DateTime = "12/" & DateTime.DaysInMonth(Now.Year, 12) & "/" & Now.Year
+        ' DaysInMonth for December is always 31. The dates are built the same way as in the month
+        ' button.
+        dateFrom.DateTime = New DateTime(Now.Year, 1, 1)
+        dateTo.DateTime = New DateTime(Now.Year, 12, DateTime.DaysInMonth(Now.Year, 12))
     End Sub
 
     Private Sub radGrpFiledChargesOptions_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radGrpFiledChargesOptions.SelectedIndexChanged
