@@ -106,9 +106,9 @@ Partial Public Class TransactionSummaryByProviderReport
             ' Both ends of the date range are inclusive.
             SQLStatement = SQLStatement & "(CtrnDate >= #" & DateFrom & "# And CtrnDate <= #" & DateTo & "#) "
             ' Status 'S' rows are always left out. When ExcludeBilledCharges is set, the next line
-            ' keeps only status 'C'.
+            ' keeps charges only when their status is 'C'; other TranTypes are not filtered by status.
             SQLStatement = SQLStatement & "and CtrnStatus <> 'S' "
-            If ExcludeBilledCharges Then SQLStatement = SQLStatement & "and CtrnStatus='C' "
+            If ExcludeBilledCharges Then SQLStatement = SQLStatement & "and (TranType <> 'C' Or TranType Is Null Or CtrnStatus='C') "
 
             ' 0 means active clients, 1 inactive, 2 all clients with no filter, and 3 only the
             ' clients picked by ID.
@@ -166,7 +166,7 @@ Partial Public Class TransactionSummaryByProviderReport
             SQLStatement = SQLStatement & "WHERE "
             SQLStatement = SQLStatement & "(CtrnDate >= '" & DateFrom & "' And CtrnDate <= '" & DateTo & "') "
             SQLStatement = SQLStatement & "and CtrnStatus <> 'S' "
-            If ExcludeBilledCharges Then SQLStatement = SQLStatement & "and CtrnStatus='C' "
+            If ExcludeBilledCharges Then SQLStatement = SQLStatement & "and (TranType <> 'C' Or TranType Is Null Or CtrnStatus='C') "
 
             Select Case SelectedClients
                 Case 0
