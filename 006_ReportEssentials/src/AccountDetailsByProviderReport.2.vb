@@ -106,7 +106,7 @@ Partial Public Class AccountDetailsByProviderReport
             ' whenever the charge it pays falls in range. Both ends are inclusive. Because this
             ' tests a Charges column, allocations with no matching charge are dropped, even though
             ' Charges is left-joined.
-            strSQL &= "(Charges.CtrnDate >= #" & DateFrom & "# And Charges.CtrnDate <= #" & DateTo & "#) "
+            strSQL &= "(Charges.CtrnDate >= #" & CDate(DateFrom).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# And Charges.CtrnDate <= #" & CDate(DateTo).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#) "
             ' Charges with status 'S' and their payments are left out.
             strSQL &= "and Charges.CtrnStatus <> 'S' "
 
@@ -123,7 +123,7 @@ Partial Public Class AccountDetailsByProviderReport
             strSQL &= "LEFT JOIN Clients ON Clients.ClntID=Payments.ClntId) "
             strSQL &= "LEFT JOIN PaymentMethods ON PaymentMethods.PMetId=Payments.PMetId "
             strSQL &= "WHERE "
-            strSQL &= "(Charges.CtrnDate >= '" & DateFrom & "' And Charges.CtrnDate <= '" & DateTo & "') "
+            strSQL &= "(Charges.CtrnDate >= '" & CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And Charges.CtrnDate <= '" & CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "') "
             strSQL &= "and Charges.CtrnStatus <> 'S' "
 
         End If
