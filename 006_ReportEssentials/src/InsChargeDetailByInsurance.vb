@@ -86,7 +86,7 @@ Partial Public Class InsChargeDetailByInsurance
             End If
 
             ' Stripping '#' keeps each date inside its literal. Both bounds are inclusive.
-            sReturn &= "AND  ClientTransactions.CtrnDate >= #" & Replace(DateFrom, "#", "") & "# and ClientTransactions.CtrnDate <= #" & Replace(DateTo, "#", "") & "# "
+            sReturn &= "AND  ClientTransactions.CtrnDate >= #" & CDate(DateFrom).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# and ClientTransactions.CtrnDate <= #" & CDate(DateTo).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# "
 
             ' Any value other than "filed" or "unfiled" adds no filter, so charges are listed
             ' whether filed or not.
@@ -200,7 +200,7 @@ Partial Public Class InsChargeDetailByInsurance
             End If
 
             ' Doubling single quotes keeps each date inside its quoted literal.
-            sReturn &= "AND  ClientTransactions.CtrnDate >= '" & Replace(DateFrom, "'", "''") & "' and ClientTransactions.CtrnDate <= '" & Replace(DateTo, "'", "''") & "' "
+            sReturn &= "AND  ClientTransactions.CtrnDate >= '" & CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' and ClientTransactions.CtrnDate <= '" & CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' "
 
             Select Case ChargesToInclude.ToLower
                 Case "filed"
