@@ -79,7 +79,7 @@ Partial Public Class InsChargeDetailByProviderRep
                 sql &= "and CPolType='S' "
             End If
             ' Both ends of the date range are inclusive.
-            sql &= "AND  ClientTransactions.CtrnDate >= #" & DateFrom & "# and ClientTransactions.CtrnDate <= #" & DateTo & "# "
+            sql &= "AND  ClientTransactions.CtrnDate >= #" & CDate(DateFrom).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# and ClientTransactions.CtrnDate <= #" & CDate(DateTo).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# "
 
             ' The match ignores case. A value other than "filed" or "unfiled" adds no filter, so
             ' every charge is included.
@@ -184,7 +184,7 @@ Partial Public Class InsChargeDetailByProviderRep
                 sql &= "and CPolType='S' "
             End If
             ' Dates are quoted here instead of #-delimited. The range is inclusive at both ends.
-            sql &= "AND  ClientTransactions.CtrnDate >= '" & DateFrom & "' and ClientTransactions.CtrnDate <= '" & DateTo & "' "
+            sql &= "AND  ClientTransactions.CtrnDate >= '" & CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' and ClientTransactions.CtrnDate <= '" & CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' "
 
             Select Case ChargesToInclude.ToLower
                 Case "filed"
