@@ -72,7 +72,7 @@ Public Class InsHistory5010Report
                                          "dbo.CtrnChargeDistributions AS CCdis ON services.OTDistID = CCdis.CCDiId ON dbo.ClientInsurancePolicies.CPolId = CCdis.CPolId ON " & _
                                          "dbo.ClientTransactions.CtrnId = CCdis.CtrnId "
 
-                SqlStatement = BaseSql + "Where(Clients.ClntActiveInd = 1) And (services.ServiceDate >= '" + DateFrom + "' and services.ServiceDate <= '" + DateTo + "' )"
+                SqlStatement = BaseSql + "Where(Clients.ClntActiveInd = 1) And (services.ServiceDate >= '" + CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' and services.ServiceDate <= '" + CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' )"
                 SqlStatement = SqlStatement + "UNION ("
                 SqlStatement = SqlStatement + "SELECT CCdis.CCDiId, CCdis.CtrnId, billing.OTDestPolID, billing.OTOtherPolID, header.BatchDate AS FiledDate, '5010 Paper' AS FilingType, " & _
                                 "isnull(dbo.Clients.ClntFirstName,'') + ' ' + isnull(dbo.Clients.ClntLastName,'') as clntName, services.bx24CPT, services.ChargeAmount, dbo.ClientTransactions.CtrnDate, " & _
@@ -86,7 +86,7 @@ Public Class InsHistory5010Report
                                 "dbo.PaperClaimServiceLines AS services ON services.BillingKey = billing.BillingKey INNER JOIN " & _
                                 "dbo.CtrnChargeDistributions AS CCdis ON services.OTDistID = CCdis.CCDiId ON dbo.ClientInsurancePolicies.CPolId = CCdis.CPolId ON " & _
                                 "dbo.ClientTransactions.CtrnId = CCdis.CtrnId "
-                SqlStatement = SqlStatement + "Where(Clients.ClntActiveInd = 1) And (dbo.ClientTransactions.CtrnDate >= '" + DateFrom + "' and dbo.ClientTransactions.CtrnDate <= '" + DateTo + "' ))"
+                SqlStatement = SqlStatement + "Where(Clients.ClntActiveInd = 1) And (dbo.ClientTransactions.CtrnDate >= '" + CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' and dbo.ClientTransactions.CtrnDate <= '" + CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' ))"
 
             Case 1 'All Inactive Clients
                 BaseSql = "SELECT CCdis.CCDiId, CCdis.CtrnId, " & _
@@ -115,7 +115,7 @@ Public Class InsHistory5010Report
                                        "dbo.CtrnChargeDistributions AS CCdis ON services.OTDistID = CCdis.CCDiId ON dbo.ClientInsurancePolicies.CPolId = CCdis.CPolId ON " & _
                                        "dbo.ClientTransactions.CtrnId = CCdis.CtrnId "
 
-                SqlStatement = BaseSql + "Where(Clients.ClntActiveInd = 0) And (services.ServiceDate >= '" + DateFrom + "' and services.ServiceDate <= '" + DateTo + "' )"
+                SqlStatement = BaseSql + "Where(Clients.ClntActiveInd = 0) And (services.ServiceDate >= '" + CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' and services.ServiceDate <= '" + CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' )"
                 SqlStatement = SqlStatement + "UNION ("
                 SqlStatement = SqlStatement + "SELECT CCdis.CCDiId, CCdis.CtrnId, billing.OTDestPolID, billing.OTOtherPolID, header.BatchDate AS FiledDate, '5010 Paper' AS FilingType, " & _
                                "isnull(dbo.Clients.ClntFirstName,'') + ' ' + isnull(dbo.Clients.ClntLastName,'') as clntName, services.bx24CPT, services.ChargeAmount, dbo.ClientTransactions.CtrnDate, " & _
@@ -129,7 +129,7 @@ Public Class InsHistory5010Report
                                "dbo.PaperClaimServiceLines AS services ON services.BillingKey = billing.BillingKey INNER JOIN " & _
                                "dbo.CtrnChargeDistributions AS CCdis ON services.OTDistID = CCdis.CCDiId ON dbo.ClientInsurancePolicies.CPolId = CCdis.CPolId ON " & _
                                "dbo.ClientTransactions.CtrnId = CCdis.CtrnId "
-                SqlStatement = SqlStatement + "Where(Clients.ClntActiveInd = 0) And (dbo.ClientTransactions.CtrnDate >= '" + DateFrom + "' and dbo.ClientTransactions.CtrnDate <= '" + DateTo + "' ))"
+                SqlStatement = SqlStatement + "Where(Clients.ClntActiveInd = 0) And (dbo.ClientTransactions.CtrnDate >= '" + CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' and dbo.ClientTransactions.CtrnDate <= '" + CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' ))"
 
             Case 2  'All Clients
                 BaseSql = "SELECT CCdis.CCDiId, CCdis.CtrnId, " & _
@@ -158,7 +158,7 @@ Public Class InsHistory5010Report
                                         "dbo.CtrnChargeDistributions AS CCdis ON services.OTDistID = CCdis.CCDiId ON dbo.ClientInsurancePolicies.CPolId = CCdis.CPolId ON " & _
                                         "dbo.ClientTransactions.CtrnId = CCdis.CtrnId "
 
-                SqlStatement = BaseSql + "WHERE (services.ServiceDate >= '" + DateFrom + "' and services.ServiceDate <= '" + DateTo + "' )"
+                SqlStatement = BaseSql + "WHERE (services.ServiceDate >= '" + CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' and services.ServiceDate <= '" + CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' )"
                 SqlStatement = SqlStatement + "UNION ("
                 SqlStatement = SqlStatement + "SELECT CCdis.CCDiId, CCdis.CtrnId, billing.OTDestPolID, billing.OTOtherPolID, header.BatchDate AS FiledDate, '5010 Paper' AS FilingType, " & _
                                "isnull(dbo.Clients.ClntFirstName,'') + ' ' + isnull(dbo.Clients.ClntLastName,'') as clntName, services.bx24CPT, services.ChargeAmount, dbo.ClientTransactions.CtrnDate, " & _
@@ -173,7 +173,7 @@ Public Class InsHistory5010Report
                                "dbo.CtrnChargeDistributions AS CCdis ON services.OTDistID = CCdis.CCDiId ON dbo.ClientInsurancePolicies.CPolId = CCdis.CPolId ON " & _
                                "dbo.ClientTransactions.CtrnId = CCdis.CtrnId "
 
-                SqlStatement = SqlStatement + "WHERE (dbo.ClientTransactions.CtrnDate >= '" + DateFrom + "' and dbo.ClientTransactions.CtrnDate <= '" + DateTo + "' ))"
+                SqlStatement = SqlStatement + "WHERE (dbo.ClientTransactions.CtrnDate >= '" + CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' and dbo.ClientTransactions.CtrnDate <= '" + CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' ))"
 
             Case 3 'individually selected clients
                 BaseSql = "SELECT CCdis.CCDiId, CCdis.CtrnId, " & _
@@ -202,7 +202,7 @@ Public Class InsHistory5010Report
                                        "dbo.CtrnChargeDistributions AS CCdis ON services.OTDistID = CCdis.CCDiId ON dbo.ClientInsurancePolicies.CPolId = CCdis.CPolId ON " & _
                                        "dbo.ClientTransactions.CtrnId = CCdis.CtrnId "
 
-                SqlStatement = BaseSql + "Where(Clients.ClntId " + GenerateInClause(ColClientID) + ") And (services.ServiceDate >= '" + DateFrom + "' and services.ServiceDate <= '" + DateTo + "' )"
+                SqlStatement = BaseSql + "Where(Clients.ClntId " + GenerateInClause(ColClientID) + ") And (services.ServiceDate >= '" + CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' and services.ServiceDate <= '" + CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' )"
                 SqlStatement = SqlStatement + "UNION ("
                 SqlStatement = SqlStatement + "SELECT CCdis.CCDiId, CCdis.CtrnId, billing.OTDestPolID, billing.OTOtherPolID, header.BatchDate AS FiledDate, '5010 Paper' AS FilingType, " & _
                                 "isnull(dbo.Clients.ClntFirstName,'') + ' ' + isnull(dbo.Clients.ClntLastName,'') as clntName, services.bx24CPT, services.ChargeAmount, dbo.ClientTransactions.CtrnDate, " & _
@@ -217,7 +217,7 @@ Public Class InsHistory5010Report
                                 "dbo.CtrnChargeDistributions AS CCdis ON services.OTDistID = CCdis.CCDiId ON dbo.ClientInsurancePolicies.CPolId = CCdis.CPolId ON " & _
                                 "dbo.ClientTransactions.CtrnId = CCdis.CtrnId "
 
-                SqlStatement = SqlStatement + "Where(Clients.ClntId " + GenerateInClause(ColClientID) + ") And (dbo.ClientTransactions.CtrnDate >= '" + DateFrom + "' and dbo.ClientTransactions.CtrnDate <= '" + DateTo + "' ))"
+                SqlStatement = SqlStatement + "Where(Clients.ClntId " + GenerateInClause(ColClientID) + ") And (dbo.ClientTransactions.CtrnDate >= '" + CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' and dbo.ClientTransactions.CtrnDate <= '" + CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' ))"
 
         End Select
         ParentSQLStatement = SqlStatement
