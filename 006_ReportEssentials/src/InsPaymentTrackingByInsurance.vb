@@ -80,7 +80,7 @@ Public Class InsPaymentTrackingByInsurance
             strSQL += "WHERE "
             ' This opens an outer parenthesis that the policy-type fragment closes. The client and
             ' insurer filters are appended after it.
-            strSQL += "(((ClientTransactions.CtrnDate)>=#" & DateFrom & "# And (ClientTransactions.CtrnDate)<=#" & DateTo & "#) "
+            strSQL += "(((ClientTransactions.CtrnDate)>=#" & CDate(DateFrom).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# And (ClientTransactions.CtrnDate)<=#" & CDate(DateTo).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#) "
             ' No trailing space here; the next fragment starts directly after the closing
             ' parenthesis.
             strSQL += "AND ((CtrnChargeDistributions.CCDiType)=1) AND ((TransactionCodes.TranType) = 'P')"
@@ -128,7 +128,7 @@ Public Class InsPaymentTrackingByInsurance
             strSQL += "LEFT JOIN PaymentMethods ON ClientTransactions.PMetId = PaymentMethods.PMetId "
             strSQL += "LEFT JOIN TransactionCodes ON ClientTransactions.TranId = TransactionCodes.TranId "
             strSQL += "WHERE "
-            strSQL += "(((ClientTransactions.CtrnDate)>='" & DateFrom & "' And (ClientTransactions.CtrnDate)<='" & DateTo & "') "
+            strSQL += "(((ClientTransactions.CtrnDate)>='" & CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And (ClientTransactions.CtrnDate)<='" & CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "') "
             strSQL += "AND ((CtrnChargeDistributions.CCDiType)=1)  AND (TransactionCodes.TranType = 'P')"
 
             If ReportInternalName.ToLower.Contains("primary") Then
@@ -194,7 +194,7 @@ Public Class InsPaymentTrackingByInsurance
                 strSQL += "WHERE CpolType='S' "
             End If
 
-            strSQL += "And Payments.CtrnDate >= #" & DateFrom & "# and Payments.CtrnDate <= #" & DateTo & "# "
+            strSQL += "And Payments.CtrnDate >= #" & CDate(DateFrom).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# and Payments.CtrnDate <= #" & CDate(DateTo).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# "
 
         Else
             strSQL += "SELECT Payments.CtrnID AS PaymentID, Charges.CtrnID as ChargeID, Charges.CtrnDate as ChargeDate, "
@@ -213,7 +213,7 @@ Public Class InsPaymentTrackingByInsurance
                 strSQL += "WHERE CpolType='S' "
             End If
 
-            strSQL += "And Payments.CtrnDate >= '" & DateFrom & "' and Payments.CtrnDate <= '" & DateTo & "' "
+            strSQL += "And Payments.CtrnDate >= '" & CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' and Payments.CtrnDate <= '" & CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' "
 
         End If
 
