@@ -66,7 +66,7 @@ Partial Public Class TransactionDetailByProviderReport
             strSQL &= "LEFT Join Providers On Ctrn.ProvId = Providers.ProvId "
             strSQL &= "WHERE "
             ' Access needs # around date literals; both ends of the range are inclusive.
-            strSQL &= "(CtrnDate >= #" & DateFrom & "# And CtrnDate <= #" & DateTo & "#) "
+            strSQL &= "(CtrnDate >= #" & CDate(DateFrom).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# And CtrnDate <= #" & CDate(DateTo).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#) "
             strSQL &= "and CtrnStatus <> 'S' "
             ' Together with the <> 'S' test, this keeps charges only when their status is 'C';
             ' rows of other TranTypes are not filtered by status here.
@@ -123,7 +123,7 @@ Partial Public Class TransactionDetailByProviderReport
             strSQL &= "WHERE "
             ' SQL Server takes the dates as quoted strings, so DateFrom and DateTo must be in a
             ' format the server parses.
-            strSQL &= "(CtrnDate >= '" & DateFrom & "' And CtrnDate <= '" & DateTo & "') "
+            strSQL &= "(CtrnDate >= '" & CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And CtrnDate <= '" & CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "') "
             strSQL &= "and CtrnStatus <> 'S' "
             If ExcludeBilledCharges Then strSQL &= "and (TranType <> 'C' Or TranType Is Null Or CtrnStatus='C') "
             Select Case SelectedClients
