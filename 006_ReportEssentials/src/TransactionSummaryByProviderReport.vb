@@ -104,7 +104,7 @@ Partial Public Class TransactionSummaryByProviderReport
             SQLStatement = SQLStatement & "LEFT Join TransactionCodes On Ctrn.TranId = TransactionCodes.TranId) "
             SQLStatement = SQLStatement & "WHERE "
             ' Both ends of the date range are inclusive.
-            SQLStatement = SQLStatement & "(CtrnDate >= #" & DateFrom & "# And CtrnDate <= #" & DateTo & "#) "
+            SQLStatement = SQLStatement & "(CtrnDate >= #" & CDate(DateFrom).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# And CtrnDate <= #" & CDate(DateTo).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#) "
             ' Status 'S' rows are always left out. When ExcludeBilledCharges is set, the next line
             ' keeps charges only when their status is 'C'; other TranTypes are not filtered by status.
             SQLStatement = SQLStatement & "and CtrnStatus <> 'S' "
@@ -164,7 +164,7 @@ Partial Public Class TransactionSummaryByProviderReport
             SQLStatement = SQLStatement & "LEFT Join Providers On Ctrn.ProvId = Providers.ProvId) "
             SQLStatement = SQLStatement & "LEFT Join TransactionCodes On Ctrn.TranId = TransactionCodes.TranId) "
             SQLStatement = SQLStatement & "WHERE "
-            SQLStatement = SQLStatement & "(CtrnDate >= '" & DateFrom & "' And CtrnDate <= '" & DateTo & "') "
+            SQLStatement = SQLStatement & "(CtrnDate >= '" & CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And CtrnDate <= '" & CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "') "
             SQLStatement = SQLStatement & "and CtrnStatus <> 'S' "
             If ExcludeBilledCharges Then SQLStatement = SQLStatement & "and (TranType <> 'C' Or TranType Is Null Or CtrnStatus='C') "
 
