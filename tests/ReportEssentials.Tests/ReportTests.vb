@@ -116,6 +116,32 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub ExcludingBilledChargesKeepsPayments()
+        Using cn As New SqlClient.SqlConnection(Common.ConnectionString), cmd As New SqlClient.SqlCommand("UPDATE ClientTransactions SET CtrnStatus = 'B' WHERE CtrnId = 2; UPDATE ClientTransactions SET CtrnStatus = 'P' WHERE CtrnId = 4", cn)
+            cn.Open()
+            cmd.ExecuteNonQuery()
+            Try
+                Dim table As DataTable = Run(New TransactionDetailByProviderReport, "TransactionDetailByProvider", Sub(f) f.chkExcludeBilledCharges.Checked = True).Tables("TransactionDetail")
+                Assert.Equal(100D, Total(table, "CtrnAmtCharge", "ClntName = 'Carter, Cathy'"))
+                Assert.Equal(160D, Total(table, "CtrnAmtPayment"))
+            Finally
+                cmd.CommandText = "UPDATE ClientTransactions SET CtrnStatus = 'C' WHERE CtrnId IN (2, 4)"
+                cmd.ExecuteNonQuery()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TransactionSummaryFooterTotalsEveryPage()
+        Dim rpt As New TransactionSummaryByProviderReport
+        Dim table As DataTable = Run(rpt, "TransactionSummaryByProvider").Tables("AccountActivitiySummaryByProvider")
+        For i As Integer = 1 To 60 : table.ImportRow(table.Select("TranType = 'P'")(0)) : Next
+        rpt.CreateDocument()
+        Assert.True(rpt.Pages.Count > 1)
+        Assert.Equal(Total(table, "SumCtrnAmtPayment").ToString("c2"), rpt.XrLabel5.Text)
+    End Sub
+
+    <Fact>
     Public Sub MonthlyDetailByClientHasTheMonthsTransactions()
         Dim ds As DataSet = Run(New MonthlyTransactionDetailByClientReport, "MonthlyTransactionDetailByClient")
         Dim table As DataTable = ds.Tables("TransactionDetail")
