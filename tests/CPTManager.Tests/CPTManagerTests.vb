@@ -74,6 +74,14 @@ Public Class CPTManagerTests
         Assert.True(e.Cancel)
     End Sub
 
+    <Fact>
+    Public Sub Startup_SwitchWithoutValue_ShowsTheErrorAndCancels()
+        Dim messages As List(Of String) = Nothing
+        Dim e As StartupEventArgs = StartWith(messages, "-otu")
+        Assert.Single(messages)
+        Assert.True(e.Cancel)
+    End Sub
+
     ''' <summary>
     ''' The main window's three buttons each open their tool as one tab.
     ''' </summary>
