@@ -46,4 +46,15 @@ Public Class MigrationTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DownTo903AndUpAgain_ReappliesAndKeepsTheAcceptAssignFlag()
+        Using db As New TestDatabase()
+            Scalar(db, "INSERT INTO ClientInsurancePolicies (ClntId, InsrId, CPolAcceptAssign) VALUES (1, 1, 'Y')")
+            db.Migrate(903)
+            db.Migrate(Nothing)
+
+            Assert.Equal("Y", Scalar(db, "SELECT CPolAcceptAssign FROM ClientInsurancePolicies"))
+        End Using
+    End Sub
+
 End Class
