@@ -218,7 +218,10 @@ Public Class frmClaimHistory
 
   Private Sub ReproduceClaimWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles ReproduceClaimWorker.RunWorkerCompleted
     lcProgress.ContentVisible = False
-    ' If DoWork threw, reading e.Result raises that error here instead of returning a result.
+    If e.Error IsNot Nothing Then
+      MessageBox.Show(e.Error.Message, "Claim Reproduction")
+      Exit Sub
+    End If
     Dim ClaimResultForm As New frmClaimProcResult(e.Result, True)
     ClaimResultForm.ShowDialog()
   End Sub
@@ -282,9 +285,8 @@ Public Class frmClaimHistory
     Dim intchange As TorteDex.Interchange = DirectCast(grdvwElecMain.GetRow(grdvwElecMain.FocusedRowHandle), TorteDex.Interchange)
     If intchange IsNot Nothing Then
       lcProgress.ContentVisible = True
-      ' RunWorkerAsync throws InvalidOperationException if an earlier reproduction is still
-      ' running.
-      ReproduceClaimWorker.RunWorkerAsync(intchange.Interkey)
+      ' While an earlier reproduction is still running, no second one is started.
+      If Not ReproduceClaimWorker.IsBusy Then ReproduceClaimWorker.RunWorkerAsync(intchange.Interkey)
     End If
   End Sub
 
