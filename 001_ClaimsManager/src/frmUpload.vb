@@ -60,14 +60,12 @@ Public Class frmUpload
     End Sub
 
     Private Sub txtLocalDir_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtLocalDir.ButtonClick
-        dlgFolder.ShowDialog()
-        txtLocalDir.Text = dlgFolder.SelectedPath
+        If dlgFolder.ShowDialog() = System.Windows.Forms.DialogResult.OK Then txtLocalDir.Text = dlgFolder.SelectedPath
 
     End Sub
 
     Private Sub txtLocalFile_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtLocalFile.ButtonClick
-        dlgFile.ShowDialog()
-        txtLocalFile.Text = dlgFile.FileName
+        If dlgFile.ShowDialog() = System.Windows.Forms.DialogResult.OK Then txtLocalFile.Text = dlgFile.FileName
     End Sub
 
     Private Sub btnUpload_Click(sender As Object, e As EventArgs) Handles btnUpload.Click
