@@ -51,12 +51,12 @@ Public Class StartupTests
     End Sub
 
     <Fact>
-    Public Sub Startup_WrongSwitch_ShowsTheErrorAndGoesOn()
+    Public Sub Startup_WrongSwitch_ShowsTheErrorAndCancels()
         Dim captions As List(Of String) = Nothing
         Dim e As StartupEventArgs = StartWith(captions, "-s", "otherhost", "-x", "1")
         Try
             Assert.Equal({"Application Startup Error"}, captions)
-            Assert.False(e.Cancel)
+            Assert.True(e.Cancel)
             Assert.Equal("otherhost", Common.SqlServerName)
         Finally
             Common.SqlServerName = fx.Db.Server
