@@ -105,4 +105,59 @@ Public Class ElectronicClaimTests
             Assert.Equal(CShort(ePaperStatus.UnPrinted), t.ClaimSubmStatus)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The "Do NOT include a carriage return" option ends each segment with "~" alone; without it
+    ''' each segment ends with "~" and a line break.
+    ''' </summary>
+    <Fact>
+    Public Sub Print_CarriageReturnOption_DecidesTheLineBreaks()
+        Dim rows As ClaimRows = fx.AddClaim("1234567893")
+        Dim processor As New ClaimsProcessor With {.DistributionList = ClaimRows.Distributions(rows.CCDiId)}
+        Dim eclaim As EClaim = CType(processor.ProcessBy(New ElectronicFiling), EClaim)
+        For Each noCarriageReturn As Boolean In {True, False}
+            eclaim.bUseCarriageReturn = noCarriageReturn
+            eclaim.FilePath = Common.GetEClaimFilePath()
+            eclaim.Print()
+            Assert.Equal(Not noCarriageReturn, File.ReadAllText(eclaim.FilePath).Contains(vbLf))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The grid lists the charges by date, not in the order they were loaded; the ticked row's
+    ''' charge is the one produced.
+    ''' </summary>
+    <Fact>
+    Public Sub ProduceClaims_SortedGrid_TakesTheTickedCharge()
+        Dim later As ClaimRows = fx.AddClaim("1234567893")
+        Dim earlier As ClaimRows = fx.AddClaim("1234567893")
+        Using conn As New Data.SqlClient.SqlConnection(fx.Db.ConnectionString)
+            conn.Open()
+            ClaimRows.Exec(conn, "UPDATE ClientTransactions SET CtrnDate = @p0 WHERE CtrnId = @p1", New Date(2024, 3, 5), later.CtrnId)
+        End Using
+        Dim frm As New frmSearch
+        frm.Show()
+        Application.DoEvents()
+        frm.rbDate.SelectedIndex = 0
+        frm.rbPatients.SelectedIndex = 3
+        For i As Integer = 0 To frm.chkClients.ItemCount - 1
+            If {later.ClntId, earlier.ClntId}.Contains(CInt(frm.chkClients.GetItemValue(i))) Then frm.chkClients.SetItemChecked(i, True)
+        Next
+        CallPrivate(frm, "btnResults_Click", frm, EventArgs.Empty)
+        Assert.Equal(earlier.CCDiId, CInt(frm.GridView1.GetRowCellValue(0, "CcdiID")))
+        Assert.NotEqual(0, frm.GridView1.GetDataSourceRowIndex(0))
+        frm.CheckSelection.SelectRow(0, True)
+        Assert.Equal({CStr(earlier.CCDiId)}, CType(CallPrivate(frm, "GetCheckedIDs"), ArrayList).Cast(Of String))
+        frm.Close()
+    End Sub
+
+    ''' <summary>
+    ''' A city, state and zip line padded with spaces, as from a fixed-width column, keeps the
+    ''' five-digit zip.
+    ''' </summary>
+    <Fact>
+    Public Sub Parse4LineAddress_PaddedZipLine_KeepsTheZip()
+        Dim addr As Filing.NameAddressInfo = CType(CallPrivate(New ElectronicFiling, "Parse4LineAddress", "Harbor Clinic", "5 Bay Rd", "", "Albany, NY 12208  "), Filing.NameAddressInfo)
+        Assert.Equal("12208", addr.Zip)
+    End Sub
 End Class
