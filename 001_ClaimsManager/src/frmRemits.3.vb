@@ -145,8 +145,9 @@ Partial Public Class frmRemits
             End If
         End If
         If ruleid > 0 Then
-            Dim frmupdaterule As New frmOTUpdate(ruleid)
-            frmupdaterule.ShowDialog()
+            Using frmupdaterule As New frmOTUpdate(ruleid)
+                frmupdaterule.ShowDialog()
+            End Using
         Else
             XtraMessageBox.Show("The client information in the ERA does not match any client information in the database.  Please process this payment manually.", "ERA file mismatch")
         End If
