@@ -188,8 +188,9 @@ Partial Public Class frmRemits
    ' less means no client matched.
    iSelectedControlID = CInt(SelectedGridView.GetRowCellDisplayText(iSelectedRow, SelectedGridView.VisibleColumns(1)))
    If iSelectedControlID > 0 Then
-     Dim f As frmRemitCompare = New frmRemitCompare(iSelectedControlID)
-     f.ShowDialog()
+     Using f As frmRemitCompare = New frmRemitCompare(iSelectedControlID)
+       f.ShowDialog()
+     End Using
    Else
      XtraMessageBox.Show("The client information in the ERA does not match any client information " _
                          & "in the database.  Please process this payment manually.", "ERA file mismatch")
@@ -284,7 +285,7 @@ Partial Public Class frmRemits
  Private Sub grdvPaymentHistory_CustomUnboundColumnData(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles grdvPaymentHistory.CustomUnboundColumnData
    ' This late-bound call needs Option Strict Off. Any row that isn't a HistoryInformation gives
    ' Nothing and leaves the cell empty.
-   Dim info As HistoryInformation = sender.getrow(e.ListSourceRowIndex)
+   Dim info As HistoryInformation = sender.getrow(sender.GetRowHandle(e.ListSourceRowIndex))
    If Not info Is Nothing Then
      If e.Column.Name = "colClientName" And e.IsGetData Then
        ' A missing first or last name leaves a stray space.
