@@ -49,7 +49,7 @@ Partial Public Class frmRemits
     ''' The adjustment rows under each line: group code (CO/PR/OA/PI), reason code and amount.
     ''' </summary>
     Private Sub grdvReasons_CustomUnboundColumnData(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles grdvReasons.CustomUnboundColumnData
-        Dim adjustment As RemitServiceLineAdjustment = sender.GetRow(e.ListSourceRowIndex)
+        Dim adjustment As RemitServiceLineAdjustment = sender.GetRow(sender.GetRowHandle(e.ListSourceRowIndex))
         If adjustment IsNot Nothing AndAlso e.IsGetData Then
             Select Case e.Column.FieldName
                 Case "AdjustmentCode"
