@@ -47,6 +47,7 @@ Partial Public Class CMSForm0212
     Private Sub bx5Phone_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles bx5Phone.BeforePrint
         If Not isAlignMode Then
             Me.bx5Phone.Text = Mid(Me.bx5Phone.Text, 1, 3) & "  " & Mid(Me.bx5Phone.Text, 4)
+            CheckAlignMode(sender, e)
         Else
             CheckAlignMode(sender, e)
         End If
