@@ -57,7 +57,7 @@ Partial Public Class CMSForm0212
         If Not isAlignMode Then
             ' The decimal point becomes a space, so 125.5 prints as "125 50". In alignment mode
             ' the label is left unchanged.
-            Me.bx20LabCharges.Text = CDec(GetCurrentColumnValue("bx20LabCharges")).ToString("#####0.00").Replace(".", " ")
+            Me.bx20LabCharges.Text = CDec(GetCurrentColumnValue("bx20LabCharges")).ToString("#####0.00").Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator, " ")
             CheckAlignMode(sender, e)
         End If
     End Sub
