@@ -114,7 +114,7 @@ Public Class frmClaimHistory
   End Sub
 
   Private Sub grdvwBilling_CustomUnboundColumnData(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles grdvwBilling.CustomUnboundColumnData
-    Dim row As TorteDex.BillingInfo = sender.GetRow(e.ListSourceRowIndex)
+    Dim row As TorteDex.BillingInfo = sender.GetRow(sender.GetRowHandle(e.ListSourceRowIndex))
     If e.Column.Name = "colBillProvName" And e.IsGetData Then
       e.Value = row.BillProvFirstName + " " + row.BillProvLastName
     End If
@@ -125,7 +125,7 @@ Public Class frmClaimHistory
   ''' so "Ann" and Nothing give "Ann ".
   ''' </summary>
   Private Sub grdvwSubscriber_CustomUnboundColumnData(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles grdvwSubscriber.CustomUnboundColumnData
-    Dim row As ClientSubscriberInfo = sender.GetRow(e.ListSourceRowIndex)
+    Dim row As ClientSubscriberInfo = sender.GetRow(sender.GetRowHandle(e.ListSourceRowIndex))
     If e.Column.Name = "colClientName" And e.IsGetData Then
       e.Value = row.ClientFirstName + " " + row.clientLastName
     End If
@@ -137,7 +137,7 @@ Public Class frmClaimHistory
     End If
   End Sub
   Private Sub grdvwClaims_CustomUnboundColumnData(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles grdvwClaims.CustomUnboundColumnData
-    Dim row As TorteDex.ClaimDetail = sender.GetRow(e.ListSourceRowIndex)
+    Dim row As TorteDex.ClaimDetail = sender.GetRow(sender.GetRowHandle(e.ListSourceRowIndex))
     If e.Column.Name = "colRendProvName" And e.IsGetData Then
       ' The last name comes first here, so "Ann" and "Lee" show as "Lee Ann", unlike the
       ' subscriber names.
