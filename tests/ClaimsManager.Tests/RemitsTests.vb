@@ -129,6 +129,21 @@ Public Class RemitsTests
     End Sub
 
     ''' <summary>
+    ''' Sorted by control ID, the list still shows each line's own validity.
+    ''' </summary>
+    <Fact>
+    Public Sub SortedClaims_ShowEachLinesOwnValidity()
+        Dim full As ClaimRows = Nothing, part As ClaimRows = Nothing
+        Dim frm As frmRemits = ShowClaims(PaidCharges(full, part))
+        frm.grdvClaims.SortInfo.Add(New DevExpress.XtraGrid.Columns.GridColumnSortInfo(frm.colControlID, DevExpress.Data.ColumnSortOrder.Descending))
+        Assert.Equal("999999", CStr(frm.grdvClaims.GetRowCellValue(0, "ControlID")))
+        Assert.Equal("OK", Validity(frm, full.CCDiId))
+        Assert.Equal("Warning", Validity(frm, part.CCDiId))
+        Assert.Equal("Alert", Validity(frm, 999999))
+        frm.Close()
+    End Sub
+
+    ''' <summary>
     ''' View ERA Report opens the remit's report in the preview.
     ''' </summary>
     <Fact>
@@ -217,6 +232,29 @@ Public Class RemitsTests
         update.txtAllowedFee.Text = "130.00"
         CallPrivate(update, "cmdSave_Click", update, EventArgs.Empty)
         Assert.Equal(110D, CDec(Scalar("SELECT CCDiFixedAmount FROM CtrnChargeDistributions WHERE CCDiId = " & part.CCDiId)))
+    End Sub
+
+    ''' <summary>
+    ''' Saved again after the ERA is posted, the split keeps the charge's balance the sum of its
+    ''' shares' amounts due, the posted (negative) adjustments included.
+    ''' </summary>
+    <Fact>
+    Public Sub SplitSavedAfterPosting_KeepsTheChargesBalance()
+        Dim full As ClaimRows = Nothing, part As ClaimRows = Nothing
+        Dim frm As frmRemits = ShowClaims(PaidCharges(full, part))
+        For h As Integer = 0 To frm.grdvClaims.DataRowCount - 1
+            If CStr(frm.grdvClaims.GetRowCellValue(h, "ControlID")) = CStr(part.CCDiId) Then frm.CheckSelection.SelectRow(h, True)
+        Next
+        CloseMessages(Sub() CallPrivate(frm, "cmdProcessPayment_Click", frm, EventArgs.Empty))
+        frm.Close()
+
+        Dim update As New frmOTUpdate(part.CCDiId)
+        update.Show()
+        Application.DoEvents()
+        update.txtAllowedFee.Text = "170.00"
+        CallPrivate(update, "cmdSave_Click", update, EventArgs.Empty)
+        Assert.Equal(20D, CDec(Scalar("SELECT CtrnSumOfCCDIAmountDue FROM ClientTransactions WHERE CtrnId = " & part.CtrnId)))
+        Assert.Equal(130D, CDec(Scalar("SELECT CtrnSumOfCCDINetDue FROM ClientTransactions WHERE CtrnId = " & part.CtrnId)))
     End Sub
 
     ''' <summary>
