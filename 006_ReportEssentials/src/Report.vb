@@ -488,7 +488,11 @@ Public Class Report
         For Each tempID In idList
             selectClause = selectClause & tempID & ", "
         Next
-        selectClause = selectClause.Remove(selectClause.Length - 2)
+        If idList.Count > 0 Then
+            selectClause = selectClause.Remove(selectClause.Length - 2)
+        Else
+            selectClause = selectClause & "NULL"
+        End If
         selectClause = selectClause & ") "
         Return selectClause
     End Function
