@@ -37,8 +37,9 @@ Partial Public Class CMSForm0212
             ' Two spaces go after the first three characters: "5551234567" prints as "555
             ' 1234567". Mid returns empty past the end, so short text does not fail.
             Me.bx7Phone.Text = Mid(Me.bx7Phone.Text, 1, 3) & "  " & Mid(Me.bx7Phone.Text, 4)
+            CheckAlignMode(sender, e)
         Else
-            ' This label is not in CheckAlignMode's Handles list, so only this branch reaches it.
+            ' This label is not in CheckAlignMode's Handles list, so both branches call it here.
             CheckAlignMode(sender, e)
         End If
     End Sub
@@ -46,6 +47,7 @@ Partial Public Class CMSForm0212
     Private Sub bx5Phone_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles bx5Phone.BeforePrint
         If Not isAlignMode Then
             Me.bx5Phone.Text = Mid(Me.bx5Phone.Text, 1, 3) & "  " & Mid(Me.bx5Phone.Text, 4)
+            CheckAlignMode(sender, e)
         Else
             CheckAlignMode(sender, e)
         End If
@@ -55,7 +57,7 @@ Partial Public Class CMSForm0212
         If Not isAlignMode Then
             ' The decimal point becomes a space, so 125.5 prints as "125 50". In alignment mode
             ' the label is left unchanged.
-            Me.bx20LabCharges.Text = CDec(GetCurrentColumnValue("bx20LabCharges")).ToString("#####0.00").Replace(".", " ")
+            Me.bx20LabCharges.Text = CDec(GetCurrentColumnValue("bx20LabCharges")).ToString("#####0.00").Replace(System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator, " ")
             CheckAlignMode(sender, e)
         End If
     End Sub
@@ -63,6 +65,7 @@ Partial Public Class CMSForm0212
     Private Sub bx33BillPhone_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles bx33BillPhone.BeforePrint
         If Not isAlignMode Then
             Me.bx33BillPhone.Text = Mid(Me.bx33BillPhone.Text, 1, 3) & "  " & Mid(Me.bx33BillPhone.Text, 4)
+            CheckAlignMode(sender, e)
         Else
             ' The twelve-character sample is spaced the same way as real numbers, so the alignment
             ' preview shows the printed width.
@@ -157,6 +160,7 @@ Partial Public Class CMSForm0212
             End If
             ' This also applies to override text, so an override of "10.00" prints as "10 00".
             Me.bx30.Text = Me.bx30.Text.Replace(System.Globalization.CultureInfo.CurrentUICulture.NumberFormat.NumberDecimalSeparator, " ")
+            CheckAlignMode(sender, e)
         Else
             CheckAlignMode(sender, e)
         End If

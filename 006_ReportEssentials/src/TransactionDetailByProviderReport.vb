@@ -66,11 +66,11 @@ Partial Public Class TransactionDetailByProviderReport
             strSQL &= "LEFT Join Providers On Ctrn.ProvId = Providers.ProvId "
             strSQL &= "WHERE "
             ' Access needs # around date literals; both ends of the range are inclusive.
-            strSQL &= "(CtrnDate >= #" & DateFrom & "# And CtrnDate <= #" & DateTo & "#) "
+            strSQL &= "(CtrnDate >= #" & CDate(DateFrom).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# And CtrnDate <= #" & CDate(DateTo).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "#) "
             strSQL &= "and CtrnStatus <> 'S' "
-            ' Together with the <> 'S' test, this keeps only rows whose status is 'C', whatever
-            ' their TranType, not just charges.
-            If ExcludeBilledCharges Then strSQL &= "and CtrnStatus='C' "
+            ' Together with the <> 'S' test, this keeps charges only when their status is 'C';
+            ' rows of other TranTypes are not filtered by status here.
+            If ExcludeBilledCharges Then strSQL &= "and (TranType <> 'C' Or TranType Is Null Or CtrnStatus='C') "
             Select Case SelectedClients
                 Case 0  'ONLY ACTIVE
                     strSQL &= "AND ClntActiveInd = 1 "
@@ -123,9 +123,9 @@ Partial Public Class TransactionDetailByProviderReport
             strSQL &= "WHERE "
             ' SQL Server takes the dates as quoted strings, so DateFrom and DateTo must be in a
             ' format the server parses.
-            strSQL &= "(CtrnDate >= '" & DateFrom & "' And CtrnDate <= '" & DateTo & "') "
+            strSQL &= "(CtrnDate >= '" & CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' And CtrnDate <= '" & CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "') "
             strSQL &= "and CtrnStatus <> 'S' "
-            If ExcludeBilledCharges Then strSQL &= "and CtrnStatus='C' "
+            If ExcludeBilledCharges Then strSQL &= "and (TranType <> 'C' Or TranType Is Null Or CtrnStatus='C') "
             Select Case SelectedClients
                 Case 0  'ONLY ACTIVE
                     strSQL &= "AND ClntActiveInd = 1 "
