@@ -1,6 +1,6 @@
 ' Test helper: a fresh practice database on the SQL stand-in, built from empty by the migration runner.
 ' Link it with <Compile Include="..\Shared\TestDatabase.vb" /> and ProjectReference stubs\SqlServer, stubs\Migrator and
-' 005_OTScripts (default ReferenceOutputAssembly), so SqlServer.exe, Migrator.exe and OTScripts.dll land in the test's bin; mono must be on PATH.
+' OTScripts (default ReferenceOutputAssembly), so SqlServer.exe, Migrator.exe and OTScripts.dll land in the test's bin; mono must be on PATH.
 Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Net
