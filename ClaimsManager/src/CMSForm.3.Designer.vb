@@ -1,4 +1,0 @@
-Partial Class CMSForm
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
