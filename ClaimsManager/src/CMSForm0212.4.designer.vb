@@ -1,4 +1,0 @@
-Partial Class CMSForm0212
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class

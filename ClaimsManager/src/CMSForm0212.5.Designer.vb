@@ -1,4 +1,0 @@
-Partial Public Class CMSForm0212
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
