@@ -1,4 +1,0 @@
-Partial Class frmFileClaims
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
