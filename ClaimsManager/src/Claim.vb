@@ -4,7 +4,7 @@ Public MustInherit Class Claim
     Public ClaimRootID As Integer 'id of the chargeroot
 
 
-    Public bUseCarriageReturn As Boolean '0000829
+    Public bUseCarriageReturn As Boolean
     Public MustOverride Sub Print()
 End Class
 
