@@ -745,7 +745,7 @@ Public Class ElectronicFiling
     ''' </summary>
     Private Function ClaimFilingCode(ByVal pol As FenneTor.InsurancePolicy) As String
         If Not pol.LookIdCFIC.HasValue Then Return Nothing
-        Dim name As String = GetLookUpName(CInt(pol.LookIdCFIC.Value))
+        Dim name As String = GetLookUpName(pol.LookIdCFIC.Value)
         If name Is Nothing Then Return Nothing
         Return Blank(name.Split("="c)(0))
     End Function

@@ -145,7 +145,7 @@ Public MustInherit Class Filing
             pntr = Integer.Parse(pntrstr)
         Catch ex As Exception
             'try converting from char
-            If Not String.IsNullOrEmpty(pntrstr) Then pntr = Convert.ToInt32(Asc(pntrstr) - 64)
+            If Not String.IsNullOrEmpty(pntrstr) Then pntr = Asc(pntrstr) - 64
         End Try
 
         If Not clntdiag Is Nothing Then

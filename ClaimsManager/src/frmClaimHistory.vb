@@ -173,13 +173,13 @@ Public Class frmClaimHistory
     ' header is left out.
     Dim eclaimresult = (From i In eclaimdata.Interchanges Join f In eclaimdata.FuncGroups On (i) Equals (f.Interchange)
                                Join h In eclaimdata.Headers On (f) Equals (h.FuncGroup)
-                               Where EntityFunctions.TruncateTime(i.DateCreated) = CDate(ClaimDate.Date)
+                               Where EntityFunctions.TruncateTime(i.DateCreated) = ClaimDate.Date
                                Select i).ToArray
 
     Me.grdElecClaims.DataSource = eclaimresult
 
     Dim paperclaimresult = (From h In pclaimdata.PaperClaimHeaders
-                            Where EntityFunctions.TruncateTime(h.BatchDate) = CDate(ClaimDate.Date)
+                            Where EntityFunctions.TruncateTime(h.BatchDate) = ClaimDate.Date
                             Select h).ToArray
     Me.grdPaperClaims.DataSource = paperclaimresult
 

@@ -218,7 +218,7 @@ Public Class PrintCommandHandler
         ' These changes must come before CreateDocument, or the printed pages would match the
         ' preview. A transparency of 255 hides the watermark image.
         cmsform.Parameters("IsPrinting").Value = True
-        CType(cmsform.Watermark, PageWatermark).ImageTransparency = 255
+        cmsform.Watermark.ImageTransparency = 255
         cmsform.CreateDocument()
 
         If command = PrintingSystemCommand.Print Then
