@@ -212,8 +212,7 @@ Public Class frmClaimHistory
     reproduceelecclaim.ClaimRootID = e.Argument
     reproduceelecclaim.FilePath = Common.GetEClaimFilePath
     reproduceelecclaim.Print()
-    Dim result As New ClaimProcessResult(Nothing, reproduceelecclaim, Nothing, False)
-    e.Result = result
+    e.Result = New ClaimProcessResult(Nothing, reproduceelecclaim, Nothing, False)
   End Sub
 
   Private Sub ReproduceClaimWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles ReproduceClaimWorker.RunWorkerCompleted

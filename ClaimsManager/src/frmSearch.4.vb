@@ -142,9 +142,8 @@ Partial Public Class frmSearch
 
     Private Sub GridView1_ShowingEditor(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles GridView1.ShowingEditor
 
-        Dim view As GridView = GridView1
         ' Only the check mark column may be edited; every other cell stays read-only.
-        If Not view.FocusedColumn.FieldName = "CheckMarkSelection" Then
+        If Not GridView1.FocusedColumn.FieldName = "CheckMarkSelection" Then
             e.Cancel = True
         End If
     End Sub
