@@ -76,44 +76,44 @@ Partial Public Class frmSearch
 
                 Processor.DistributionList = distribution
 
-                Dim eclaim As ElectronicFiling
+                Dim efiling As ElectronicFiling
                 Dim filing As PaperFiling
-                Dim eclaimFiling As EClaim
+                Dim eclaim As EClaim
 
-                eclaim = New ElectronicFiling
-                eclaim.Mode = Common.FilingMode
-                eclaim.Submissionno = Nothing
+                efiling = New ElectronicFiling
+                efiling.Mode = Common.FilingMode
+                efiling.Submissionno = Nothing
                 ' When no frequency code is chosen, the claim is sent as Original.
                 If _clmFreqIndex = -1 Then
-                    eclaim.ClaimFreqTypeCode = ClaimFreqTypeCode.Original
+                    efiling.ClaimFreqTypeCode = ClaimFreqTypeCode.Original
                 Else
-                    eclaim.ClaimFreqTypeCode = CType(_clmFreqItem, ClaimFreqTypeCode)
+                    efiling.ClaimFreqTypeCode = CType(_clmFreqItem, ClaimFreqTypeCode)
                 End If
 
                 ' An empty reference box is passed as Nothing, not as an empty string.
                 If String.IsNullOrEmpty(_clmRefNumber) Then
-                    eclaim.ClaimRefNumber = Nothing
+                    efiling.ClaimRefNumber = Nothing
                 Else
-                    eclaim.ClaimRefNumber = _clmRefNumber
+                    efiling.ClaimRefNumber = _clmRefNumber
                 End If
-                eclaimFiling = CType(Processor.ProcessBy(eclaim), EClaim)
+                eclaim = CType(Processor.ProcessBy(efiling), EClaim)
 
-                eclaimFiling.bUseCarriageReturn = _useCarriageReturn
+                eclaim.bUseCarriageReturn = _useCarriageReturn
                 ' The electronic file is written only when the processor left at least one
                 ' distribution for electronic filing.
-                If eclaimFiling.DistributionList.Count > 0 Then
-                    eclaimFiling.FilePath = Common.GetEClaimFilePath()
-                    eclaimFiling.Print()
+                If eclaim.DistributionList.Count > 0 Then
+                    eclaim.FilePath = Common.GetEClaimFilePath()
+                    eclaim.Print()
                 End If
 
                 ' The same processor and distribution list also yield both paper claim formats.
                 filing = New PaperFiling
                 Dim paperClaim As PaperClaim = CType(Processor.ProcessBy(filing), PaperClaim)
 
-                Dim claim0212Filing As New PaperFiling0212
-                Dim paper0212filing As PaperClaim0212 = CType(Processor.ProcessBy(claim0212Filing), PaperClaim0212)
+                Dim filing0212 As New PaperFiling0212
+                Dim claim0212 As PaperClaim0212 = CType(Processor.ProcessBy(filing0212), PaperClaim0212)
 
-                e.Result = New ClaimProcessResult(paperClaim, eclaimFiling, paper0212filing, False)
+                e.Result = New ClaimProcessResult(paperClaim, eclaim, claim0212, False)
 
 
             End If
