@@ -31,7 +31,7 @@ Public Class frmMain
         End If
     End Sub
 
-    Private Sub btnFileClaims_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProduceClaims.ItemClick
+    Private Sub btnProduceClaims_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnProduceClaims.ItemClick
         LoadFormType(GetType(ClaimsManager.frmSearch))
 
     End Sub

@@ -59,7 +59,7 @@ Partial Public Class frmRemits
         ' Handled = True stops the grid's built-in custom filter dialog from opening.
         e.Handled = True
     End Sub
-    Private Sub GridView1_CustomUnboundColumnData(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles grdvClaims.CustomUnboundColumnData
+    Private Sub grdvClaims_CustomUnboundColumnData(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDataEventArgs) Handles grdvClaims.CustomUnboundColumnData
         Dim RemitInfo As RemitInformation
         Dim claimstatus As Common.strucValidityCheck = Nothing
         Dim strException As String = ""

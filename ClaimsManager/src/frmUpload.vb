@@ -10,7 +10,7 @@ Public Class frmUpload
 
     Friend WithEvents Sftp1 As SFTP
 
-    Private Sub Form1_Load() Handles MyBase.Load
+    Private Sub frmUpload_Load() Handles MyBase.Load
         Sftp1 = New SFTP
 
         Dim comp As FenneTor.Company
