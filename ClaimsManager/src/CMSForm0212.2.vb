@@ -145,7 +145,7 @@ Partial Public Class CMSForm0212
     Private Sub bx30_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles bx30.BeforePrint
         If Not isAlignMode Then
             Dim PaperBill As TorteDex.PaperClaimBilling = GetCurrentRow()
-            Dim box28PaidValue As String = PaperBill.PaperClaimServiceLines.Sum(Function(x) x.AmountPaid).Value.ToString("0.00")
+            Dim box29PaidValue As String = PaperBill.PaperClaimServiceLines.Sum(Function(x) x.AmountPaid).Value.ToString("0.00")
             Dim Box28ChargeValue As String = PaperBill.PaperClaimServiceLines.Sum(Function(x) x.ChargeAmount).Value.ToString("0.00")
             ' The order of precedence is: a copy indicator of 1 uses the summed charges, then an
             ' override, then the summed payments.
@@ -155,7 +155,7 @@ Partial Public Class CMSForm0212
                 If PaperBill.bx30Override IsNot Nothing Then
                     Me.bx30.Text = PaperBill.bx30Override
                 Else
-                    Me.bx30.Text = box28PaidValue
+                    Me.bx30.Text = box29PaidValue
                 End If
             End If
             ' This also applies to override text, so an override of "10.00" prints as "10 00".

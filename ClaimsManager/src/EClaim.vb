@@ -233,7 +233,7 @@ Partial Public Class EClaim
                             ' Keeps this subscriber's own HL number so its dependents can name it
                             ' as their parent. The shared counter keeps moving while dependents
                             ' are added.
-                            Dim intLineCntr As Integer = SubscriberLevelCntr
+                            Dim SubscriberParentLevelCntr As Integer = SubscriberLevelCntr
                             ediDataSegment.Set(segGS, ediTRXHDR.CreateDataSegment("HL\HL"))
                             segGS.DataElementValue(1) = SubscriberLevelCntr.ToString
                             segGS.DataElementValue(2) = BillingParentLevelCntr.ToString
@@ -382,7 +382,7 @@ Partial Public Class EClaim
                                 SubscriberLevelCntr = SubscriberLevelCntr + 1
                                 ediDataSegment.Set(segGS, ediTRXHDR.CreateDataSegment("HL\HL"))
                                 segGS.DataElementValue(1) = SubscriberLevelCntr.ToString
-                                segGS.DataElementValue(2) = intLineCntr.ToString
+                                segGS.DataElementValue(2) = SubscriberParentLevelCntr.ToString
                                 segGS.DataElementValue(3) = "23"
                                 segGS.DataElementValue(4) = "0"
                                 ediDataSegment.Set(segGS, ediTRXHDR.CreateDataSegment("HL\PAT"))
@@ -433,8 +433,8 @@ Partial Public Class EClaim
                             '*********** The following are claim detail level information ************************
                             '*********** Loop for each Subciber                            ************************
                             '**************************************************************************************
-                            For Each Serviceline As ClaimDetail In curSubciber.ClaimDetails
-                                ProcessClaimLoop(ediTRXHDR, Serviceline, curSubciber.BillingInfo, curSubciber.PayerName)
+                            For Each SubscriberClaimDetail As ClaimDetail In curSubciber.ClaimDetails
+                                ProcessClaimLoop(ediTRXHDR, SubscriberClaimDetail, curSubciber.BillingInfo, curSubciber.PayerName)
                             Next
                         Next
                     Next

@@ -147,9 +147,9 @@ Partial Public Class frmAckWizard
     Private Sub grdvwBilling_MasterRowEmpty(sender As Object, e As DevExpress.XtraGrid.Views.Grid.MasterRowEmptyEventArgs) Handles grdvwBilling.MasterRowEmpty
         ' The sender is the detail clone being expanded, not grdvwBilling itself, so the row is
         ' read through sender.
-        Dim mainview As TorteDex.BillingInfo = sender.GetRow(e.RowHandle)
-        If mainview IsNot Nothing Then
-            e.IsEmpty = mainview.SubscriberInfoes.Count = 0
+        Dim billinfo As TorteDex.BillingInfo = sender.GetRow(e.RowHandle)
+        If billinfo IsNot Nothing Then
+            e.IsEmpty = billinfo.SubscriberInfoes.Count = 0
         End If
 
 
@@ -159,13 +159,13 @@ Partial Public Class frmAckWizard
 
     Private Sub grdvwBilling_MasterRowGetChildList(sender As Object, e As DevExpress.XtraGrid.Views.Grid.MasterRowGetChildListEventArgs) Handles grdvwBilling.MasterRowGetChildList
 
-        Dim mainview As TorteDex.BillingInfo = sender.GetRow(e.RowHandle)
-        If mainview IsNot Nothing Then
+        Dim billinfo As TorteDex.BillingInfo = sender.GetRow(e.RowHandle)
+        If billinfo IsNot Nothing Then
 
             ' Left outer join: a subscriber with no dependents gives one row with Dependent
             ' Nothing, and one with two dependents gives two rows, so 3 subscribers with 0, 2 and
             ' 1 dependents show as 4 rows.
-            Dim joinSubsDeps = (From s In mainview.SubscriberInfoes
+            Dim joinSubsDeps = (From s In billinfo.SubscriberInfoes
                        Group Join d In eclaimdata.DependentInfoes
             On s Equals d.SubscriberInfo Into Details = Group
                        From i In Details.DefaultIfEmpty()

@@ -110,7 +110,7 @@ Public Class frmOTUpdate
         Dim idColumn As DevExpress.XtraGrid.Columns.GridColumn = DGV.Columns(0)
         ' Columns(3) is the FixedDue column in the designer's column order, so the value read here
         ' is the edited fixed amount. Reordering the grid columns changes what gets saved.
-        Dim AmountPaidColumn As DevExpress.XtraGrid.Columns.GridColumn = DGV.Columns(3)
+        Dim FixedDueColumn As DevExpress.XtraGrid.Columns.GridColumn = DGV.Columns(3)
         Dim decFixedAmount As Decimal
         Dim intCCDiId As Integer
         Dim intClientId As Integer
@@ -119,10 +119,10 @@ Public Class frmOTUpdate
         Dim decTotAdjustment As Decimal
         Dim decTotAmountPaid As Decimal
         Dim decFixedSum As Decimal
-        Dim intChargeIndex As Integer
+        Dim intChargeID As Integer
         For intQTLoop = 0 To GridView1.RowCount - 1
             intCCDiId = DGV.GetRowCellValue(intQTLoop, idColumn)
-            decFixedAmount = CDec(DGV.GetRowCellValue(intQTLoop, AmountPaidColumn))
+            decFixedAmount = CDec(DGV.GetRowCellValue(intQTLoop, FixedDueColumn))
             Dim oRow As FenneTor.Distributions = (From c In otdata.Distributions
                                   Where c.CCDiId = intCCDiId
                                   Select c).FirstOrDefault
@@ -138,7 +138,7 @@ Public Class frmOTUpdate
                 oRow.UserIdLastModified = OTUser
                 oRow.LastModifiedDate = Date.Now
                 ' The transaction updated below is the one belonging to the last matched row.
-                intChargeIndex = oRow.CtrnId
+                intChargeID = oRow.CtrnId
                 ' The row's share is now a fixed amount, so the percentage share is cleared.
                 oRow.CCDiPercentDue = 0
             End If
@@ -151,7 +151,7 @@ Public Class frmOTUpdate
         Next
 
         Dim oTransaction As FenneTor.ClientTransaction = (From t In otdata.ClientTransactions
-                              Where t.CtrnId = intChargeIndex
+                              Where t.CtrnId = intChargeID
                               Select t).FirstOrDefault
 
         If oTransaction IsNot Nothing Then

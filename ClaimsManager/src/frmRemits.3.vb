@@ -122,8 +122,8 @@ Partial Public Class frmRemits
     End Sub
 
     Private Sub RepositoryItemHyperLinkEdit1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RepositoryItemHyperLinkEdit1.Click
-        Dim strClientID As Integer
-        Dim ruleid As Long
+        Dim intChargeID As Integer
+        Dim ccdiId As Long
         Dim selectedRow As Int32
         With Me.grdResults
             Dim ParentGrid As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(.FocusedView, DevExpress.XtraGrid.Views.Grid.GridView)
@@ -131,21 +131,21 @@ Partial Public Class frmRemits
             selectedRow = (From x In ParentGrid.GetSelectedRows).FirstOrDefault
             ' This reads the second visible column, so reordering or hiding columns changes which
             ' value is matched.
-            strClientID = ParentGrid.GetRowCellDisplayText(selectedRow, ParentGrid.VisibleColumns(1))
+            intChargeID = ParentGrid.GetRowCellDisplayText(selectedRow, ParentGrid.VisibleColumns(1))
 
         End With
         If Selectdata IsNot Nothing Then
-            ' ReasonCodes counts as a rule id only when it is numeric. Otherwise ruleid stays 0
+            ' ReasonCodes counts as a distribution id only when it is numeric. Otherwise ccdiId stays 0
             ' and the mismatch message is shown.
-            Dim sError = (From x In Selectdata Where x.ChargeId = strClientID Select x.ReasonCodes).FirstOrDefault
+            Dim sError = (From x In Selectdata Where x.ChargeId = intChargeID Select x.ReasonCodes).FirstOrDefault
             If sError IsNot Nothing Then
                 If IsNumeric(sError) Then
-                    ruleid = CLng(sError)
+                    ccdiId = CLng(sError)
                 End If
             End If
         End If
-        If ruleid > 0 Then
-            Using frmupdaterule As New frmOTUpdate(ruleid)
+        If ccdiId > 0 Then
+            Using frmupdaterule As New frmOTUpdate(ccdiId)
                 frmupdaterule.ShowDialog()
             End Using
         Else
@@ -230,7 +230,7 @@ Partial Public Class frmRemits
     End Sub
     Private Sub PopulatePaymentMethods()
         Try
-            Dim PayTypeId As Integer
+            Dim eftIndex As Integer
             Dim paymethods = From line In Paymentdata.sp_PaymentMethodsList() _
            Select New With {.PMetId = line.PMetId,
                             .PMetName = line.PMetName,
@@ -241,9 +241,9 @@ Partial Public Class frmRemits
             Me.lstPaymentMethod.ValueMember = "PMetId"
             ' FindString is a case-insensitive prefix match on the display text and returns -1
             ' when nothing matches. In that case the first method is used.
-            PayTypeId = Me.lstPaymentMethod.FindString("EFT")
-            If PayTypeId >= 0 Then
-                Me.lstPaymentMethod.SelectedIndex = PayTypeId
+            eftIndex = Me.lstPaymentMethod.FindString("EFT")
+            If eftIndex >= 0 Then
+                Me.lstPaymentMethod.SelectedIndex = eftIndex
             Else
                 Me.lstPaymentMethod.SelectedIndex = 0
             End If
