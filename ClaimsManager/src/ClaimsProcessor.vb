@@ -13,8 +13,8 @@ Public Class ClaimsProcessor
 
     Public Function ProcessBy(ByVal filing As Filing) As Claim
         filing.InitFiling()
-        For Each disitd As FenneTor.InsuranceDistribution In _distriblist
-            filing.ProcessDistribution(disitd)
+        For Each distrb As FenneTor.InsuranceDistribution In _distriblist
+            filing.ProcessDistribution(distrb)
         Next
         ProcessBy = filing.FinalizeFiling()
     End Function

@@ -3,7 +3,7 @@ Imports FenneTor
 
 Public Class Common
 
-    Friend Enum HFCAForms
+    Friend Enum HCFAForms
         HCFA1500
         HCFA0212
     End Enum
