@@ -175,20 +175,20 @@ Partial Public Class frmRemits
 #Region "Grid"
 
  Private Sub riViewDetails_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles riViewDetails.Click
-   'Open the frmremitcompare form based on the Control ID for the highlighted row.
+   'Open the frmremitcompare form based on the Charge ID for the highlighted row.
 
-   Dim iSelectedControlID As Integer
+   Dim iSelectedChargeID As Integer
    Dim iSelectedRow As Integer
    Dim SelectedGridView As GridView
    SelectedGridView = TryCast(grdResults.FocusedView, GridView)
    ' With no selected row, FirstOrDefault yields 0, so the first row's ID is used.
    iSelectedRow = SelectedGridView.GetSelectedRows.FirstOrDefault
-   ' VisibleColumns(1) reads the second visible column as the control ID, so hiding or reordering
+   ' VisibleColumns(1) reads the second visible column as the charge ID, so hiding or reordering
    ' columns changes what is read. CInt throws on empty or non-numeric text, and an ID of 0 or
    ' less means no client matched.
-   iSelectedControlID = CInt(SelectedGridView.GetRowCellDisplayText(iSelectedRow, SelectedGridView.VisibleColumns(1)))
-   If iSelectedControlID > 0 Then
-     Using f As frmRemitCompare = New frmRemitCompare(iSelectedControlID)
+   iSelectedChargeID = CInt(SelectedGridView.GetRowCellDisplayText(iSelectedRow, SelectedGridView.VisibleColumns(1)))
+   If iSelectedChargeID > 0 Then
+     Using f As frmRemitCompare = New frmRemitCompare(iSelectedChargeID)
        f.ShowDialog()
      End Using
    Else
