@@ -173,13 +173,13 @@ Public Class frmClaimHistory
     ' header is left out.
     Dim eclaimresult = (From i In eclaimdata.Interchanges Join f In eclaimdata.FuncGroups On (i) Equals (f.Interchange)
                                Join h In eclaimdata.Headers On (f) Equals (h.FuncGroup)
-                               Where EntityFunctions.TruncateTime(i.DateCreated) = CDate(ClaimDate.Date)
+                               Where EntityFunctions.TruncateTime(i.DateCreated) = ClaimDate.Date
                                Select i).ToArray
 
     Me.grdElecClaims.DataSource = eclaimresult
 
     Dim paperclaimresult = (From h In pclaimdata.PaperClaimHeaders
-                            Where EntityFunctions.TruncateTime(h.BatchDate) = CDate(ClaimDate.Date)
+                            Where EntityFunctions.TruncateTime(h.BatchDate) = ClaimDate.Date
                             Select h).ToArray
     Me.grdPaperClaims.DataSource = paperclaimresult
 
@@ -212,8 +212,7 @@ Public Class frmClaimHistory
     reproduceelecclaim.ClaimRootID = e.Argument
     reproduceelecclaim.FilePath = Common.GetEClaimFilePath
     reproduceelecclaim.Print()
-    Dim result As New ClaimProcessResult(Nothing, reproduceelecclaim, Nothing, False)
-    e.Result = result
+    e.Result = New ClaimProcessResult(Nothing, reproduceelecclaim, Nothing, False)
   End Sub
 
   Private Sub ReproduceClaimWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles ReproduceClaimWorker.RunWorkerCompleted
