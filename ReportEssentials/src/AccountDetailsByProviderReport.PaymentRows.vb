@@ -82,7 +82,7 @@ Partial Public Class AccountDetailsByProviderReport
         Dim strSQL As String = ""
         ' DBType 1 uses Jet/Access syntax (IIF, & for joining text, #date# literals); any other
         ' value uses CASE, + and quoted dates.
-        If Common.DBType = 1 Then
+        If Common.DBType = DBTypes.Access Then
             ' PallAmount is negated, so every allocation prints with the opposite sign to the one
             ' stored.
             strSQL &= "SELECT Charges.CtrnID ,Payments.CtrnDate As PaymentDate, Payments.CtrnRoleType,PaymentMethods.PMetName,PallAmount * -1 AS PallAmount, Payments.CtrnReferenceNumber, TranType as PTranType, "

@@ -26,7 +26,7 @@ Public Class ClientNotesByClientReport
 
         ' Type 1 is the desktop database, which joins text with &; the server branch uses +
         ' instead. Keep both branches otherwise alike.
-        If Common.DBType = 1 Then
+        If Common.DBType = DBTypes.Access Then
 
             strParentSQL &= "SELECT Clients.ClntId, ClntLastName & ', ' & ClntFirstName AS ClntName, ClntNotes, "
             ' The LEFT JOIN keeps clients with no provider; their ProvName is null.

@@ -15,7 +15,7 @@ Public Class Common
     ''' The data layer compares this with DBTypes. The -db option overwrites it, and an
     ''' unrecognised -db value leaves the default.
     ''' </summary>
-    Private Shared _DBType As Integer = 1 'Default to Access
+    Private Shared _DBType As Integer = DBTypes.Access 'Default to Access
     ''' <summary>
     ''' Filled only by the -c startup option. Every data call opens its own connection from this
     ''' value.

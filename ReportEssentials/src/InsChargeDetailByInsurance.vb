@@ -34,7 +34,7 @@ Partial Public Class InsChargeDetailByInsurance
 
         ' DBType 1 takes this branch's syntax (& concatenation, IIF, #-delimited dates). Any
         ' change to columns, filters or ordering must be made in both branches.
-        If Common.DBType = 1 Then
+        If Common.DBType = DBTypes.Access Then
             sReturn &= "SELECT Clients.ClntId, ClntLastName & ', ' & ClntFirstName AS ClntName, ClntNotes, "
             sReturn &= "InsuranceCompanies.InsrId, Insrname, InsrPhone, "
             sReturn &= "ProvLastName & ', ' & ProvFirstName AS ProvName, tranName, "

@@ -33,7 +33,7 @@ Partial Public Class InsChargeDetailByProviderRep
 
         ' DBType 1 uses & for concatenation, IIF and #-delimited dates. The other branch uses +,
         ' CASE and quoted dates, and must return the same columns under the same names.
-        If Common.DBType = 1 Then
+        If Common.DBType = DBTypes.Access Then
             sql &= "SELECT Clients.ClntId, ClntLastName & ', ' & ClntFirstName AS ClntName, ClntNotes, "
             sql &= "InsuranceCompanies.InsrId, Insrname, InsrPhone, "
             sql &= "ProvLastName & ', ' & ProvFirstName AS ProvName, tranName, "

@@ -39,7 +39,7 @@ Public Class InsHistory5010Report
         BaseSql = ""
         SqlStatement = ""
         UserRoleOpt = 139282
-        If Common.DBType = 1 Then
+        If Common.DBType = DBTypes.Access Then
             MessageBox.Show("The Claims Manager requires SQL Server to produce 5010 claims.  This report cannot show records from an Access Database.")
             Exit Sub
         End If

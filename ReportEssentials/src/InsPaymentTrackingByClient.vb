@@ -44,7 +44,7 @@ Public Class InsPaymentTrackingByClient
     Public Overrides Sub GenerateParentSQL()
         MyBase.GenerateParentSQL()
         Dim SQLStr As String = ""
-        If Common.DBType = 1 Then
+        If Common.DBType = DBTypes.Access Then
             ' Access syntax: & joins strings, IIF replaces nulls, and dates are delimited by #.
             ' Both ends of the date range are inclusive.
             SQLStr &= "SELECT DISTINCT (ClientTransactions.CtrnID) AS PaymentID, Clients.ClntId, ClntLastName & ', ' & ClntFirstName AS ClntName, "
@@ -139,7 +139,7 @@ Public Class InsPaymentTrackingByClient
     ''' </summary>
     Public Overrides Sub GenerateChildSQL()
         Dim SqlStr As String = ""
-        If Common.DBType = 1 Then
+        If Common.DBType = DBTypes.Access Then
             SqlStr &= "SELECT Payments.CtrnID AS PaymentID, Charges.CtrnID as ChargeID, Charges.CtrnDate as ChargeDate, "
             SqlStr &= "Payments.CtrnDate As PaymentDate, ChargeCodes.TranName, CCdiNetDue, CCdiAmountPaid, PallAmount, PallAmountToDeductible "
             SqlStr &= "FROM ((((((ClientTransactions As Payments INNER JOIN PaymentAllocations ON Payments.CtrnId=PaymentAllocations.CtrnId) "

@@ -24,7 +24,7 @@ Public Class ManagedCareDetailByClient
         strSQL = ""
         ' Both branches must return the same columns and aliases. This one uses &, IIF and Format;
         ' the other uses +, CASE and CONVERT.
-        If Common.DBType = 1 Then
+        If Common.DBType = DBTypes.Access Then
             strSQL = strSQL & "SELECT clients.clntid, Clients.ClntLastName & ', ' & Clients.ClntFirstName AS ClntName, Clients.ClntNotes, "
             strSQL = strSQL & "ProvLastName & ', ' & ProvFirstName As ProvName, Cpols.CPolId,CareId ,insr.InsrName,Cpols.CpolType, Cpols.CpolActiveind, "
             strSQL = strSQL & "IIF(Cpols.CpolType='P', IIF(Cpols.CpolActiveind=1,'Active Primary','Inactive Primary'), IIF(Cpols.CpolActiveind=1,'Active Secondary','Inactive Secondary')) as InsrLabel, "

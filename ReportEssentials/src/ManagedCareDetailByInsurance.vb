@@ -49,7 +49,7 @@ Public Class ManagedCareDetailByInsurance
 
         ' Both branches must return the same columns and aliases, because the report controls bind
         ' to them by name.
-        If Common.DBType = 1 Then
+        If Common.DBType = DBTypes.Access Then
             sql &= "SELECT clients.clntid, Clients.ClntLastName & ', ' & Clients.ClntFirstName AS ClntName, Clients.ClntNotes, "
             sql &= "ProvLastName & ', ' & ProvFirstName As ProvName, Cpols.CPolId,CareId ,insr.InsrName,Cpols.CpolType, Cpols.CpolActiveind, "
             sql &= "IIF(Cpols.CpolType='P', IIF(Cpols.CpolActiveind=1,'Active Primary','Inactive Primary'), IIF(Cpols.CpolActiveind=1,'Active Secondary','Inactive Secondary')) as InsrLabel, "

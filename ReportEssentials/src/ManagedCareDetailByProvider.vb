@@ -29,7 +29,7 @@ Public Class ManagedCareDetailByProvider
         MyBase.GenerateParentSQL()
 
         Dim lstrSQL As String = ""
-        If Common.DBType = 1 Then 'MS-Access
+        If Common.DBType = DBTypes.Access Then 'MS-Access
             ' The Access branch reuses aliases (InsrLabel, CareFromDateFormated) inside later
             ' expressions of the same SELECT. T-SQL cannot do that, so the SQL Server branch
             ' repeats those expressions in full. A change to one label must be made in both

@@ -32,7 +32,7 @@ Partial Public Class TransactionDetailByProviderReport
         Dim strSQL As New String("")
 
         ' DBType 1 selects Access syntax; any other value builds the SQL Server form.
-        If (Common.DBType = 1) Then  'MS Access
+        If (Common.DBType = DBTypes.Access) Then  'MS Access
             strSQL &= "SELECT "
             strSQL &= "Providers.ProvId, ProvFirstName & ', ' & ProvLastName As ProvName, Clients.ClntId, ClntLastName & ', ' & ClntFirstName as ClntName, ClntBalanceForward, CtrnDate, "
             ' Payments and adjustments are labelled by payer role (0 client, 2 party, 1 insurer);

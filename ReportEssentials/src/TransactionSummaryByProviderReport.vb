@@ -75,7 +75,7 @@ Partial Public Class TransactionSummaryByProviderReport
         ' Common.DBType 1 gets the IIF, "&" concatenation and #date# dialect, and any other value
         ' gets the CASE, "+" and quoted-date dialect. Both branches build the same columns and
         ' filters, so a change to one must be made to the other.
-        If Common.DBType = 1 Then
+        If Common.DBType = DBTypes.Access Then
             SQLStatement = SQLStatement & "SELECT "
             ' The provider name is built first name first, and the client name last name first.
             SQLStatement = SQLStatement & "Providers.ProvId, ProvFirstName & ', ' & ProvLastName As ProvName, Clients.ClntId, ClntLastName & ', ' & ClntFirstName As ClntName,TranDescription, TranName, TranType, "
