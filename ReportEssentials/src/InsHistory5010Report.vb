@@ -45,7 +45,7 @@ Public Class InsHistory5010Report
         End If
 
         Select Case SelectedClients
-            Case 0 'All Active Clients
+            Case ClientOptions.AllActiveClients
                 BaseSql = "SELECT CCdis.CCDiId, CCdis.CtrnId, " & _
                                 "subscriber.OTDestPolID, claims.OTOtherPolID, interchange.DateCreated AS FiledDate, '5010 Elec' AS FilingType, " & _
                                 "isnull(dbo.Clients.ClntFirstName,'') + ' ' + isnull(dbo.Clients.ClntLastName,'') as clntName, services.ProcedureCode, services.ServiceAmount, services.ServiceDate, " & _
@@ -88,7 +88,7 @@ Public Class InsHistory5010Report
                                 "dbo.ClientTransactions.CtrnId = CCdis.CtrnId "
                 SqlStatement = SqlStatement + "Where(Clients.ClntActiveInd = 1) And (dbo.ClientTransactions.CtrnDate >= '" + CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' and dbo.ClientTransactions.CtrnDate <= '" + CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' ))"
 
-            Case 1 'All Inactive Clients
+            Case ClientOptions.AllInactiveClients
                 BaseSql = "SELECT CCdis.CCDiId, CCdis.CtrnId, " & _
                               "subscriber.OTDestPolID, claims.OTOtherPolID, interchange.DateCreated AS FiledDate, '5010 Elec' AS FilingType, " & _
                               "isnull(dbo.Clients.ClntFirstName,'') + ' ' + isnull(dbo.Clients.ClntLastName,'') as clntName, services.ProcedureCode, services.ServiceAmount, services.ServiceDate, " & _
@@ -131,7 +131,7 @@ Public Class InsHistory5010Report
                                "dbo.ClientTransactions.CtrnId = CCdis.CtrnId "
                 SqlStatement = SqlStatement + "Where(Clients.ClntActiveInd = 0) And (dbo.ClientTransactions.CtrnDate >= '" + CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' and dbo.ClientTransactions.CtrnDate <= '" + CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' ))"
 
-            Case 2  'All Clients
+            Case ClientOptions.AllClients
                 BaseSql = "SELECT CCdis.CCDiId, CCdis.CtrnId, " & _
                                "subscriber.OTDestPolID, claims.OTOtherPolID, interchange.DateCreated AS FiledDate, '5010 Elec' AS FilingType, " & _
                                "isnull(dbo.Clients.ClntFirstName,'') + ' ' + isnull(dbo.Clients.ClntLastName,'') as clntName, services.ProcedureCode, services.ServiceAmount, services.ServiceDate, " & _
@@ -175,7 +175,7 @@ Public Class InsHistory5010Report
 
                 SqlStatement = SqlStatement + "WHERE (dbo.ClientTransactions.CtrnDate >= '" + CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' and dbo.ClientTransactions.CtrnDate <= '" + CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) + "' ))"
 
-            Case 3 'individually selected clients
+            Case ClientOptions.AllSelectedClients
                 BaseSql = "SELECT CCdis.CCDiId, CCdis.CtrnId, " & _
                              "subscriber.OTDestPolID, claims.OTOtherPolID, interchange.DateCreated AS FiledDate, '5010 Elec' AS FilingType, " & _
                              "isnull(dbo.Clients.ClntFirstName,'') + ' ' + isnull(dbo.Clients.ClntLastName,'') as clntName, services.ProcedureCode, services.ServiceAmount, services.ServiceDate, " & _
