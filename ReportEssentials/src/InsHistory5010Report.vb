@@ -34,11 +34,9 @@ Public Class InsHistory5010Report
     Public Overrides Sub GenerateParentSQL()
         MyBase.GenerateParentSQL()
         Dim BaseSql, SqlStatement As String
-        Dim UserRoleOpt As Integer
 
         BaseSql = ""
         SqlStatement = ""
-        UserRoleOpt = 139282
         If Common.DBType = DBTypes.Access Then
             MessageBox.Show("The Claims Manager requires SQL Server to produce 5010 claims.  This report cannot show records from an Access Database.")
             Exit Sub

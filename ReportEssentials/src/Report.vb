@@ -426,7 +426,6 @@ Public Class Report
 
         Dim myDAL As New DAL
         Dim datasetObject As DataSet
-        Dim newDataSet As New DataSet
 
         SetReportControls()
         GenerateParentSQL()

@@ -144,7 +144,6 @@ Partial Public Class frmReportFilter
 
     Private Sub radClientsIncluded_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radClientsIncluded.SelectedIndexChanged
 
-        Dim intAns As Integer
         Dim dalTemp As DAL
 
         ' Index order must match the radio items: active, inactive, all, then selected clients.
@@ -181,7 +180,6 @@ Partial Public Class frmReportFilter
 
     Private Sub radProvidersIncluded_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radProvidersIncluded.SelectedIndexChanged
 
-        Dim intAns As Integer
         Dim dalTemp As DAL
 
         ' Index 0 is all providers and 1 is selected providers. Any other index leaves the option
@@ -211,7 +209,6 @@ Partial Public Class frmReportFilter
 
     Private Sub radUsersIncluded_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radUsersIncluded.SelectedIndexChanged
 
-        Dim intAns As Integer
         Dim dalTemp As DAL
 
         ' Index 0 is all users and 1 is selected users.
@@ -240,7 +237,6 @@ Partial Public Class frmReportFilter
 
     Private Sub radInsCompaniesIncluded_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radInsCompaniesIncluded.SelectedIndexChanged
 
-        Dim intAns As Integer
         Dim dalTemp As DAL
 
         ' Index 0 is all insurance companies and 1 is selected ones.
@@ -274,7 +270,6 @@ Partial Public Class frmReportFilter
     ''' </summary>
     Private Sub radActionsIncluded_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radActionsIncluded.SelectedIndexChanged, RadioGroup1.SelectedIndexChanged, RadioGroup2.SelectedIndexChanged
 
-        Dim intAns As Integer
         Dim dalTemp As DAL
 
         Select Case radActionsIncluded.SelectedIndex
@@ -371,8 +366,6 @@ Partial Public Class frmReportFilter
     End Sub
 
     Private Sub radGrpSortOrder_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radGrpSortOrder.SelectedIndexChanged
-        Dim intAns As Integer
-
         ' Index 0 sorts ascending and 1 descending. Any other index leaves IsOrderAscending as it
         ' was.
         Select Case radGrpSortOrder.SelectedIndex
