@@ -85,7 +85,7 @@ Partial Public Class InsChargeDetailByInsurance
                 sReturn &= "and CPolType='S' "
             End If
 
-            ' Stripping '#' keeps each date inside its literal. Both bounds are inclusive.
+            ' The dates are written month-first, as JET reads # dates. Both bounds are inclusive.
             sReturn &= "AND  ClientTransactions.CtrnDate >= #" & CDate(DateFrom).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# and ClientTransactions.CtrnDate <= #" & CDate(DateTo).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & "# "
 
             ' Any value other than "filed" or "unfiled" adds no filter, so charges are listed
@@ -199,7 +199,7 @@ Partial Public Class InsChargeDetailByInsurance
                 sReturn &= "and CPolType='S' "
             End If
 
-            ' Doubling single quotes keeps each date inside its quoted literal.
+            ' yyyyMMdd reads the same whatever the server's date format.
             sReturn &= "AND  ClientTransactions.CtrnDate >= '" & CDate(DateFrom).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' and ClientTransactions.CtrnDate <= '" & CDate(DateTo).ToString("yyyyMMdd", Globalization.CultureInfo.InvariantCulture) & "' "
 
             Select Case ChargesToInclude.ToLower
