@@ -167,16 +167,16 @@ Public Class frmAddCPT
     End Function
 
 
-    Private Sub AddProcCode(ByVal strProcedureCode As String, ByVal strDescription As String, ByVal dtEffectiveDate As String, ByVal dtExpirationDate As String, ByVal intAddOn As Integer)
+    Private Sub AddProcCode(ByVal strProcedureCode As String, ByVal strDescription As String, ByVal strEffectiveDate As String, ByVal strExpirationDate As String, ByVal intAddOn As Integer)
         'Add the new procedure code.
         Dim pproc As New ProcedureCode
         pproc.ProcCode = strProcedureCode
         pproc.ProcDescription = strDescription
-        If dtEffectiveDate.Length > 0 Then
-            pproc.EffectiveDate = dtEffectiveDate
+        If strEffectiveDate.Length > 0 Then
+            pproc.EffectiveDate = strEffectiveDate
         End If
-        If dtExpirationDate.Length > 0 Then
-            pproc.ExpirationDate = dtExpirationDate
+        If strExpirationDate.Length > 0 Then
+            pproc.ExpirationDate = strExpirationDate
         End If
         pproc.AddOn = intAddOn
         pproc.UserIdCreated = Common.OTUser
