@@ -9,27 +9,21 @@ Imports Migrator.Framework
   ''' stores 903 as the Version.
   ''' </summary>
   Public Overrides Sub Up()
-    ' Enhancement 346
     Database.AddColumn("Clients", "ClntReferringMDType", DbType.Int16)
 
-    ' Enhancement 347
     Database.AddColumn("Clients", "ClntWaitListInd", DbType.Int16)
 
-    ' Enhancement 306
     Database.AddColumn("Providers", "ProvPrintNPIOnBillInd", DbType.Int16)
 
-    ' Enhancement 307
     Database.AddColumn("ClientTransactions", "Appt_status", DbType.Int16)
 
     ' Group Transactions
     Database.AddColumn("ClientTransactions", "GroupCtrnId", DbType.Int16)
     Database.AddColumn("ClientTransactions", "GroupName", DbType.String, 50, ColumnProperty.Null)
 
-    ' Enhancement 333
     Database.AddColumn("Company", "GEDISwitchUserID", DbType.String, 50, ColumnProperty.Null)
     Database.AddColumn("Company", "GEDIUserPass", DbType.String, 50, ColumnProperty.Null)
 
-    ' Enhancement 442
     Database.AddColumn("Company", "CompBillPrintFutApptsInd", DbType.Int16)
 
     ' Group Appointments

@@ -1,6 +1,6 @@
 '  File Name: 1101.vb
 '   Description: Here is a complete change history of this file:
-' 2/27/2010	TFS 117		  Major modifications to the Insurance and Other Party Billing Screen.
+' 2/27/2010			  Major modifications to the Insurance and Other Party Billing Screen.
 ' 
 Imports Migrator.Framework
 

@@ -1,7 +1,7 @@
 '  File Name: 1102.vb
 '   Description: Here is a complete change history of this file:
-' 3/13/2010	TFS 1130                 Two insurances cause 835 problem
-' 4/3/2010  TFS 1130                 Self service insurance changes.
+' 3/13/2010	                 Two insurances cause 835 problem
+' 4/3/2010                   Self service insurance changes.
 ' 
 Imports Migrator.Framework
 

@@ -1,6 +1,6 @@
 '  File Name: 1103.vb
 '   Description: Here is a complete change history of this file:
-' 3/24/2010  tfs#1105		  sp_UpdateStandardCharges
+' 3/24/2010  		  sp_UpdateStandardCharges
 '							  ProcedureCodes effective range
 '							  Client deceased
 ' 

@@ -1,6 +1,6 @@
 '  File Name: 1104.vb
 '   Description: Here is a complete change history of this file:
-' 4/4/2010	   TFS 1301				sp_PaymentMethodsList, sp_UpdateApptChargeType
+' 4/4/2010	   				sp_PaymentMethodsList, sp_UpdateApptChargeType
 '									scheduled, budgeted, and completed
 '									appointments to standard charges.
 ' 

@@ -1,6 +1,6 @@
 '  File Name: 1105.vb
 '   Description: Here is a complete change history of this file:
-' 4/12/2010  TFS 1311	        Announcement Table
+' 4/12/2010  	        Announcement Table
 ' 
 Imports Migrator.Framework
 

@@ -1,6 +1,6 @@
 '  File Name: 1106.vb
 '   Description: Here is a complete change history of this file:
-' 4/26/2010	TFS 1316 - Index changes.
+' 4/26/2010	 Index changes.
 ' 
 Imports Migrator.Framework
 
