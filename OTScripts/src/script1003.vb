@@ -4,7 +4,8 @@ Imports System.Data
 
 ''' <summary>
 ''' Adds primary keys to the claim tables and gives every provider an all-insurance settings row. It
-''' then backfills CtrnInsrFiledPrimeDate from paper and electronic claim batches.
+''' then backfills CtrnInsrFiledPrimeDate and CtrnInsrFiled2ndDate from paper and electronic claim
+''' batches.
 ''' </summary>
 <Migration(1003)> Public Class script1003 : Inherits Migration
 
@@ -78,16 +79,16 @@ Imports System.Data
 
         'Secondary
         sqlupdatestmt = "update ClientTransactions "
-        ' Writes the same CtrnInsrFiledPrimeDate column as the primary pass. Because it runs
-        ' second, its date replaces the primary date when a transaction has both.
-        sqlupdatestmt &= " SET CtrnInsrFiledPrimeDate =  "
+        ' Writes CtrnInsrFiled2ndDate, so the primary date written above stays when a
+        ' transaction has both.
+        sqlupdatestmt &= " SET CtrnInsrFiled2ndDate =  "
         sqlupdatestmt &= " (select MAX(batchdate)"
         sqlupdatestmt &= " from dbo.PaperClaimHeader as header inner join dbo.PaperClaimBilling as billing on header.HeaderKey= billing.HeaderKey"
         sqlupdatestmt &= " inner join dbo.PaperClaimServiceLines as services on services.billingkey = billing.billingkey"
         sqlupdatestmt &= " inner join dbo.CtrnChargeDistributions  as CCdis on services.OTDistId = ccdis.ccdiid"
         sqlupdatestmt &= " left join dbo.ClientInsurancePolicies as Cpol on CPol.CpolId = billing.OTDestPolID "
         ' Only policies of type 'S' count here. Example: primary batch 3 March and secondary batch
-        ' 9 March leave 9 March.
+        ' 9 March leave 3 March as the primary date and 9 March as the secondary date.
         sqlupdatestmt &= " where Cpol.CpolType='S' and ccdis.CtrnID = ClientTransactions.CtrnId and ClientTransactions.ClaimSubmStatus = 1"
         sqlupdatestmt &= " group by ccdis.CtrnID)"
         sqlupdatestmt &= " where Exists"
@@ -148,9 +149,9 @@ Imports System.Data
         'Secondary
 
         sqlupdatestmt = "update ClientTransactions "
-        ' Same pass for secondary policies. It overwrites any date written by the earlier passes
-        ' for the same transaction.
-        sqlupdatestmt &= " SET CtrnInsrFiledPrimeDate ="
+        ' Same pass for secondary policies, into CtrnInsrFiled2ndDate. It overwrites the date the
+        ' secondary paper pass wrote for the same transaction.
+        sqlupdatestmt &= " SET CtrnInsrFiled2ndDate ="
         sqlupdatestmt &= " (select MAX(interchange.datecreated)"
         sqlupdatestmt &= " from dbo.EClaimServiceInfo as services"
         sqlupdatestmt &= " left join dbo.EClaimDetails as claims on claims.claimskey = services.claimskey"
