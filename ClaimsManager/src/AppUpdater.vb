@@ -61,7 +61,7 @@ Public Class AppUpdater
             regkey.Close()
         End If
         Dim wc As WebClient = New WebClient
-        wc.DownloadFile("http://www.updates.example/programs/OT10Update/CMUpdate.exe", InstallDir + "\CMUpdate.exe")
+        wc.DownloadFile("https://www.updates.example/programs/OT10Update/CMUpdate.exe", InstallDir + "\CMUpdate.exe")
         Process.Start(InstallDir + "\CMUpdate.exe")
     End Sub
 
